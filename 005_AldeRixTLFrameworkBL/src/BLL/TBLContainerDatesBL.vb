@@ -1,0 +1,109 @@
+Imports AldeRix.TLFrameworkBL.DAL
+Imports AldeRix.TLDBUtils
+Imports System.Data.OleDb
+
+
+Namespace BLL
+
+    Partial Public Class TBLContainerDatesBL
+        Inherits DAL.TLContainerDatesTableAdapters.tblContainerDatesTableAdapter
+
+        Public Shared DUE_ASSIGNED_STRING As String = "Due Assigned"
+        Public Shared DUE_CHANGED_STRING As String = "Due Changed"
+
+        ''' <summary>
+        ''' The caller's transaction is reused for every query here, and m_dbtype is handed on to
+        ''' the other BL objects this class creates, so all their reads and writes share that one
+        ''' transaction.
+        ''' </summary>
+        Sub New(ByVal tran As OleDbTransaction, ByVal dbtype As Enumerations.TLDBTYPE)
+            m_dbtype = dbtype
+            MyBase.SQLTransaction = tran
+        End Sub
+        ''' <summary>
+        ''' The single range is passed twice, filling both date pairs of the four-parameter query
+        ''' with the same bounds.
+        ''' </summary>
+        Public Function GetByDateRange(ByVal startDate As Date, ByVal endDate As Date) As TLContainerDates.tblContainerDatesDataTable
+            Dim result As TLContainerDates.tblContainerDatesDataTable
+            result = GetByDateRange(startDate, endDate, startDate, endDate)
+            Return result
+        End Function
+
+        ''' <summary>
+        ''' Recurring items are matched on calendar parts only, ignoring the year. Daily rows
+        ''' compare day of year with both ends inclusive. Monthly rows compare day of month and
+        ''' weekly rows compare day of week, both with the upper end exclusive. Yearly rows are
+        ''' merged without any filter.
+        ''' </summary>
+        Public Function GetByDateRangeRecurring(ByVal startDate As Date, ByVal endDate As Date) As TLContainerDates.tblContainerDatesDataTable
+            Dim dt As TLContainerDates.tblContainerDatesDataTable = New TLContainerDates.tblContainerDatesDataTable()
+            Dim dv As DataView = GetByRecurringType(TLPluginUtils.Enumerations.RecurringType.Daily).DefaultView
+            Dim dv3 As DataView
+            Dim dv4 As DataView
+            Dim dv5 As DataView
+            Dim iDueDate As Date
+            For Each drv As DataRowView In dv
+                iDueDate = drv("DueDate")
+                If iDueDate.DayOfYear >= startDate.DayOfYear And iDueDate.DayOfYear <= endDate.DayOfYear Then
+
+                Else
+                    drv.Delete()
+                End If
+            Next
+            ' AcceptChanges removes the deleted rows from the table, so Merge only copies the rows
+            ' that were kept.
+            dv.Table.AcceptChanges()
+            dv4 = GetByRecurringType(TLPluginUtils.Enumerations.RecurringType.Monthly).DefaultView
+            For Each drv As DataRowView In dv4
+                iDueDate = drv("DueDate")
+                If iDueDate.Day >= startDate.Day And iDueDate.Day < endDate.Day Then
+
+                Else
+                    drv.Delete()
+                End If
+            Next
+            dv4.Table.AcceptChanges()
+            dv5 = GetByRecurringType(TLPluginUtils.Enumerations.RecurringType.Weekly).DefaultView
+            For Each drv As DataRowView In dv5
+                iDueDate = drv("DueDate")
+                If iDueDate.DayOfWeek >= startDate.DayOfWeek And iDueDate.DayOfWeek < endDate.DayOfWeek Then
+
+                Else
+                    drv.Delete()
+                End If
+            Next
+            dv5.Table.AcceptChanges()
+            dv3 = GetByRecurringType(TLPluginUtils.Enumerations.RecurringType.Yearly).DefaultView
+            dt.Merge(dv.Table)
+            dt.Merge(dv4.Table)
+            dt.Merge(dv5.Table)
+            dt.Merge(dv3.Table)
+            Return dt
+
+        End Function
+        ''' <summary>
+        ''' Returns Nothing when the container does not exist or its date row is not found.
+        ''' </summary>
+        Public Function GetByContainerID(ByVal containerID As Long) As TLContainerDates.tblContainerDatesRow
+            Dim bl As New TBLContainersBL(Me.SQLTransaction, m_dbtype)
+            Dim result As TLContainerDates.tblContainerDatesDataTable
+            Dim containerRow As TLContainers.tblContainersRow
+            Dim dtBl As DAL.TLContainers.tblContainersDataTable
+            dtBl = bl.GetByID(containerID)
+            If dtBl.Rows.Count = 0 Then Return Nothing
+
+            containerRow = bl.GetByID(containerID).Rows(0)
+            result = GetByID(containerRow.ContainerDate_ID)
+
+            If result.Rows.Count = 0 Then
+                Return Nothing
+            Else
+                Return result.Rows(0)
+            End If
+        End Function
+
+
+    End Class
+
+End Namespace

@@ -1,0 +1,19 @@
+Option Explicit On
+Option Strict On
+
+Imports AldeRix.TLDBUtils
+Imports AldeRix.TLFrameworkBL.DAL
+
+Namespace BLL
+
+    Public Class TBLUserPrefBL
+        Inherits TLUserPrefTableAdapters.tblUserPrefTableAdapter
+
+        Public Sub New(ByVal tran As OleDb.OleDbTransaction, ByVal dbtype As Enumerations.TLDBTYPE)
+            m_dbtype = dbtype
+            SQLTransaction = tran
+        End Sub
+
+    End Class
+
+End Namespace

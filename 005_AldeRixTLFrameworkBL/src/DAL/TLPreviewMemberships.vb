@@ -1,0 +1,4 @@
+Namespace DAL
+Partial Class TLPreviewMemberships
+End Class
+End Namespace

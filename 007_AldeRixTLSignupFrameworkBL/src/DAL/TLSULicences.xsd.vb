@@ -1,0 +1,4 @@
+Namespace DAL
+Partial Class TLSULicences
+End Class
+End Namespace
