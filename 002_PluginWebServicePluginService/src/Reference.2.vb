@@ -201,6 +201,33 @@ Public Class GetCompanyNameResponse
     End Sub
 End Class
 
+''' <summary>
+''' There is no explicit Name, so the contract name is the class name. DataMember on a public
+''' field serializes it directly, without a property or change event.
+''' </summary>
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.ZendaVex.com")>  _
+Public Class GetCompanyNameResponseBody
+    
+    ''' <summary>
+    ''' A Nothing result is not written. On reading, a missing element leaves
+    ''' GetCompanyNameResult as Nothing.
+    ''' </summary>
+    <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+    Public GetCompanyNameResult As String
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal GetCompanyNameResult As String)
+        MyBase.New
+        Me.GetCompanyNameResult = GetCompanyNameResult
+    End Sub
+End Class
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
  System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
@@ -293,6 +320,49 @@ End Class
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
  System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.ZendaVex.com")>  _
+Public Class DeleteRowResponseBody
+    
+    <System.Runtime.Serialization.DataMemberAttribute(Order:=0)>  _
+    Public DeleteRowResult As Boolean
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal DeleteRowResult As Boolean)
+        MyBase.New
+        Me.DeleteRowResult = DeleteRowResult
+    End Sub
+End Class
+
+''' <summary>
+''' Message contract with IsWrapped false: no extra wrapper element is added. The Body member's
+''' element, named GetExternalItemLink in the service namespace, is the direct child of the SOAP
+''' body, so that Name string must match the service's element exactly.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+Public Class GetExternalItemLinkRequest
+    
+    <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.vendor-services.example", Name:="GetExternalItemLink", Order:=0)>  _
+    Public Body As GetExternalItemLinkRequestBody
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal Body As GetExternalItemLinkRequestBody)
+        MyBase.New
+        Me.Body = Body
+    End Sub
+End Class
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
  System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.ZendaVex.example")>  _
 Public Class GetExternalItemLinkRequestBody
     
@@ -309,6 +379,29 @@ Public Class GetExternalItemLinkRequestBody
     Public Sub New(ByVal dataRequest As WSGetItemRequest)
         MyBase.New
         Me.dataRequest = dataRequest
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+Public Class GetExternalItemLinkResponse
+    
+    ''' <summary>
+    ''' The reply element name has to match the service's response element, or Body stays
+    ''' Nothing.
+    ''' </summary>
+    <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.vendor-services.example", Name:="GetExternalItemLinkResponse", Order:=0)>  _
+    Public Body As GetExternalItemLinkResponseBody
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal Body As GetExternalItemLinkResponseBody)
+        MyBase.New
+        Me.Body = Body
     End Sub
 End Class
 
@@ -332,6 +425,29 @@ Public Class GetExternalItemLinkResponseBody
     Public Sub New(ByVal GetExternalItemLinkResult As String)
         MyBase.New
         Me.GetExternalItemLinkResult = GetExternalItemLinkResult
+    End Sub
+End Class
+
+''' <summary>
+''' The element name "SetItemVisibity" is used exactly as spelled. It must equal the service's
+''' element name character for character.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+Public Class SetItemVisibityRequest
+    
+    <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.vendor-services.example", Name:="SetItemVisibity", Order:=0)>  _
+    Public Body As SetItemVisibityRequestBody
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal Body As SetItemVisibityRequestBody)
+        MyBase.New
+        Me.Body = Body
     End Sub
 End Class
 
@@ -626,6 +742,32 @@ Public Class GetRecordsResponse
     End Sub
 End Class
 
+''' <summary>
+''' Body of the record query reply, wrapping one WSGetDataResponse.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0")> _
+<System.Diagnostics.DebuggerStepThroughAttribute()> _
+<System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)> _
+<System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.plugin-host.example")> _
+Public Class GetRecordsResponseBody
+
+    ''' <summary>
+    ''' If the reply carries no GetRecordsResult element, this stays Nothing, so check it before
+    ''' reading any of its members.
+    ''' </summary>
+    <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=False, Order:=0)> _
+    Public GetRecordsResult As WSGetDataResponse
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+
+    Public Sub New(ByVal GetRecordsResult As WSGetDataResponse)
+        MyBase.New()
+        Me.GetRecordsResult = GetRecordsResult
+    End Sub
+End Class
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
  System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
@@ -649,6 +791,29 @@ Public Class GetRecordsExRequest
     End Sub
 End Class
 
+''' <summary>
+''' Single-member body. A Nothing dataRequest sends an empty GetRecordsEx element with no
+''' request inside.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.vendor-services.example")>  _
+Public Class GetRecordsExRequestBody
+    
+    <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+    Public dataRequest As WSGetDataRequestEx
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal dataRequest As WSGetDataRequestEx)
+        MyBase.New
+        Me.dataRequest = dataRequest
+    End Sub
+End Class
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
  System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
@@ -665,6 +830,29 @@ Public Class GetRecordsExResponse
     Public Sub New(ByVal Body As GetRecordsExResponseBody)
         MyBase.New
         Me.Body = Body
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.vendor-services.example")>  _
+Public Class GetRecordsExResponseBody
+    
+    ''' <summary>
+    ''' Stays Nothing when the reply omits the element, so callers must check it before reading
+    ''' records.
+    ''' </summary>
+    <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+    Public GetRecordsExResult As WSGetDataResponse
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal GetRecordsExResult As WSGetDataResponse)
+        MyBase.New
+        Me.GetRecordsExResult = GetRecordsExResult
     End Sub
 End Class
 
@@ -734,6 +922,25 @@ Public Class GetRowsDSPluginRequestBody
         Me.FiledName = FiledName
         Me.RecordID = RecordID
         Me.TLTableConditionList = TLTableConditionList
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0")> _
+<System.Diagnostics.DebuggerStepThroughAttribute()> _
+<System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)> _
+<System.ServiceModel.MessageContractAttribute(IsWrapped:=False)> _
+Public Class GetRowsDSPluginResponse
+
+    <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.plugin-host.example", Name:="GetRowsDSPluginResponse", Order:=0)> _
+    Public Body As GetRowsDSPluginResponseBody
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+
+    Public Sub New(ByVal Body As GetRowsDSPluginResponseBody)
+        MyBase.New()
+        Me.Body = Body
     End Sub
 End Class
 

@@ -143,6 +143,31 @@ Partial Public Class GetCurrentUIDRequestBody
     End Sub
 End Class
 
+''' <summary>
+''' Response message for GetCurrentUID.
+''' </summary>
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+Public Class GetCurrentUIDResponse
+    
+    '''<summary>
+    '''Optional. The XML body for a SOAP 1.1 or SOAP 1.2 message.
+    '''</summary>
+    <System.ServiceModel.MessageBodyMemberAttribute(Name:="GetCurrentUIDResponse", [Namespace]:="http://www.ZendaVex.com", Order:=0)>  _
+    Public Body As GetCurrentUIDResponseBody
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(Body As GetCurrentUIDResponseBody)
+        MyBase.New
+        Me.Body = Body
+    End Sub
+End Class
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
  System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
@@ -187,6 +212,39 @@ Partial Public Class GetCurrentWIDRequest
     Public Sub New(ByVal Body As PluginWebService.PluginService.GetCurrentWIDRequestBody)
         MyBase.New
         Me.Body = Body
+    End Sub
+End Class
+
+''' <summary>
+''' The DataContract namespace must match the MessageBodyMember namespace above. Otherwise the
+''' members of this body are serialized under a different XML namespace than the one the service
+''' reads.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.Runtime.Serialization.DataContractAttribute(Namespace:="http://www.ZendaVex.com")>  _
+Public Class GetCurrentWIDRequestBody
+    
+    ''' <summary>
+    ''' With EmitDefaultValue:=false, a plGuid of Nothing is left out of the XML entirely
+    ''' instead of being sent as a nil element. The service then sees no plGuid at all. Every
+    ''' request body below declares plGuid the same way.
+    ''' </summary>
+    <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+    Public plGuid As String
+    
+    ''' <summary>
+    ''' plGuid stays Nothing here. Because of EmitDefaultValue:=false, a request built this way
+    ''' sends no plGuid element.
+    ''' </summary>
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal plGuid As String)
+        MyBase.New
+        Me.plGuid = plGuid
     End Sub
 End Class
 
@@ -286,6 +344,29 @@ Partial Public Class GetUserNameRequestBody
         MyBase.New
         Me.plGuid = plGuid
         Me.UID = UID
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+Public Class GetUserNameResponse
+    
+    ''' <summary>
+    ''' Only the response wrapper for the user-name call appears in this file. Its body type is
+    ''' referenced here by name.
+    ''' </summary>
+    <System.ServiceModel.MessageBodyMemberAttribute(Name:="GetUserNameResponse", [Namespace]:="http://www.ZendaVex.com", Order:=0)>  _
+    Public Body As PluginWebService.PluginService.GetUserNameResponseBody
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal Body As PluginWebService.PluginService.GetUserNameResponseBody)
+        MyBase.New
+        Me.Body = Body
     End Sub
 End Class
 
@@ -567,6 +648,52 @@ Partial Public Class GetWorkshopUploadPathResponse
     End Sub
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.Runtime.Serialization.DataContractAttribute(Namespace:="http://www.ZendaVex.com")>  _
+Public Class GetWorkshopUploadPathResponseBody
+    
+    ''' <summary>
+    ''' The path arrives as a plain string and is not checked or normalised here. It is Nothing
+    ''' when the element is absent.
+    ''' </summary>
+    <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+    Public GetWorkshopUploadPathResult As String
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal GetWorkshopUploadPathResult As String)
+        MyBase.New
+        Me.GetWorkshopUploadPathResult = GetWorkshopUploadPathResult
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+Public Class GetContainerStatusListRequest
+    
+    ''' <summary>
+    ''' The container status list request wraps its body under the element
+    ''' "GetContainerStatusList". The matching response wrapper follows.
+    ''' </summary>
+    <System.ServiceModel.MessageBodyMemberAttribute(Name:="GetContainerStatusList", [Namespace]:="http://www.ZendaVex.com", Order:=0)>  _
+    Public Body As PluginWebService.PluginService.GetContainerStatusListRequestBody
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal Body As PluginWebService.PluginService.GetContainerStatusListRequestBody)
+        MyBase.New
+        Me.Body = Body
+    End Sub
+End Class
+
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
  System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
@@ -751,6 +878,47 @@ End Class
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
  System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
  System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.ZendaVex.com")>  _
+Partial Public Class GetMySpaceListRequestBody
+    
+    <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+    Public plGuid As String
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal plGuid As String)
+        MyBase.New
+        Me.plGuid = plGuid
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+Public Class GetMySpaceListResponse
+    
+    ''' <summary>
+    ''' The response for the user's spaces. Its body class follows directly below.
+    ''' </summary>
+    <System.ServiceModel.MessageBodyMemberAttribute(Name:="GetMySpaceListResponse", [Namespace]:="http://www.ZendaVex.com", Order:=0)>  _
+    Public Body As PluginWebService.PluginService.GetMySpaceListResponseBody
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal Body As PluginWebService.PluginService.GetMySpaceListResponseBody)
+        MyBase.New
+        Me.Body = Body
+    End Sub
+End Class
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.ZendaVex.com")>  _
 Partial Public Class GetMySpaceListResponseBody
     
     ''' <summary>
@@ -793,6 +961,29 @@ Partial Public Class GetAttachableObjectsRequest
     Public Sub New(ByVal Body As PluginWebService.PluginService.GetAttachableObjectsRequestBody)
         MyBase.New
         Me.Body = Body
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.Runtime.Serialization.DataContractAttribute(Namespace:="http://www.ZendaVex.com")>  _
+Public Class GetAttachableObjectsRequestBody
+    
+    ''' <summary>
+    ''' The attachable-objects request sends only plGuid. Nothing else in the request narrows
+    ''' the result.
+    ''' </summary>
+    <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+    Public plGuid As String
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal plGuid As String)
+        MyBase.New
+        Me.plGuid = plGuid
     End Sub
 End Class
 

@@ -129,6 +129,25 @@ Public Class GetGroupNameResponse
     End Sub
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.Runtime.Serialization.DataContractAttribute(Namespace:="http://www.ZendaVex.com")>  _
+Public Class GetGroupNameResponseBody
+    
+    <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+    Public GetGroupNameResult As String
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal GetGroupNameResult As String)
+        MyBase.New
+        Me.GetGroupNameResult = GetGroupNameResult
+    End Sub
+End Class
+
 ''' <summary>
 ''' Request envelope for GetSpaceUsers.
 ''' </summary>
@@ -193,6 +212,33 @@ Public Class GetSpaceUsersResponse
     Public Sub New(ByVal Body As GetSpaceUsersResponseBody)
         MyBase.New
         Me.Body = Body
+    End Sub
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.Runtime.Serialization.DataContractAttribute(Namespace:="http://www.ZendaVex.com")>  _
+Public Class GetSpaceUsersResponseBody
+    
+    ''' <summary>
+    ''' The users arrive as an array of THUserData in element order. With
+    ''' EmitDefaultValue:=false, a missing element gives Nothing, which is not the same as an
+    ''' empty array. Check for Nothing before iterating.
+    ''' </summary>
+    <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+    Public GetSpaceUsersResult() As THUserData
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    ''' <summary>
+    ''' The array is stored by reference. The elements are not checked for Nothing.
+    ''' </summary>
+    Public Sub New(ByVal GetSpaceUsersResult() As THUserData)
+        MyBase.New
+        Me.GetSpaceUsersResult = GetSpaceUsersResult
     End Sub
 End Class
 
@@ -346,6 +392,55 @@ Public Class GetSystemAdminsRequestBody
     End Sub
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+Public Class GetSystemAdminsResponse
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Name:="GetSystemAdminsResponse", [Namespace]:="http://www.ZendaVex.com", Order:=0)>  _
+    Public Body As GetSystemAdminsResponseBody
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal Body As GetSystemAdminsResponseBody)
+        MyBase.New
+        Me.Body = Body
+    End Sub
+End Class
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.plugin-platform.example")>  _
+Partial Public Class GetSystemAdminsResponseBody
+    
+    '''<summary>
+    '''Optional field
+    '''</summary>
+    <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+    Public GetSystemAdminsResult As ArrayOfLong
+    
+    ''' <summary>
+    ''' GetSystemAdminsResult stays Nothing here. Because of EmitDefaultValue:=false, a Nothing
+    ''' result is omitted when written rather than sent as an empty list.
+    ''' </summary>
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    ''' <summary>
+    ''' On a reply that has no GetSystemAdminsResult element, the field stays Nothing. Callers
+    ''' must tell that apart from an ArrayOfLong with no items.
+    ''' </summary>
+    Public Sub New(ByVal GetSystemAdminsResult As ArrayOfLong)
+        MyBase.New
+        Me.GetSystemAdminsResult = GetSystemAdminsResult
+    End Sub
+End Class
+
 ''' <summary>
 ''' Request envelope for GetSpaceGroups.
 ''' </summary>
@@ -416,6 +511,36 @@ Public Class GetSpaceGroupsResponse
     Public Sub New(ByVal Body As GetSpaceGroupsResponseBody)
         MyBase.New
         Me.Body = Body
+    End Sub
+End Class
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.plugin-platform.example")>  _
+Partial Public Class GetSpaceGroupsResponseBody
+    
+    '''<summary>
+    '''Optional field
+    '''</summary>
+    <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+    Public GetSpaceGroupsResult As ArrayOfLong
+    
+    ''' <summary>
+    ''' Because of EmitDefaultValue:=false, a Nothing GetSpaceGroupsResult is left out when
+    ''' written. On reading, a missing element leaves it Nothing.
+    ''' </summary>
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    ''' <summary>
+    ''' The given array is stored without checks. An empty ArrayOfLong is not a default value,
+    ''' so it is still written.
+    ''' </summary>
+    Public Sub New(ByVal GetSpaceGroupsResult As ArrayOfLong)
+        MyBase.New
+        Me.GetSpaceGroupsResult = GetSpaceGroupsResult
     End Sub
 End Class
 
@@ -764,6 +889,32 @@ Public Class GetSystemOnlineUsersResponse
     End Sub
 End Class
 
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.plugin-platform.example")>  _
+Partial Public Class GetSystemOnlineUsersResponseBody
+    
+    '''<summary>
+    '''Optional field
+    '''</summary>
+    <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+    Public GetSystemOnlineUsersResult As ArrayOfLong
+    
+    ''' <summary>
+    ''' GetSystemOnlineUsersResult starts as Nothing. Because of EmitDefaultValue:=false, it is
+    ''' omitted when written while it is Nothing.
+    ''' </summary>
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal GetSystemOnlineUsersResult As ArrayOfLong)
+        MyBase.New
+        Me.GetSystemOnlineUsersResult = GetSystemOnlineUsersResult
+    End Sub
+End Class
+
 ''' <summary>
 ''' Request envelope for GetSpaceOnlineUsers.
 ''' </summary>
@@ -834,5 +985,238 @@ Public Class GetSpaceOnlineUsersResponse
     Public Sub New(ByVal Body As GetSpaceOnlineUsersResponseBody)
         MyBase.New
         Me.Body = Body
+    End Sub
+End Class
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.plugin-platform.example")>  _
+Partial Public Class GetSpaceOnlineUsersResponseBody
+    
+    '''<summary>
+    '''Optional field
+    '''</summary>
+    <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+    Public GetSpaceOnlineUsersResult As ArrayOfLong
+    
+    ''' <summary>
+    ''' A reply with no GetSpaceOnlineUsersResult element leaves this field Nothing, not an
+    ''' empty array.
+    ''' </summary>
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal GetSpaceOnlineUsersResult As ArrayOfLong)
+        MyBase.New
+        Me.GetSpaceOnlineUsersResult = GetSpaceOnlineUsersResult
+    End Sub
+End Class
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+Partial Public Class GetActiveSpaceGismosRequest
+    
+    ''' <summary>
+    ''' The body element is named GetActiveSpaceGismos in this namespace, with no wrapper around
+    ''' it.
+    ''' </summary>
+    <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.plugin-platform.example", Name:="GetActiveSpaceGismos", Order:=0)>  _
+    Public Body As GetActiveSpaceGismosRequestBody
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal Body As GetActiveSpaceGismosRequestBody)
+        MyBase.New
+        Me.Body = Body
+    End Sub
+End Class
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.plugin-platform.example")>  _
+Partial Public Class GetActiveSpaceGismosRequestBody
+    
+    '''<summary>
+    '''Optional field
+    '''</summary>
+    <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+    Public plGuid As String
+    
+    ''' <summary>
+    ''' plGuid is the only member, so leaving it Nothing sends an empty body element.
+    ''' </summary>
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal plGuid As String)
+        MyBase.New
+        Me.plGuid = plGuid
+    End Sub
+End Class
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+Partial Public Class GetActiveSpaceGismosResponse
+    
+    ''' <summary>
+    ''' The reply body is matched on the name GetActiveSpaceGismosResponse and this namespace.
+    ''' </summary>
+    <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.plugin-platform.example", Name:="GetActiveSpaceGismosResponse", Order:=0)>  _
+    Public Body As GetActiveSpaceGismosResponseBody
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal Body As GetActiveSpaceGismosResponseBody)
+        MyBase.New
+        Me.Body = Body
+    End Sub
+End Class
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.plugin-platform.example")>  _
+Partial Public Class GetActiveSpaceGismosResponseBody
+    
+    '''<summary>
+    '''Optional field
+    '''</summary>
+    <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+    Public GetActiveSpaceGismosResult As ArrayOfLong
+    
+    ''' <summary>
+    ''' GetActiveSpaceGismosResult is Nothing until a reply that carries the element fills it.
+    ''' </summary>
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal GetActiveSpaceGismosResult As ArrayOfLong)
+        MyBase.New
+        Me.GetActiveSpaceGismosResult = GetActiveSpaceGismosResult
+    End Sub
+End Class
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+Partial Public Class GetWorkshopImagesPathRequest
+    
+    ''' <summary>
+    ''' The body element is named GetWorkshopImagesPath in this namespace, with no wrapper
+    ''' around it.
+    ''' </summary>
+    <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.plugin-platform.example", Name:="GetWorkshopImagesPath", Order:=0)>  _
+    Public Body As GetWorkshopImagesPathRequestBody
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal Body As GetWorkshopImagesPathRequestBody)
+        MyBase.New
+        Me.Body = Body
+    End Sub
+End Class
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.plugin-platform.example")>  _
+Partial Public Class GetWorkshopImagesPathRequestBody
+    
+    '''<summary>
+    '''Optional field
+    '''</summary>
+    <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+    Public plGuid As String
+    
+    '''<summary>
+    '''Optional field
+    '''</summary>
+    <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=1)>  _
+    Public WorkshopGUID As String
+    
+    ''' <summary>
+    ''' Both members are Strings with EmitDefaultValue:=false, so left at Nothing both are
+    ''' omitted and the body has no children. Unlike the Long keys in the other requests, no
+    ''' value is sent by default.
+    ''' </summary>
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    ''' <summary>
+    ''' Either argument may be Nothing, and each one that is gets dropped from the message.
+    ''' Order keeps plGuid before WorkshopGUID.
+    ''' </summary>
+    Public Sub New(ByVal plGuid As String, ByVal WorkshopGUID As String)
+        MyBase.New
+        Me.plGuid = plGuid
+        Me.WorkshopGUID = WorkshopGUID
+    End Sub
+End Class
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
+Partial Public Class GetWorkshopImagesPathResponse
+    
+    ''' <summary>
+    ''' The reply body is matched on the name GetWorkshopImagesPathResponse and this namespace.
+    ''' </summary>
+    <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.plugin-platform.example", Name:="GetWorkshopImagesPathResponse", Order:=0)>  _
+    Public Body As GetWorkshopImagesPathResponseBody
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal Body As GetWorkshopImagesPathResponseBody)
+        MyBase.New
+        Me.Body = Body
+    End Sub
+End Class
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+ System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+ System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.plugin-platform.example")>  _
+Partial Public Class GetWorkshopImagesPathResponseBody
+    
+    '''<summary>
+    '''Optional field
+    '''</summary>
+    <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
+    Public GetWorkshopImagesPathResult As String
+    
+    ''' <summary>
+    ''' GetWorkshopImagesPathResult is a String rather than an ArrayOfLong. A reply that omits
+    ''' it leaves it Nothing, so callers must check for Nothing before using it as a path.
+    ''' </summary>
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    ''' <summary>
+    ''' The given string is stored as is, with no checks on its content or form.
+    ''' </summary>
+    Public Sub New(ByVal GetWorkshopImagesPathResult As String)
+        MyBase.New
+        Me.GetWorkshopImagesPathResult = GetWorkshopImagesPathResult
     End Sub
 End Class

@@ -480,6 +480,24 @@ End Enum
 
 '''<remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+ System.Runtime.Serialization.DataContractAttribute(Name:="TLContainerVisibility", [Namespace]:="http://www.ZendaVex.com")>  _
+Public Enum TLContainerVisibility
+    
+    '''<remarks/>
+    <System.Runtime.Serialization.EnumMemberAttribute()>  _
+    cvPrivate = 0
+    
+    '''<remarks/>
+    <System.Runtime.Serialization.EnumMemberAttribute()>  _
+    cvProtected = 1
+    
+    '''<remarks/>
+    <System.Runtime.Serialization.EnumMemberAttribute()>  _
+    cvPublic = 2
+End Enum
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
  System.Runtime.Serialization.DataContractAttribute(Name:="TLLinkType", [Namespace]:="http://www.ZendaVex.com")>  _
 Public Enum TLLinkType
     
@@ -490,6 +508,38 @@ Public Enum TLLinkType
     '''<remarks/>
     <System.Runtime.Serialization.EnumMemberAttribute()>  _
     ltOR = 1
+End Enum
+
+''' <summary>
+''' stPublic is 0, so an unset field of this type serializes as stPublic rather than stPrivate
+''' or stProtected. That value must be assigned deliberately wherever the other two are wanted.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+ System.Runtime.Serialization.DataContractAttribute(Name:="TLSensitiveType", [Namespace]:="http://www.ZendaVex.com")>  _
+Public Enum TLSensitiveType As Integer
+    
+    <System.Runtime.Serialization.EnumMemberAttribute()>  _
+    stPublic = 0
+    
+    <System.Runtime.Serialization.EnumMemberAttribute()>  _
+    stPrivate = 1
+    
+    <System.Runtime.Serialization.EnumMemberAttribute()>  _
+    stProtected = 2
+End Enum
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+ System.Runtime.Serialization.DataContractAttribute(Name:="WSMailType", [Namespace]:="http://www.ZendaVex.com")>  _
+Public Enum WSMailType
+    
+    '''<remarks/>
+    <System.Runtime.Serialization.EnumMemberAttribute()>  _
+    wsmInnerMail = 0
+    
+    '''<remarks/>
+    <System.Runtime.Serialization.EnumMemberAttribute()>  _
+    wsmNotification = 1
 End Enum
 
 '''<remarks/>
@@ -508,4 +558,22 @@ Public Enum WSPermissionType
     '''<remarks/>
     <System.Runtime.Serialization.EnumMemberAttribute()>  _
     wsvPlugin = 2
+End Enum
+
+''' <summary>
+''' This is a separate type from WSPermissionType. Both have a wsvSpace equal to 1, but with
+''' Option Strict On a value of one needs an explicit conversion to become the other.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
+ System.Runtime.Serialization.DataContractAttribute(Name:="WSVisibilityType", [Namespace]:="http://www.ZendaVex.com")>  _
+Public Enum WSVisibilityType As Integer
+    
+    <System.Runtime.Serialization.EnumMemberAttribute()>  _
+    wsvPrivate = 0
+    
+    <System.Runtime.Serialization.EnumMemberAttribute()>  _
+    wsvSpace = 1
+    
+    <System.Runtime.Serialization.EnumMemberAttribute()>  _
+    wsvPublic = 2
 End Enum

@@ -111,24 +111,6 @@ Public Enum WSPermissionType As Integer
     wsvPlugin = 2
 End Enum
 
-''' <summary>
-''' This is a separate type from WSPermissionType. Both have a wsvSpace equal to 1, but with
-''' Option Strict On a value of one needs an explicit conversion to become the other.
-''' </summary>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
- System.Runtime.Serialization.DataContractAttribute(Name:="WSVisibilityType", [Namespace]:="http://www.ZendaVex.com")>  _
-Public Enum WSVisibilityType As Integer
-    
-    <System.Runtime.Serialization.EnumMemberAttribute()>  _
-    wsvPrivate = 0
-    
-    <System.Runtime.Serialization.EnumMemberAttribute()>  _
-    wsvSpace = 1
-    
-    <System.Runtime.Serialization.EnumMemberAttribute()>  _
-    wsvPublic = 2
-End Enum
-
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _

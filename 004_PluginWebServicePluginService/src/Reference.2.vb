@@ -530,33 +530,6 @@ Public Class GetCompanyNameResponse
 End Class
 
 ''' <summary>
-''' There is no explicit Name, so the contract name is the class name. DataMember on a public
-''' field serializes it directly, without a property or change event.
-''' </summary>
-<System.Diagnostics.DebuggerStepThroughAttribute(),  _
- System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
- System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.ZendaVex.com")>  _
-Public Class GetCompanyNameResponseBody
-    
-    ''' <summary>
-    ''' A Nothing result is not written. On reading, a missing element leaves
-    ''' GetCompanyNameResult as Nothing.
-    ''' </summary>
-    <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
-    Public GetCompanyNameResult As String
-    
-    Public Sub New()
-        MyBase.New
-    End Sub
-    
-    Public Sub New(ByVal GetCompanyNameResult As String)
-        MyBase.New
-        Me.GetCompanyNameResult = GetCompanyNameResult
-    End Sub
-End Class
-
-''' <summary>
 ''' Request message for DeleteRow, unwrapped. Body is written as the "DeleteRow" element
 ''' directly inside the SOAP body.
 ''' </summary>

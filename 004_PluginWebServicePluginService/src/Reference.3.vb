@@ -136,32 +136,6 @@ Public Class GetRecordsRequestBody
 End Class
 
 ''' <summary>
-''' Body of the record query reply, wrapping one WSGetDataResponse.
-''' </summary>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0")> _
-<System.Diagnostics.DebuggerStepThroughAttribute()> _
-<System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)> _
-<System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.plugin-host.example")> _
-Public Class GetRecordsResponseBody
-
-    ''' <summary>
-    ''' If the reply carries no GetRecordsResult element, this stays Nothing, so check it before
-    ''' reading any of its members.
-    ''' </summary>
-    <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=False, Order:=0)> _
-    Public GetRecordsResult As WSGetDataResponse
-
-    Public Sub New()
-        MyBase.New()
-    End Sub
-
-    Public Sub New(ByVal GetRecordsResult As WSGetDataResponse)
-        MyBase.New()
-        Me.GetRecordsResult = GetRecordsResult
-    End Sub
-End Class
-
-''' <summary>
 ''' Unwrapped request sent under the element GetRowsDSPlugin.
 ''' </summary>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0")> _
@@ -242,25 +216,6 @@ Public Class GetRowsDSPluginRequestBody
         Me.FiledName = FiledName
         Me.RecordID = RecordID
         Me.TLTableConditionList = TLTableConditionList
-    End Sub
-End Class
-
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0")> _
-<System.Diagnostics.DebuggerStepThroughAttribute()> _
-<System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)> _
-<System.ServiceModel.MessageContractAttribute(IsWrapped:=False)> _
-Public Class GetRowsDSPluginResponse
-
-    <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.plugin-host.example", Name:="GetRowsDSPluginResponse", Order:=0)> _
-    Public Body As GetRowsDSPluginResponseBody
-
-    Public Sub New()
-        MyBase.New()
-    End Sub
-
-    Public Sub New(ByVal Body As GetRowsDSPluginResponseBody)
-        MyBase.New()
-        Me.Body = Body
     End Sub
 End Class
 

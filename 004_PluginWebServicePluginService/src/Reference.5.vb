@@ -110,36 +110,6 @@ Public Class PermanentDeleteMainContainerResponseBody
 End Class
 
 ''' <summary>
-''' Unwrapped request message. The single body member is written as the element named
-''' DeleteMainContainerByAttachmentID in the contract namespace.
-''' </summary>
-<System.Diagnostics.DebuggerStepThroughAttribute(),  _
- System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
- System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
-Public Class DeleteMainContainerByAttachmentIDRequest
-    
-    '''<summary>
-    '''Optional. The XML body for a SOAP 1.1 or SOAP 1.2 message.
-    '''</summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Name:="DeleteMainContainerByAttachmentID", [Namespace]:="http://www.ZendaVex.com", Order:=0)>  _
-    Public Body As DeleteMainContainerByAttachmentIDRequestBody
-    
-    Public Sub New()
-        MyBase.New
-    End Sub
-    
-    ''' <summary>
-    ''' Takes the body as given. A body of Nothing produces a request the service cannot bind to
-    ''' its parameters.
-    ''' </summary>
-    Public Sub New(Body As DeleteMainContainerByAttachmentIDRequestBody)
-        MyBase.New
-        Me.Body = Body
-    End Sub
-End Class
-
-''' <summary>
 ''' Request body for DeleteMainContainerByAttachmentID. plGuid goes first and AttachmentID
 ''' second, matching their Order values.
 ''' </summary>
@@ -283,32 +253,6 @@ Public Class ChangeContainerStatusRequestBody
 End Class
 
 ''' <summary>
-''' Response message for ChangeContainerStatus. Body is Nothing if the reply element does not
-''' match the name set here.
-''' </summary>
-<System.Diagnostics.DebuggerStepThroughAttribute(),  _
- System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
- System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
-Public Class ChangeContainerStatusResponse
-    
-    '''<summary>
-    '''Optional. The XML body for a SOAP 1.1 or SOAP 1.2 message.
-    '''</summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Name:="ChangeContainerStatusResponse", [Namespace]:="http://www.ZendaVex.com", Order:=0)>  _
-    Public Body As ChangeContainerStatusResponseBody
-    
-    Public Sub New()
-        MyBase.New
-    End Sub
-    
-    Public Sub New(Body As ChangeContainerStatusResponseBody)
-        MyBase.New
-        Me.Body = Body
-    End Sub
-End Class
-
-''' <summary>
 ''' Holds the Boolean outcome of the status change. False is also what a missing element yields.
 ''' </summary>
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -416,33 +360,6 @@ Public Class GetContainerStatusResponse
 End Class
 
 ''' <summary>
-''' The result is an enum. Its default when absent is the enum's zero value, which is not
-''' checked here.
-''' </summary>
-<System.Diagnostics.DebuggerStepThroughAttribute(),  _
- System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
- System.Runtime.Serialization.DataContractAttribute(Name:="GetContainerStatusResponseBody", [Namespace]:="http://www.ZendaVex.com")>  _
-Public Class GetContainerStatusResponseBody
-    
-    ''' <summary>
-    ''' The status is read by member name. A name the service sends that this enum does not
-    ''' define fails deserialization of the whole reply.
-    ''' </summary>
-    <System.Runtime.Serialization.DataMemberAttribute(Order:=0)>  _
-    Public GetContainerStatusResult As PluginWebService.PluginService.TLContainerStatus
-    
-    Public Sub New()
-        MyBase.New
-    End Sub
-    
-    Public Sub New(GetContainerStatusResult As PluginWebService.PluginService.TLContainerStatus)
-        MyBase.New
-        Me.GetContainerStatusResult = GetContainerStatusResult
-    End Sub
-End Class
-
-''' <summary>
 ''' Request message for GetNewContainerURL.
 ''' </summary>
 <System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -518,33 +435,6 @@ Public Class GetNewContainerURLResponse
     Public Sub New(Body As GetNewContainerURLResponseBody)
         MyBase.New
         Me.Body = Body
-    End Sub
-End Class
-
-''' <summary>
-''' The URL result is a String with EmitDefaultValue false. A Nothing from the service arrives
-''' as a missing element and stays Nothing.
-''' </summary>
-<System.Diagnostics.DebuggerStepThroughAttribute(),  _
- System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
- System.Runtime.Serialization.DataContractAttribute(Name:="GetNewContainerURLResponseBody", [Namespace]:="http://www.ZendaVex.com")>  _
-Public Class GetNewContainerURLResponseBody
-    
-    ''' <summary>
-    ''' The value is kept as the plain string from the reply. No parsing into a Uri happens
-    ''' here.
-    ''' </summary>
-    <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
-    Public GetNewContainerURLResult As String
-    
-    Public Sub New()
-        MyBase.New
-    End Sub
-    
-    Public Sub New(GetNewContainerURLResult As String)
-        MyBase.New
-        Me.GetNewContainerURLResult = GetNewContainerURLResult
     End Sub
 End Class
 
@@ -1018,31 +908,6 @@ Public Class GetCurrentUIDRequestBody
     Public Sub New(plGuid As String)
         MyBase.New
         Me.plGuid = plGuid
-    End Sub
-End Class
-
-''' <summary>
-''' Response message for GetCurrentUID.
-''' </summary>
-<System.Diagnostics.DebuggerStepThroughAttribute(),  _
- System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
- System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
-Public Class GetCurrentUIDResponse
-    
-    '''<summary>
-    '''Optional. The XML body for a SOAP 1.1 or SOAP 1.2 message.
-    '''</summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Name:="GetCurrentUIDResponse", [Namespace]:="http://www.ZendaVex.com", Order:=0)>  _
-    Public Body As GetCurrentUIDResponseBody
-    
-    Public Sub New()
-        MyBase.New
-    End Sub
-    
-    Public Sub New(Body As GetCurrentUIDResponseBody)
-        MyBase.New
-        Me.Body = Body
     End Sub
 End Class
 

@@ -407,21 +407,3 @@ Public Enum TLLinkType As Integer
     <System.Runtime.Serialization.EnumMemberAttribute()>  _
     ltOR = 1
 End Enum
-
-''' <summary>
-''' stPublic is 0, so an unset field of this type serializes as stPublic rather than stPrivate
-''' or stProtected. That value must be assigned deliberately wherever the other two are wanted.
-''' </summary>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
- System.Runtime.Serialization.DataContractAttribute(Name:="TLSensitiveType", [Namespace]:="http://www.ZendaVex.com")>  _
-Public Enum TLSensitiveType As Integer
-    
-    <System.Runtime.Serialization.EnumMemberAttribute()>  _
-    stPublic = 0
-    
-    <System.Runtime.Serialization.EnumMemberAttribute()>  _
-    stPrivate = 1
-    
-    <System.Runtime.Serialization.EnumMemberAttribute()>  _
-    stProtected = 2
-End Enum

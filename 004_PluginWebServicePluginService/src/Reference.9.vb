@@ -350,76 +350,6 @@ Public Class WSGetItemRequestPermission
 End Class
 
 ''' <summary>
-''' Message contract with IsWrapped false: no extra wrapper element is added. The Body member's
-''' element, named GetExternalItemLink in the service namespace, is the direct child of the SOAP
-''' body, so that Name string must match the service's element exactly.
-''' </summary>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.Diagnostics.DebuggerStepThroughAttribute(),  _
- System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
- System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
-Public Class GetExternalItemLinkRequest
-    
-    <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.vendor-services.example", Name:="GetExternalItemLink", Order:=0)>  _
-    Public Body As GetExternalItemLinkRequestBody
-    
-    Public Sub New()
-        MyBase.New
-    End Sub
-    
-    Public Sub New(ByVal Body As GetExternalItemLinkRequestBody)
-        MyBase.New
-        Me.Body = Body
-    End Sub
-End Class
-
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.Diagnostics.DebuggerStepThroughAttribute(),  _
- System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
- System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
-Public Class GetExternalItemLinkResponse
-    
-    ''' <summary>
-    ''' The reply element name has to match the service's response element, or Body stays
-    ''' Nothing.
-    ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.vendor-services.example", Name:="GetExternalItemLinkResponse", Order:=0)>  _
-    Public Body As GetExternalItemLinkResponseBody
-    
-    Public Sub New()
-        MyBase.New
-    End Sub
-    
-    Public Sub New(ByVal Body As GetExternalItemLinkResponseBody)
-        MyBase.New
-        Me.Body = Body
-    End Sub
-End Class
-
-''' <summary>
-''' The element name "SetItemVisibity" is used exactly as spelled. It must equal the service's
-''' element name character for character.
-''' </summary>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.Diagnostics.DebuggerStepThroughAttribute(),  _
- System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
- System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
-Public Class SetItemVisibityRequest
-    
-    <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://www.vendor-services.example", Name:="SetItemVisibity", Order:=0)>  _
-    Public Body As SetItemVisibityRequestBody
-    
-    Public Sub New()
-        MyBase.New
-    End Sub
-    
-    Public Sub New(ByVal Body As SetItemVisibityRequestBody)
-        MyBase.New
-        Me.Body = Body
-    End Sub
-End Class
-
-''' <summary>
 ''' Body of SetItemVisibity. dataRequest is omitted when Nothing. VisibilityType keeps the
 ''' default EmitDefaultValue, so it is always written, even at the enum's default value.
 ''' </summary>
@@ -620,29 +550,6 @@ Public Class GetRecordsExRequest
     End Sub
 End Class
 
-''' <summary>
-''' Single-member body. A Nothing dataRequest sends an empty GetRecordsEx element with no
-''' request inside.
-''' </summary>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.Diagnostics.DebuggerStepThroughAttribute(),  _
- System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
- System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.vendor-services.example")>  _
-Public Class GetRecordsExRequestBody
-    
-    <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
-    Public dataRequest As WSGetDataRequestEx
-    
-    Public Sub New()
-        MyBase.New
-    End Sub
-    
-    Public Sub New(ByVal dataRequest As WSGetDataRequestEx)
-        MyBase.New
-        Me.dataRequest = dataRequest
-    End Sub
-End Class
-
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
@@ -659,29 +566,6 @@ Public Class GetRecordsExResponse
     Public Sub New(ByVal Body As GetRecordsExResponseBody)
         MyBase.New
         Me.Body = Body
-    End Sub
-End Class
-
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
- System.Diagnostics.DebuggerStepThroughAttribute(),  _
- System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
- System.Runtime.Serialization.DataContractAttribute([Namespace]:="http://www.vendor-services.example")>  _
-Public Class GetRecordsExResponseBody
-    
-    ''' <summary>
-    ''' Stays Nothing when the reply omits the element, so callers must check it before reading
-    ''' records.
-    ''' </summary>
-    <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
-    Public GetRecordsExResult As WSGetDataResponse
-    
-    Public Sub New()
-        MyBase.New
-    End Sub
-    
-    Public Sub New(ByVal GetRecordsExResult As WSGetDataResponse)
-        MyBase.New
-        Me.GetRecordsExResult = GetRecordsExResult
     End Sub
 End Class
 
