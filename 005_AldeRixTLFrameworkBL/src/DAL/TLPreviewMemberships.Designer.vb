@@ -139,9 +139,13 @@ Partial Public Class TLPreviewMemberships
         
         Inherits Global.System.Data.TypedTableBase(Of tblPreviewMembershipsRow)
         
-        Private columnPreview_user_id As Global.System.Data.DataColumn
+        Private columnUser_id As Global.System.Data.DataColumn
         
         Private columnGroup_id As Global.System.Data.DataColumn
+
+        Private columnPreviewMemberships_ID As Global.System.Data.DataColumn
+
+        Private columnWorkshop_id As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -180,9 +184,9 @@ Partial Public Class TLPreviewMemberships
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property Preview_user_idColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property User_idColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnPreview_user_id
+                Return Me.columnUser_id
             End Get
         End Property
         
@@ -191,6 +195,22 @@ Partial Public Class TLPreviewMemberships
         Public ReadOnly Property Group_idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnGroup_id
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property PreviewMemberships_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPreviewMemberships_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Workshop_idColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnWorkshop_id
             End Get
         End Property
         
@@ -234,17 +254,26 @@ Partial Public Class TLPreviewMemberships
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
-            Me.columnPreview_user_id = MyBase.Columns("Preview_user_id")
+            Me.columnUser_id = MyBase.Columns("User_id")
             Me.columnGroup_id = MyBase.Columns("Group_id")
+            Me.columnPreviewMemberships_ID = MyBase.Columns("PreviewMemberships_ID")
+            Me.columnWorkshop_id = MyBase.Columns("Workshop_id")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnPreview_user_id = New Global.System.Data.DataColumn("Preview_user_id", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPreview_user_id)
+            Me.columnUser_id = New Global.System.Data.DataColumn("User_id", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUser_id)
             Me.columnGroup_id = New Global.System.Data.DataColumn("Group_id", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGroup_id)
+            Me.columnPreviewMemberships_ID = New Global.System.Data.DataColumn("PreviewMemberships_ID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPreviewMemberships_ID)
+            Me.columnWorkshop_id = New Global.System.Data.DataColumn("Workshop_id", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWorkshop_id)
+            Me.columnPreviewMemberships_ID.AutoIncrement = true
+            Me.columnPreviewMemberships_ID.AllowDBNull = false
+            Me.columnPreviewMemberships_ID.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -252,6 +281,12 @@ Partial Public Class TLPreviewMemberships
         Public Function NewtblPreviewMembershipsRow() As tblPreviewMembershipsRow
             Return CType(Me.NewRow,tblPreviewMembershipsRow)
         End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub AddtblPreviewMembershipsRow(ByVal row As tblPreviewMembershipsRow)
+            Me.Rows.Add(row)
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -348,12 +383,12 @@ Partial Public Class TLPreviewMemberships
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Preview_user_id() As Long
+        Public Property User_id() As Long
             Get
-                Return CType(Me(Me.tabletblPreviewMemberships.Preview_user_idColumn),Long)
+                Return CType(Me(Me.tabletblPreviewMemberships.User_idColumn),Long)
             End Get
             Set
-                Me(Me.tabletblPreviewMemberships.Preview_user_idColumn) = value
+                Me(Me.tabletblPreviewMemberships.User_idColumn) = value
             End Set
         End Property
         
@@ -367,6 +402,23 @@ Partial Public Class TLPreviewMemberships
                 Me(Me.tabletblPreviewMemberships.Group_idColumn) = value
             End Set
         End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Workshop_id() As Long
+            Get
+                Return CType(Me(Me.tabletblPreviewMemberships.Workshop_idColumn),Long)
+            End Get
+            Set
+                Me(Me.tabletblPreviewMemberships.Workshop_idColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWorkshop_idNull()
+            Me(Me.tabletblPreviewMemberships.Workshop_idColumn) = Global.System.Convert.DBNull
+        End Sub
     End Class
     
     '''<summary>
