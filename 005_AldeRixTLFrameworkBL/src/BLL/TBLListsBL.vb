@@ -9,22 +9,17 @@ Imports System.Web.SessionState
 
 Namespace BLL
 Partial Public Class TBLListsBL
-    Inherits TBLListsTableAdapter
-
-    ''' <summary>
-    ''' Database type passed to the constructor. Helper BL objects created from this class receive
-    ''' it together with the transaction.
-    ''' </summary>
-    Private m_dbtype As TLDBUtils.Enumerations.TLDBTYPE
+    Inherits DAL.TLListsTableAdapters.TBLListsTableAdapter
 
 #Region "Constructors"
 
     ''' <summary>
-    ''' Me.New() runs the parameterless constructor first, so the transaction is set on a fully
-    ''' built adapter.
+    ''' MyBase.New() runs the adapter's parameterless constructor first, so the transaction is set
+    ''' on a fully built adapter. dbType goes to the adapter's m_dbtype, which its SQLTransaction
+    ''' setter reads.
     ''' </summary>
     Public Sub New(ByVal tran As OleDbTransaction, ByVal dbType As TLDBUtils.Enumerations.TLDBTYPE)
-        Me.New()
+        MyBase.New()
         m_dbtype = dbType
         SQLTransaction = tran
     End Sub
@@ -57,6 +52,7 @@ Partial Public Class TBLListsBL
 
         ' Command slot 8 is reused as a vehicle: its text is overwritten on every call.
         CommandCollection(8).CommandText = cmdTextTable1
+        CommandCollection(8).Parameters.Add(New OleDbParameter("List_ID", ListID))
 
         Dim res As Long = CommandCollection(8).ExecuteScalar()
         CommandCollection(8).Override_And_Clear_Parameters()
@@ -80,7 +76,7 @@ Partial Public Class TBLListsBL
     ''' Nothing means the root lists. Any value, including 0, means the direct children of that
     ''' list.
     ''' </summary>
-    Public Function GetByParentID(ByVal parentID As System.Nullable(Of Long)) As tblListsDataTable
+    Public Function GetByParentID(ByVal parentID As System.Nullable(Of Long)) As DAL.TLLists.tblListsDataTable
         If parentID Is Nothing Then
             Return Me.GetDataByRootSubLists()
         Else

@@ -513,9 +513,9 @@ Public Class TBLUsersBL
 		End If
 
 		Dim cmd As String = Me.DataAdapter.SelectCommand.CommandText
-		If m_dbtype = Enumerations.TLDBTYPE.tldbMSSQL Then
+		If m_dbtype <> TLDBUtils.Enumerations.TLDBTYPE.FIREBIRD Then
 			' The row limit is written into the SQL as a literal. For example, with RowCount 25 "
-			' TOP (?)" becomes " top (25)". Other databases use FIRST.
+			' TOP (?)" becomes " top (25)". Firebird uses FIRST.
 			cmd = cmd.Replace(" TOP (?)", String.Format(" top ({0})", RowCount))
 		Else
 			cmd = cmd.Replace(" FIRST (?)", String.Format(" FIRST ({0})", RowCount))

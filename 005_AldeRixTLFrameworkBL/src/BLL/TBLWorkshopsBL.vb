@@ -276,7 +276,7 @@ Public Class TBLWorkshopsBL
     End Class
 
     ''' <summary>
-    ''' Uses command 6 and rewrites its placeholders. RowCount fills TOP for Access and FIRST
+    ''' Uses command 6 and rewrites its placeholders. RowCount fills FIRST for Firebird and TOP
     ''' otherwise. Enabled True keeps only workshops that are not disabled, and False drops that
     ''' filter.
     ''' </summary>
@@ -285,7 +285,7 @@ Public Class TBLWorkshopsBL
         Dim sqlstr As String
         Dim oldstr As String = DataAdapter.SelectCommand.CommandText
 
-        If m_dbtype = TLDBTYPE.Access Then
+        If m_dbtype <> TLDBTYPE.FIREBIRD Then
             ' RowCount is an Int32, so only its digits go into the SQL text.
             sqlstr = oldstr.Replace(" TOP (?)", String.Format(" top ({0})", RowCount))
 
