@@ -7,4 +7,6 @@ Public Enum TLCommandAction
     <XmlEnum("Add")> Add
     <XmlEnum("Drop")> Drop
     <XmlEnum("Alter")> Alter
+    tlAdd = Add
+    tlDrop = Drop
 End Enum

@@ -11,4 +11,8 @@ Public Enum TLCommandType
     <XmlEnum("Table")> Table
     <XmlEnum("Constraint")> Constraint
     <XmlEnum("Script")> Script
+    tlColumn = Column
+    tlIndex = Index
+    tlPrimaryKey = PrimaryKey
+    tlTable = Table
 End Enum

@@ -1,8 +1,8 @@
 Imports System.Xml.Serialization
 
 ''' <summary>
-''' Foreign key checks compare these values, so a referencing column must use exactly the same
-''' member as the column it references. Brackets escape VB keywords.
+''' Foreign key checks compare these values through TLColumnDataType.Equals, which takes an
+''' Identity key as the BigInt every translator stores it as. Brackets escape VB keywords.
 ''' </summary>
 Public Enum TLDataType
     <XmlEnum("Integer")> [Integer]
@@ -20,4 +20,29 @@ Public Enum TLDataType
     <XmlEnum("GUID")> GUID
     <XmlEnum("Identity")> Identity
     <XmlEnum("SmallInt")> SmallInt
+    ' Names the schemas in 005 and 007 use, each joined to the type whose SQL it needs. Long and
+    ' the counters are the tables' generated keys; the Int columns that reference them are BigInt.
+    Int = BigInt
+    [Long] = Identity
+    [Boolean] = Bit
+    DateTimeType = DateTime
+    VarString = VarChar
+    EntireData = VarBinary
+    MultiLineText = SmallInt
+    UniqueIdentifier = GUID
+    NText = NVarChar
+    tlInt = BigInt
+    tlCounter = Identity
+    tlString = VarChar
+    tlMemo = VarChar
+    tlDateTime = DateTime
+    tlYesNo = Bit
+    tlCurrency = [Decimal]
+    dtBigInt64 = BigInt
+    tlgChar = [Char]
+    tlgVarChar = VarChar
+    tlgNChar = NChar
+    tlgNVarChar = NVarChar
+    tlgBigInt = BigInt
+    tlgInt64 = BigInt
 End Enum

@@ -128,7 +128,7 @@ Public Class TLFirebirdTranslator
 
     Public Sub ValidateCommand(command As TLCommand) Implements ITLTranslatorBase.ValidateCommand
         ' Drops skip every check below. For any other action only Column, Index, PrimaryKey,
-        ' ForeignKey and Constraint commands pass; Table and Script commands reach Case Else and
+        ' ForeignKey, Constraint and Script commands pass; Table commands reach Case Else and
         ' throw.
         If (command.CommandAction = TLCommandAction.Drop) Then
             Return
@@ -253,6 +253,8 @@ Public Class TLFirebirdTranslator
                 If (isPresentedTable = False) Then
                     Throw New TLValidateCommandException("Constraint '" & comm.ConstraintName & "' is related to not existing column")
                 End If
+
+            Case TLCommandType.Script
 
             Case Else
 
@@ -420,11 +422,13 @@ Public Class TLFirebirdTranslator
 
             Case TLCommandAction.Drop
                 Dim sb As New StringBuilder
-                ' Upper-casing matches how Firebird stores unquoted names. The generator drop
-                ' assumes the "<table>_GEN" name that AppendTableIdentityGeneratorScript creates
-                ' for identity columns.
+                ' Upper-casing matches how Firebird stores unquoted names. The generator
+                ' "<table>_GEN" exists only where AppendTableIdentityGeneratorScript made it for an
+                ' identity column, so only such a table drops it.
                 sb.AppendFormat("DROP TABLE {0};$", command.Table.FullName.ToUpper())
-                sb.AppendFormat("DROP GENERATOR {0}_GEN;", command.Table.FullName.ToUpper())
+                If command.Table.Commands.Exists(Function(c) c.CommandType = TLCommandType.Column AndAlso c.CommandAction = TLCommandAction.Add AndAlso DirectCast(c, TLColumnCommand).ColumnDataType.Type = TLDataType.Identity) Then
+                    sb.AppendFormat("DROP GENERATOR {0}_GEN;", command.Table.FullName.ToUpper())
+                End If
                 Return sb.ToString()
 
             Case Else
@@ -450,9 +454,9 @@ Public Class TLFirebirdTranslator
     End Function
 
     Private Function TranslateScriptCommand(command As TLScriptCommand) As String
-        ' if server of the script command differs from current server type, simply ignore it
+        ' if server of the script command differs from current server type (and is not All), simply ignore it
 
-        If (command.DatabaseServerType = TLServerType.Firebird) Then
+        If (command.DatabaseServerType = TLServerType.Firebird OrElse command.DatabaseServerType = TLServerType.All) Then
             Return command.ScriptText
         Else
             Return String.Empty

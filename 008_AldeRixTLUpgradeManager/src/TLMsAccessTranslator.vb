@@ -214,11 +214,11 @@ Public Class TLMsAccessTranslator
     End Function
 
     ''' <summary>
-    ''' Scripts written for another server become an empty string, which ExecuteSequence skips
-    ''' instead of executing.
+    ''' Scripts written for another server (neither Access nor All) become an empty string, which
+    ''' ExecuteSequence skips instead of executing.
     ''' </summary>
     Private Function TranslateScriptCommand(command As TLScriptCommand) As String
-        If command.DatabaseServerType = TLServerType.Access Then
+        If command.DatabaseServerType = TLServerType.Access OrElse command.DatabaseServerType = TLServerType.All Then
             Return command.ScriptText
         Else
             Return [String].Empty

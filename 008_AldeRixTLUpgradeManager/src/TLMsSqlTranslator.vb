@@ -213,11 +213,12 @@ Public Class TLMsSqlTranslator
     End Function
 
     ''' <summary>
-    ''' Scripts marked for any other server become an empty string. ExecuteSequence skips empty
-    ''' statements, so one command list can carry scripts for several servers.
+    ''' Scripts marked for another server (neither MsSql nor All) become an empty string.
+    ''' ExecuteSequence skips empty statements, so one command list can carry scripts for several
+    ''' servers.
     ''' </summary>
     Private Function TranslateScriptCommand(command As TLScriptCommand) As String
-        If command.DatabaseServerType = TLServerType.MsSql Then
+        If command.DatabaseServerType = TLServerType.MsSql OrElse command.DatabaseServerType = TLServerType.All Then
             Return command.ScriptText
         Else
             Return [String].Empty

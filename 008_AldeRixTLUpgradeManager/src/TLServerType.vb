@@ -9,4 +9,7 @@ Public Enum TLServerType
     <XmlEnum("MySql")> MySql
     <XmlEnum("Firebird")> Firebird
     <XmlEnum("Access")> Access
+    ' Scripts only: every translator runs a script marked All.
+    <XmlEnum("All")> All
+    tlServerFirebird = Firebird
 End Enum

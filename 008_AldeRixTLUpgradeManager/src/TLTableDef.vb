@@ -338,7 +338,7 @@ Public Class TLTableDef
     ''' All columns are checked for existence before any nullability check, and both run before the
     ''' key name check. Nothing is recorded unless every column passes.
     ''' </summary>
-    Public Sub AddPrimaryKey(pkKeyName As String, colNames As String())
+    Public Sub AddPrimaryKey(pkKeyName As String, ParamArray colNames As String())
         For Each col As String In colNames
             If Not _columns.ContainsKey(col) Then
                 Throw New TLUpgradeManagerException(String.Format("Add primary key failed: Column '{0}' does not exist in table '{1}'", col, FullName))
@@ -474,7 +474,7 @@ Public Class TLTableDef
     ''' </summary>
     Private Function GetFinalColumnName(StartIndex As Integer, ColName As String) As String
         For i As Integer = StartIndex To _commands.Count - 1
-            If _commands(i).CommandType = TLCommandType.Column AndAlso Not CType(_commands(i), TLColumnCommand).Deleted AndAlso String.Equals(ColName, CType(_commands(i), TLColumnCommand).ColumnName) And CType(_commands(i), TLColumnCommand).CommandAction = TLCommandAction.Alter Then Return GetFinalColumnName(i, CType(_commands(i), TLColumnCommand).AltColumnName)
+            If _commands(i).CommandType = TLCommandType.Column AndAlso Not CType(_commands(i), TLColumnCommand).Deleted AndAlso String.Equals(ColName, CType(_commands(i), TLColumnCommand).ColumnName) AndAlso CType(_commands(i), TLColumnCommand).CommandAction = TLCommandAction.Alter Then Return GetFinalColumnName(i, CType(_commands(i), TLColumnCommand).AltColumnName)
         Next
         Return ColName
     End Function
