@@ -226,12 +226,12 @@ Public Class TLDatabaseVersions
         Dim t As New TLTableDef("Push_Queue")
 
         t.AddColumn("push_id", New TLColumnDataType(TLDataType.Identity, -1, -1, False))
-        t.AddPrimaryKey("PK_NQ", "push_id")
+        t.AddPrimaryKey("PK_PQ", "push_id")
 
         t.AddColumn("push_created", New TLColumnDataType(TLDataType.DateTime, -1, -1, True))
 
         t.AddColumn("push_member_id", New TLColumnDataType(TLDataType.BigInt, -1, -1, True))
-        t.AddForeignKey("FK_NQ_M", "push_member_id", "Members", "Member_ID")
+        t.AddForeignKey("FK_PQ_M", "push_member_id", "Members", "Member_ID")
 
         t.AddColumn("push_msg", New TLColumnDataType(TLDataType.NText, Int32.MaxValue, -1, True))
         t.AddColumn("push_device_id", New TLColumnDataType(TLDataType.Char, 250, -1, True))

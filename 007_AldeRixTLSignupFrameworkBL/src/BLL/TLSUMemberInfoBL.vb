@@ -40,8 +40,8 @@ Namespace BLL
 
             Update(mi)
 
-            ' This is the member id the caller supplied, not the key of the new row.
-            Return mr.member_id
+            ' Update has written the key the database gave the new row.
+            Return mr.member_info_id
         End Function
 
         Public Sub UpdateMemberInfo(ByVal member_info_id As Long, ByVal member_id As Long, ByVal app_title As String, _
