@@ -272,6 +272,64 @@ Namespace BLL
 
             Update(results)
         End Sub
+
+        Public Sub UpdateRecuring(ByVal containerDateID As Long, ByVal recType As TLPluginUtils.Enumerations.RecurringType)
+            Dim results As TLContainerDates.tblContainerDatesDataTable = GetByID(containerDateID)
+            Dim cd As TLContainerDates.tblContainerDatesRow = results.Rows(0)
+            cd.Recurring = recType
+            Update(results)
+        End Sub
+
+        ''' <summary>
+        ''' Inserts a date row and returns its new ContainerDate_ID. As in the setters above, a date
+        ''' left at its default value is stored as null; a created date left at its default becomes
+        ''' the current UTC time.
+        ''' </summary>
+        Public Function AddContainerDate(ByVal startDate As DateTime, ByVal dueDate As DateTime, ByVal endDate As DateTime, _
+                                         ByVal viewedDate As DateTime, ByVal assignedDate As DateTime, _
+                                         ByVal recType As TLPluginUtils.Enumerations.RecurringType, _
+                                         ByVal createdDate As DateTime, ByVal lastModifiedDate As DateTime, _
+                                         ByVal timeZoneOffset As Integer, ByVal firmTargetDate As Boolean) As Long
+            Dim results As New TLContainerDates.tblContainerDatesDataTable
+            Dim cd As TLContainerDates.tblContainerDatesRow = results.NewtblContainerDatesRow
+            cd.StartDate = startDate
+            If dueDate = Nothing Then
+                cd.SetDueDateNull()
+            Else
+                cd.DueDate = dueDate
+            End If
+            If endDate = Nothing Then
+                cd.SetEndDateNull()
+            Else
+                cd.EndDate = endDate
+            End If
+            If viewedDate = Nothing Then
+                cd.SetViewedDateNull()
+            Else
+                cd.ViewedDate = viewedDate
+            End If
+            If assignedDate = Nothing Then
+                cd.SetAssignedDateNull()
+            Else
+                cd.AssignedDate = assignedDate
+            End If
+            cd.Recurring = recType
+            cd.FirmTargetDate = firmTargetDate
+            If createdDate = Nothing Then
+                cd.CreatedDate = Date.Now.ToUniversalTime
+            Else
+                cd.CreatedDate = createdDate
+            End If
+            If lastModifiedDate = Nothing Then
+                cd.SetLastModifiedDateNull()
+            Else
+                cd.LastModifiedDate = lastModifiedDate
+            End If
+            results.AddtblContainerDatesRow(cd)
+            ' The adapter reads the key the database gave the row back into ContainerDate_ID.
+            Update(results)
+            Return cd.ContainerDate_ID
+        End Function
         ''' <summary>
         ''' True when any route history entry for the container is a due-date assignment or change.
         ''' </summary>

@@ -16,7 +16,7 @@ Namespace BLL
         ''' the other BL objects this class creates, so all their reads and writes share that one
         ''' transaction.
         ''' </summary>
-        Sub New(ByVal tran As OleDbTransaction, ByVal dbtype As Enumerations.TLDBTYPE)
+        Sub New(ByVal tran As OleDbTransaction, ByVal dbtype As TLDBUtils.Enumerations.TLDBTYPE)
             m_dbtype = dbtype
             MyBase.SQLTransaction = tran
         End Sub
@@ -24,7 +24,7 @@ Namespace BLL
         ''' The single range is passed twice, filling both date pairs of the four-parameter query
         ''' with the same bounds.
         ''' </summary>
-        Public Function GetByDateRange(ByVal startDate As Date, ByVal endDate As Date) As TLContainerDates.tblContainerDatesDataTable
+        Public Overloads Function GetByDateRange(ByVal startDate As Date, ByVal endDate As Date) As TLContainerDates.tblContainerDatesDataTable
             Dim result As TLContainerDates.tblContainerDatesDataTable
             result = GetByDateRange(startDate, endDate, startDate, endDate)
             Return result

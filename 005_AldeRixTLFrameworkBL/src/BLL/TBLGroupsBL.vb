@@ -34,6 +34,7 @@ Namespace BLL
             Else
                 dr = dt.Item(0)
                 dr.Group_Disabled = True
+                lcBL.Update(dt)
 
                 ' Edit the "tblPreviewMemberships" table
                 Dim PMbl As New TBLPreviewMembershipsBL(SQLTransaction, m_dbtype)

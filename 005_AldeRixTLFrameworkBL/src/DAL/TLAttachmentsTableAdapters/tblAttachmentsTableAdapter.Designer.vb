@@ -702,7 +702,7 @@ Namespace DAL.TLAttachmentsTableAdapters
             Dim sqlget As System.Data.OleDb.OleDbCommand
             Dim intval As Long = 0
             sqlget = Nothing
-            If Me.m_dbtype = AldeRix.TLDBUtils.Enumerations.TLDBTYPE.SQLSERVER Then
+            If Me.m_dbtype = AldeRix.TLDBUtils.Enumerations.TLDBTYPE.SQLSERVER OrElse Me.m_dbtype = AldeRix.TLDBUtils.Enumerations.TLDBTYPE.ACCESS Then
 
                 sqlget = New System.Data.OleDb.OleDbCommand("SELECT @@IDENTITY", Me.Connection)
             ElseIf Me.m_dbtype = AldeRix.TLDBUtils.Enumerations.TLDBTYPE.FIREBIRD Then

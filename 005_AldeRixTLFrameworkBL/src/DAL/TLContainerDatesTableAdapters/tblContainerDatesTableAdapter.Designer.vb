@@ -772,7 +772,7 @@ Namespace DAL.TLContainerDatesTableAdapters
             Dim ExecScal As Global.System.Data.OleDb.OleDbCommand
             Dim IDNew As Long = 0
             ExecScal = Nothing
-            If (Me.m_dbtype = AldeRix.TLDBUtils.Enumerations.TLDBTYPE.ACCESS) Then
+            If (Me.m_dbtype = AldeRix.TLDBUtils.Enumerations.TLDBTYPE.ACCESS) OrElse (Me.m_dbtype = AldeRix.TLDBUtils.Enumerations.TLDBTYPE.SQLSERVER) Then
                 ExecScal = New Global.System.Data.OleDb.OleDbCommand("SELECT @@IDENTITY", Me.Connection)
             ElseIf (Me.m_dbtype = AldeRix.TLDBUtils.Enumerations.TLDBTYPE.FIREBIRD) Then
                 ExecScal = New Global.System.Data.OleDb.OleDbCommand("select gen_id(tblContainerDates_GEN,0) from rdb$database", Me.Connection)
