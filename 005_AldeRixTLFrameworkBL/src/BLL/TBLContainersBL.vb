@@ -1185,7 +1185,7 @@ Public Class TBLContainersBL
         If NewSSUser = 0 Then
             If Not stR.IsStage_Owner_TypeNull Then
 
-                Select Case CType(stR.Stage_Owner_Type, TLFrameworkBL.Enumerations.StageOwnerType)
+                Select Case CType(stR.Stage_Owner_Type, Enumerations.StageOwnerType)
                     ' Here Myself is treated like User: the stage's stored owner becomes the
                     ' owner.
                     Case StageOwnerType.Myself
@@ -1295,9 +1295,9 @@ Public Class TBLContainersBL
                     ' Only the User and Workshop owner types change the owner here; any other type
                     ' keeps the current owner.
                     If Not stR.IsStage_Owner_TypeNull Then
-                        If stR.Stage_Owner_Type = TLStageOwnerTypes.stUser Then
+                        If stR.Stage_Owner_Type = StageOwnerType.User Then
                             cntR.Owner_User_ID = stR.Stage_Owner_ID
-                        ElseIf stR.Stage_Owner_Type = TLStageOwnerTypes.stWorkshop Then
+                        ElseIf stR.Stage_Owner_Type = StageOwnerType.Workshop Then
                             Dim wsusBL As New TBLWorkshopUsersBL(Me.SQLTransaction, m_dbtype)
                             Dim FirstAdminID As Long = wsusBL.GetFirstWorshopAdmin(cntR.Workshop_ID)
                             If FirstAdminID = 0 Then
@@ -1459,9 +1459,9 @@ Public Class TBLContainersBL
                     ' find user by stage owner type 
                     If NewWSUser = 0 Then
                         If Not stR.IsStage_Owner_TypeNull Then
-                            If stR.Stage_Owner_Type = TLStageOwnerTypes.stUser Then
+                            If stR.Stage_Owner_Type = StageOwnerType.User Then
                                 cntR.Owner_User_ID = stR.Stage_Owner_ID
-                            ElseIf stR.Stage_Owner_Type = TLStageOwnerTypes.stWorkshop Then
+                            ElseIf stR.Stage_Owner_Type = StageOwnerType.Workshop Then
                                 ' find WS admin
                                 Dim wsusBL As New TBLWorkshopUsersBL(Me.SQLTransaction, m_dbtype)
                                 Dim FirstAdminID As Long = wsusBL.GetFirstWorshopAdmin(cntR.Workshop_ID)
@@ -1470,7 +1470,7 @@ Public Class TBLContainersBL
                                 Else
                                     cntR.Owner_User_ID = FirstAdminID
                                 End If
-                            ElseIf stR.Stage_Owner_Type = TLStageOwnerTypes.stMyself Then
+                            ElseIf stR.Stage_Owner_Type = StageOwnerType.Myself Then
                                 ' use current user
                                 cntR.Owner_User_ID = SelfUserID
                             End If
@@ -1604,11 +1604,11 @@ Public Class TBLContainersBL
                 ' Unlike the forward moves, a workshop-owned stage leaves the container without an
                 ' owner instead of picking the first workshop admin. The category below then falls
                 ' back to the workshop default.
-                If stR.Stage_Owner_Type = TLStageOwnerTypes.stUser Then
+                If stR.Stage_Owner_Type = StageOwnerType.User Then
                     cntR.Owner_User_ID = stR.Stage_Owner_ID
-                ElseIf stR.Stage_Owner_Type = TLStageOwnerTypes.stWorkshop Then
+                ElseIf stR.Stage_Owner_Type = StageOwnerType.Workshop Then
                     cntR.SetOwner_User_IDNull()
-                ElseIf stR.Stage_Owner_Type = TLStageOwnerTypes.stMyself Then
+                ElseIf stR.Stage_Owner_Type = StageOwnerType.Myself Then
                     ' use current user
                     cntR.Owner_User_ID = SelfUserID
                 End If

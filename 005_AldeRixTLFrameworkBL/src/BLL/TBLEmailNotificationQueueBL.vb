@@ -23,6 +23,10 @@ Public Class TBLEmailNotificationQueueBL
         Immediately = 1
         Hourly = 2
         Daily = 3
+        ''' <summary>
+        ''' No queue chosen. TBLUsersBL stores it as 0.
+        ''' </summary>
+        Undefined = 255
     End Enum
 
 #End Region
