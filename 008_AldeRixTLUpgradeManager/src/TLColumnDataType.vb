@@ -74,21 +74,25 @@ Public Class TLColumnDataType
     End Sub
 
     ''' <summary>
-    ''' Equal when a foreign key may join the two columns: same stored type, length and precision,
-    ''' whatever their nullability. Every translator stores an identity column as a plain BigInt, so
-    ''' an Identity key is referenced by a BigInt column; its seed and increment are no size.
+    ''' Equal when a foreign key may join the two columns, that is when the translators give both
+    ''' the same SQL type: an Identity key is the BigInt every translator stores it as, a length or
+    ''' precision counts only where the type's SQL carries it, and nullability never counts.
     ''' </summary>
     Public Overrides Function Equals(ByVal obj As Object) As Boolean
         Dim other As TLColumnDataType = TryCast(obj, TLColumnDataType)
-        If other Is Nothing Then Return False
-        Dim a As TLColumnDataType = Me.StoredType()
-        Dim b As TLColumnDataType = other.StoredType()
-        Return a.Type = b.Type AndAlso a.Length = b.Length AndAlso a.Precision = b.Precision
+        If other Is Nothing OrElse Me.StoredType() <> other.StoredType() Then Return False
+        Select Case Me.StoredType()
+            Case TLDataType.Decimal
+                Return Me._length = other._length AndAlso Me._precision = other._precision
+            Case TLDataType.Char, TLDataType.NChar, TLDataType.VarChar, TLDataType.NVarChar, TLDataType.Binary, TLDataType.VarBinary
+                Return Me._length = other._length
+        End Select
+        Return True
     End Function
 
-    Private Function StoredType() As TLColumnDataType
-        If Me._type = TLDataType.Identity Then Return New TLColumnDataType(TLDataType.BigInt, -1, -1, Me._nullable)
-        Return Me
+    Private Function StoredType() As TLDataType
+        If Me._type = TLDataType.Identity Then Return TLDataType.BigInt
+        Return Me._type
     End Function
 
 End Class
