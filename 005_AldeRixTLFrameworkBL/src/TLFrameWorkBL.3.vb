@@ -7,11 +7,11 @@ Imports AldeRix.TLFrameworkBL.Library
 Imports TLPluginUtils
 Partial Public Class TLFrameWorkBL
 
-    Public Function GetConditionString(ByVal _sqlcondition As Enumerations.TLCondition, ByVal Pars As List(Of String), ByVal cond_counter As Long, Optional ByVal bUpper As Boolean = False, Optional ByVal bWithValue As Boolean = False) As String
+    Public Function GetConditionString(ByVal _sqlcondition As TLPluginUtils.Enumerations.TLCondition, ByVal Pars As List(Of String), ByVal cond_counter As Long, Optional ByVal bUpper As Boolean = False, Optional ByVal bWithValue As Boolean = False) As String
         Dim xret As String
         xret = ""
         Select Case _sqlcondition
-            Case Enumerations.TLCondition.Between
+            Case TLPluginUtils.Enumerations.TLCondition.Between
                 ' Between needs exactly two values, the first as the low bound and the second
                 ' as the high bound, numbered :parN and :parN+1.
                 If Not (Pars.Count = 2) Then Throw New Exceptions.EParamsNotFound("Parameters for 'Between' condition not found")
@@ -22,9 +22,9 @@ Partial Public Class TLFrameWorkBL
                     ' ending the literal.
                     xret = String.Format("between '{0}' and '{1}' ", EscapeLiteral(Pars(0)), EscapeLiteral(Pars(1)))
                 End If
-            Case Enumerations.TLCondition.IsNull
+            Case TLPluginUtils.Enumerations.TLCondition.IsNull
                 xret = " is null "
-            Case Enumerations.TLCondition.Equal
+            Case TLPluginUtils.Enumerations.TLCondition.Equal
                 If Not (Pars.Count = 1) Then Throw New Exceptions.EParamsNotFound("Parameter for '=' condition not found")
                 If bUpper Then
                     ' Only the value goes through upper(); the column side is left as the
@@ -39,37 +39,37 @@ Partial Public Class TLFrameWorkBL
                         xret = String.Format("='{0}' ", EscapeLiteral(Pars(0)))
                     End If
                 End If
-            Case Enumerations.TLCondition.NotEqual
+            Case TLPluginUtils.Enumerations.TLCondition.NotEqual
                 If Not (Pars.Count = 1) Then Throw New Exceptions.EParamsNotFound("Parameter for '<>' condition not found")
                 xret = "<>:par" & m_parNumber
                 If bWithValue Then
                     xret = String.Format("<>'{0}' ", EscapeLiteral(Pars(0)))
                 End If
-            Case Enumerations.TLCondition.Less
+            Case TLPluginUtils.Enumerations.TLCondition.Less
                 If Not (Pars.Count = 1) Then Throw New Exceptions.EParamsNotFound("Parameter for '<' condition not found")
                 xret = "<:par" & m_parNumber
                 If bWithValue Then
                     xret = String.Format("<'{0}' ", EscapeLiteral(Pars(0)))
                 End If
-            Case Enumerations.TLCondition.LessEq
+            Case TLPluginUtils.Enumerations.TLCondition.LessEq
                 If Not (Pars.Count = 1) Then Throw New Exceptions.EParamsNotFound("Parameter for '<=' condition not found")
                 xret = "<=:par" & m_parNumber
                 If bWithValue Then
                     xret = String.Format("<='{0}' ", EscapeLiteral(Pars(0)))
                 End If
-            Case Enumerations.TLCondition.Great
+            Case TLPluginUtils.Enumerations.TLCondition.Great
                 If Not (Pars.Count = 1) Then Throw New Exceptions.EParamsNotFound("Parameter for '>' condition not found")
                 xret = ">:par" & m_parNumber
                 If bWithValue Then
                     xret = String.Format(">'{0}' ", EscapeLiteral(Pars(0)))
                 End If
-            Case Enumerations.TLCondition.GreatEq
+            Case TLPluginUtils.Enumerations.TLCondition.GreatEq
                 If Not (Pars.Count = 1) Then Throw New Exceptions.EParamsNotFound("Parameter for '>=' condition not found")
                 xret = ">=:par" & m_parNumber
                 If bWithValue Then
                     xret = String.Format(">='{0}' ", EscapeLiteral(Pars(0)))
                 End If
-            Case Enumerations.TLCondition.Like
+            Case TLPluginUtils.Enumerations.TLCondition.Like
                 If Not (Pars.Count = 1) Then Throw New Exceptions.EParamsNotFound("Parameter for 'like' condition not found")
                 xret = "like :par" & m_parNumber
                 If bWithValue Then
@@ -77,7 +77,7 @@ Partial Public Class TLFrameWorkBL
                     ' form uses the value as given, so the caller supplies any wildcards.
                     xret = String.Format("like '%{0}%' ", EscapeLiteral(Pars(0)))
                 End If
-            Case Enumerations.TLCondition.InList
+            Case TLPluginUtils.Enumerations.TLCondition.InList
                 ' At least one value is required, and each value gets its own consecutive
                 ' placeholder.
                 If Not (Pars.Count >= 1) Then Throw New Exceptions.EParamsNotFound("Parameter(s) for 'in' condition not found")
@@ -208,7 +208,7 @@ Partial Public Class TLFrameWorkBL
             Next
             Dim ftsjoiner As TLTableJoiner = tr.AddTableDef(fts, New TLTableDefJoinerFK(fsk, "", ""), TLPluginUtils.Enumerations.TLRelations.AllColumns, "S_TS", "")
             ' Only the first value of the removed search condition becomes the search value.
-            ftsjoiner.AddCondition("SM$SEARCH", Enumerations.TLCondition.Equal, smsearchjoiner.SQLParameters.Item(0), TLPluginUtils.Enumerations.TLCondType.conAnd, TLPluginUtils.Enumerations.TLLinkType.lnkAND, TLPluginUtils.Enumerations.TLBraketType.bktNone, Nothing, Nothing)
+            ftsjoiner.AddCondition("SM$SEARCH", TLPluginUtils.Enumerations.TLCondition.Equal, smsearchjoiner.SQLParameters.Item(0), TLPluginUtils.Enumerations.TLCondType.conAnd, TLPluginUtils.Enumerations.TLLinkType.lnkAND, TLPluginUtils.Enumerations.TLBraketType.bktNone, Nothing, Nothing)
         End If
         Return MakeSQL(tr, ParentCntID, bCheckLookup, False)
     End Function

@@ -240,7 +240,7 @@ Partial Public Class TLFrameWorkBL
         End Try
     End Sub
 
-    Public Sub ChangeContainerStatus(ByVal ContainerID As Long, ByVal NewStatus As Enumerations.Defines.TLContainerStatus, ByVal CurrentUserId As Long, ByVal TimeZoneOffset As Integer)
+    Public Sub ChangeContainerStatus(ByVal ContainerID As Long, ByVal NewStatus As TLPluginUtils.Enumerations.Defines.TLContainerStatus, ByVal CurrentUserId As Long, ByVal TimeZoneOffset As Integer)
         ' GetContainerRow and GetContainerDatesRow each open and close tlconn themselves, so these
         ' lookups run before the connection below is opened.
         Dim ContainerRow As TLContainers.tblContainersRow = GetContainerRow(ContainerID)
@@ -259,10 +259,10 @@ Partial Public Class TLFrameWorkBL
         If ContainerRow Is Nothing Then Exit Sub
 
         'create a copy of plugin row        
-        If (NewStatus = Enumerations.Defines.TLContainerStatus.Done Or NewStatus = Enumerations.Defines.TLContainerStatus.ChangeReqestedInService) _
+        If (NewStatus = TLPluginUtils.Enumerations.Defines.TLContainerStatus.Done Or NewStatus = TLPluginUtils.Enumerations.Defines.TLContainerStatus.ChangeReqestedInService) _
             And ContainerDates.IsRecurringNull = False _
             And ContainerDates.IsDueDateNull = False _
-            And ContainerRow.Status = Enumerations.Defines.TLContainerStatus.NotStarted Then
+            And ContainerRow.Status = TLPluginUtils.Enumerations.Defines.TLContainerStatus.NotStarted Then
             ' Only a recurring item with a due date that moves from NotStarted to Done or
             ' ChangeReqestedInService gets its plugin row copied. In every other case newPRID
             ' stays 0, and SetStatus below receives that 0.
@@ -290,18 +290,18 @@ Partial Public Class TLFrameWorkBL
             ' other status does nothing here.
             If Not ContainerR2.IsLifeCycle_IDNull Then
                 Select Case NewStatus
-                    Case Enumerations.Defines.TLContainerStatus.Done
+                    Case TLPluginUtils.Enumerations.Defines.TLContainerStatus.Done
                         ContainerBl.GotoLCNextStep(ContainerID, Me.UserID, TimeZoneOffset)
-                    Case Enumerations.Defines.TLContainerStatus.ChangeReqestedInService
+                    Case TLPluginUtils.Enumerations.Defines.TLContainerStatus.ChangeReqestedInService
                         ContainerBl.GotoLCPrevStep(ContainerID, Me.UserID, TimeZoneOffset)
-                    Case Enumerations.Defines.TLContainerStatus.NotStarted
+                    Case TLPluginUtils.Enumerations.Defines.TLContainerStatus.NotStarted
                         ContainerBl.SetStatus(ContainerID, NewStatus, CurrentUserId, TimeZoneOffset, 0)
                 End Select
             Else
                 ' The external workflow path is taken only for Done on an active step that has a
                 ' work item id. Everything else falls through to a plain SetStatus, which carries
                 ' newPRID.
-                If NewStatus = Enumerations.Defines.TLContainerStatus.Done And (Not ContainerR2.Isnist_stepNull AndAlso ContainerR2.pelsalio_step = Enumerations.PELSALIOStep.IsActive) And Not ContainerR2.Isnist_work_item_idNull Then
+                If NewStatus = TLPluginUtils.Enumerations.Defines.TLContainerStatus.Done And (Not ContainerR2.Isnist_stepNull AndAlso ContainerR2.pelsalio_step = Enumerations.PELSALIOStep.IsActive) And Not ContainerR2.Isnist_work_item_idNull Then
                     Dim PelsaLioType As BLL.TLPelsalioType = ContainerBl.GetPelsalioType(ContainerID)
                     Dim NextOPID As Long = 0
                     If PelsaLioType = BLL.TLPelsalioType.ntRole Then
@@ -487,7 +487,7 @@ Partial Public Class TLFrameWorkBL
                 Dim CDt As DAL.TLContainers.tblContainersDataTable = CBL.GetByPELSALIOSession_GUID(Res(i))
                 If CDt.Count > 0 Then
                     Dim CR As DAL.TLContainers.tblContainersRow = CDt.Item(0)
-                    If CR.Status = BLL.TLContainerStatus.Removed Then
+                    If CR.Status = TLContainerStatus.Removed Then
                         Continue For
                     End If
                     Dim UDT As DAL.TLUsers.tblUsersDataTable = UBL.GetByID(CR.Owner_User_ID)
@@ -549,7 +549,7 @@ Partial Public Class TLFrameWorkBL
     End Sub
 
 
-    Friend Function GetDefaultItemSensitive(ByVal ObjectName As String, ByVal VPTableName As String) As Enumerations.Defines.TLSensitiveType
+    Friend Function GetDefaultItemSensitive(ByVal ObjectName As String, ByVal VPTableName As String) As TLPluginUtils.Enumerations.Defines.TLSensitiveType
         tlconn.Connect()
         Dim PluginId As Long = 0
         Try
@@ -568,7 +568,7 @@ Partial Public Class TLFrameWorkBL
             If WSItem.Count = 0 Then Return 0
             Dim row As DAL.TLWorkshopObjects.tblWorkshopObjectsRow = WSItem(0)
             If row.IsItem_SensitiveNull Then Return 0
-            Return CType(row.Item_Sensitive, Enumerations.Defines.TLSensitiveType)
+            Return CType(row.Item_Sensitive, TLPluginUtils.Enumerations.Defines.TLSensitiveType)
         Finally
             tlconn.Disconnect()
         End Try

@@ -53,21 +53,21 @@ Partial Public Class TLFrameWorkBL
 	End Function
 #End Region
 
-	Public Function GetAttachableObjects(Optional ByVal PluginGroupID As Long = 0) As TLFrameworkBL.DAL.TLObjects.tblObjectsDataTable
-		Dim ObjectsDataTable As TLFrameworkBL.DAL.TLObjects.tblObjectsDataTable = Nothing
+	Public Function GetAttachableObjects(Optional ByVal PluginGroupID As Long = 0) As DAL.TLObjects.tblObjectsDataTable
+		Dim ObjectsDataTable As DAL.TLObjects.tblObjectsDataTable = Nothing
 
-		Dim workshopObjectsDataTable As TLFrameworkBL.DAL.TLWorkshopObjects.tblWorkshopObjectsDataTable = Nothing
-		Dim workshopObjectsDataRow As TLFrameworkBL.DAL.TLWorkshopObjects.tblWorkshopObjectsRow = Nothing
+		Dim workshopObjectsDataTable As DAL.TLWorkshopObjects.tblWorkshopObjectsDataTable = Nothing
+		Dim workshopObjectsDataRow As DAL.TLWorkshopObjects.tblWorkshopObjectsRow = Nothing
 
-		Dim objectsRow As TLFrameworkBL.DAL.TLObjects.tblObjectsRow = Nothing
+		Dim objectsRow As DAL.TLObjects.tblObjectsRow = Nothing
 
 		ObjectsDataTable = Nothing
 		objectsRow = Nothing
 
 		Me.tlconn.Connect()
 		Try
-			Dim bl As New TLFrameworkBL.BLL.TBLWorkshopObjectsBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
-			Dim objbl As New TLFrameworkBL.BLL.TBLObjectsBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
+			Dim bl As New BLL.TBLWorkshopObjectsBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
+			Dim objbl As New BLL.TBLObjectsBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
 
 			ObjectsDataTable = objbl.GetAttachableByWorkshopID(Me.WorkshopID)
 
@@ -76,9 +76,9 @@ Partial Public Class TLFrameWorkBL
 			' set.
 			If PluginGroupID = 0 Then
 				'get all plugins
-				Dim allWorkshopObjects As TLFrameworkBL.DAL.TLWorkshopObjects.tblWorkshopObjectsDataTable = bl.GetByWorkshopID(Me.WorkshopID)
+				Dim allWorkshopObjects As DAL.TLWorkshopObjects.tblWorkshopObjectsDataTable = bl.GetByWorkshopID(Me.WorkshopID)
 
-				For Each woRow As TLFrameworkBL.DAL.TLWorkshopObjects.tblWorkshopObjectsRow In allWorkshopObjects.Rows
+				For Each woRow As DAL.TLWorkshopObjects.tblWorkshopObjectsRow In allWorkshopObjects.Rows
 					Dim bAdded As Boolean = True
 					For Each attachableRow In ObjectsDataTable
 						If attachableRow.Object_ID = woRow.Object_ID Then
@@ -88,12 +88,12 @@ Partial Public Class TLFrameWorkBL
 					Next
 					If bAdded = True Then
 						'create adittional parent
-						Dim objInfoDt As TLFrameworkBL.DAL.TLObjects.tblObjectsDataTable = objbl.GetByObjectID(woRow.Object_ID)
+						Dim objInfoDt As DAL.TLObjects.tblObjectsDataTable = objbl.GetByObjectID(woRow.Object_ID)
 						If objInfoDt.Count > 0 Then
 							objectsRow = objInfoDt.Item(0)
 							If Not objectsRow.IsObject_HasItemsNull Then
 								If objectsRow.Object_HasItems = True Then
-									Dim parentRow As TLFrameworkBL.DAL.TLObjects.tblObjectsRow = ObjectsDataTable.NewtblObjectsRow()
+									Dim parentRow As DAL.TLObjects.tblObjectsRow = ObjectsDataTable.NewtblObjectsRow()
 									parentRow.Object_ID = objectsRow.Object_ID
 									parentRow.Object_Name = objectsRow.Object_Name
 									' A missing item caption falls back to the object name, so
@@ -126,7 +126,7 @@ Partial Public Class TLFrameWorkBL
 			' Within a group, only attachable objects with Object_HasItems are kept, and only
 			' if the group's workshop object list contains them. Rows follow the order of the
 			' attachable list. A workshop object listed twice gives two rows.
-			Dim resultDt As New TLFrameworkBL.DAL.TLObjects.tblObjectsDataTable()
+			Dim resultDt As New DAL.TLObjects.tblObjectsDataTable()
 
 			'get plugins by group
 			workshopObjectsDataTable = bl.GetByWorkshopIDOrdered(Me.WorkshopID, PluginGroupID)
@@ -136,7 +136,7 @@ Partial Public Class TLFrameWorkBL
 					If objectsRow.Object_HasItems = True Then
 						For Each workshopObjectsDataRow In workshopObjectsDataTable
 							If objectsRow.Object_ID = workshopObjectsDataRow.Object_ID Then
-								Dim parentRow As TLFrameworkBL.DAL.TLObjects.tblObjectsRow = resultDt.NewtblObjectsRow()
+								Dim parentRow As DAL.TLObjects.tblObjectsRow = resultDt.NewtblObjectsRow()
 								parentRow.Object_ID = objectsRow.Object_ID
 								' Here Name and ItemCaption are swapped relative to the
 								' ungrouped branch. Object_Name carries the caption when there
@@ -182,11 +182,11 @@ Partial Public Class TLFrameWorkBL
 	Public Function GetAttachmentList(ByVal ContainerID As Long) As DataTable
 		Me.tlconn.Connect()
 
-		Dim AttachmentsDataTable As TLFrameworkBL.DAL.TLAttachments.tblAttachmentsDataTable
+		Dim AttachmentsDataTable As DAL.TLAttachments.tblAttachmentsDataTable
 
 		Try
-			Dim bl As New TLFrameworkBL.BLL.TBLAttachmentsBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
-			Dim objbl As New TLFrameworkBL.BLL.TBLObjectsBL(bl.SQLTransaction, Me.m_dbtype)
+			Dim bl As New BLL.TBLAttachmentsBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
+			Dim objbl As New BLL.TBLObjectsBL(bl.SQLTransaction, Me.m_dbtype)
 			AttachmentsDataTable = bl.GetAttachedByContainerID(ContainerID)
 
 			'find item name
@@ -354,12 +354,12 @@ Partial Public Class TLFrameWorkBL
 	Public Function GetRootWorkshopFolder(ByVal _workshopId As Long) As Long
 		Me.tlconn.Connect()
 		Try
-			Dim bl As New TLFrameworkBL.BLL.TBLWorkshopsBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
-			Dim wRows As TLFrameworkBL.DAL.TLWorkshops.tblWorkshopsDataTable = bl.GetByID(_workshopId)
+			Dim bl As New BLL.TBLWorkshopsBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
+			Dim wRows As DAL.TLWorkshops.tblWorkshopsDataTable = bl.GetByID(_workshopId)
 			' Returns 0 when the workshop does not exist or has no root category.
 			If wRows.Rows.Count = 0 Then Return 0
 
-			Dim wRow As TLFrameworkBL.DAL.TLWorkshops.tblWorkshopsRow = wRows.Rows(0)
+			Dim wRow As DAL.TLWorkshops.tblWorkshopsRow = wRows.Rows(0)
 			If Not wRow.IsWorkshop_Root_Category_IDNull Then
 				Return wRow.Workshop_Root_Category_ID
 			End If
@@ -380,7 +380,7 @@ Partial Public Class TLFrameWorkBL
 		Dim lst As Dictionary(Of Long, String) = Nothing
 		Me.tlconn.Connect()
 		Try
-			Dim bl As New TLFrameworkBL.BLL.TBLCategoryBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
+			Dim bl As New BLL.TBLCategoryBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
 			lst = bl.LoadCategoryList(RootCategory, False)
 		Finally
 			Me.tlconn.Disconnect()
@@ -420,7 +420,7 @@ Partial Public Class TLFrameWorkBL
 			   Optional ByVal RootCategory As Long = 0)
 		Me.tlconn.Connect()
 		Try
-			Dim bl As New TLFrameworkBL.BLL.TBLCategoryBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
+			Dim bl As New BLL.TBLCategoryBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
 			bl.LoadCategoryList(cmbCtrl, RootCategory, False)
 		Finally
 			Me.tlconn.Disconnect()
@@ -430,7 +430,7 @@ Partial Public Class TLFrameWorkBL
 			   Optional ByVal RootFolder As Long = 0)
 		Me.tlconn.Connect()
 		Try
-			Dim bl As New TLFrameworkBL.BLL.TBLFoldersBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
+			Dim bl As New BLL.TBLFoldersBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
 			bl.LoadFolderList(cmbCtrl, Me.WorkshopID, ObjectID, RootFolder)
 		Finally
 			Me.tlconn.Disconnect()
@@ -444,7 +444,7 @@ Partial Public Class TLFrameWorkBL
 
 		Me.tlconn.Connect()
 		Try
-			Dim bl As New TLFrameworkBL.BLL.TBLCategoryBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
+			Dim bl As New BLL.TBLCategoryBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
 			bl.LoadCategoryTree(treeViewCtrl, RootCategory, False)
 		Finally
 			Me.tlconn.Disconnect()
@@ -455,8 +455,8 @@ Partial Public Class TLFrameWorkBL
 	Public Function GetUserPicture(ByVal UID As Long) As Byte()
 		Me.tlconn.Connect()
 		Try
-			Dim pbl As New TLFrameworkBL.BLL.TBLUserPrefBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
-			Dim tb As TLFrameworkBL.DAL.TLUserPref.tblUsers_PrefDataTable = pbl.GetByPrefName(UID, "User_Picture")
+			Dim pbl As New BLL.TBLUserPrefBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
+			Dim tb As DAL.TLUserPref.tblUsers_PrefDataTable = pbl.GetByPrefName(UID, "User_Picture")
 			If tb.Count > 0 Then
 				' Only the first stored picture preference is returned; Nothing means the user
 				' has none.
@@ -470,12 +470,12 @@ Partial Public Class TLFrameWorkBL
 
 
 	Public Function GetUserName(ByVal User_Id As Long) As String
-		Dim user As TLFrameworkBL.DAL.TLUsers.tblUsersRow = Nothing
+		Dim user As DAL.TLUsers.tblUsersRow = Nothing
 		Me.tlconn.Connect()
 
 		Try
-			Dim UserBL As New TLFrameWorkBL.BLL.TBLUsersBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
-			Dim userDt As TLFrameworkBL.DAL.TLUsers.tblUsersDataTable = UserBL.GetByID(User_Id)
+			Dim UserBL As New BLL.TBLUsersBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
+			Dim userDt As DAL.TLUsers.tblUsersDataTable = UserBL.GetByID(User_Id)
 			' Returns Nothing when no user has this ID.
 			If userDt.Rows.Count > 0 Then
 				user = userDt.Rows(0)
@@ -491,11 +491,11 @@ Partial Public Class TLFrameWorkBL
 	Public Function GetUserID(ByVal UserName As String) As Long
 		Me.tlconn.Connect()
 		Try
-			Dim UserBL As New TLFrameWorkBL.BLL.TBLUsersBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
+			Dim UserBL As New BLL.TBLUsersBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
 			' Only active users are searched, and the comparison ignores case. UserName must
 			' not be Nothing. Returns 0 when no active user matches.
-			Dim userDt As TLFrameworkBL.DAL.TLUsers.tblUsersDataTable = UserBL.GetActiveUsers()
-			For Each user As TLFrameworkBL.DAL.TLUsers.tblUsersRow In userDt
+			Dim userDt As DAL.TLUsers.tblUsersDataTable = UserBL.GetActiveUsers()
+			For Each user As DAL.TLUsers.tblUsersRow In userDt
 				If String.Equals(UserName.ToUpper, user.Username.ToUpper) Then
 					Return user.User_ID
 				End If
@@ -536,7 +536,7 @@ Partial Public Class TLFrameWorkBL
 		Dim ContainerID As Long = Me.GetContainerIDByAttachmentID(AttachmentID)
 		Me.tlconn.Connect()
 		Try
-			Dim bl As New TLFrameworkBL.BLL.TBLContainersBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
+			Dim bl As New BLL.TBLContainersBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
 			Return bl.GetStatus(ContainerID)
 		Finally
 			Me.tlconn.Disconnect()
@@ -548,13 +548,13 @@ Partial Public Class TLFrameWorkBL
 		Me.tlconn.Connect()
 		Dim isTender As Boolean
 		Dim LockedUserId As Long
-		Dim containerBL As TLFrameworkBL.BLL.TBLContainersBL
+		Dim containerBL As BLL.TBLContainersBL
 		Try
-			containerBL = New TLFrameworkBL.BLL.TBLContainersBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
-			Dim wBl As New TLFrameworkBL.BLL.TBLWorkshopUsersBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
-			Dim cnt As TLFrameworkBL.DAL.TLContainers.tblContainersDataTable = containerBL.GetByID(ContainerID)
+			containerBL = New BLL.TBLContainersBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
+			Dim wBl As New BLL.TBLWorkshopUsersBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
+			Dim cnt As DAL.TLContainers.tblContainersDataTable = containerBL.GetByID(ContainerID)
 			If cnt.Rows.Count > 0 Then
-				Dim cr As TLFrameworkBL.DAL.TLContainers.tblContainersRow = cnt.Rows(0)
+				Dim cr As DAL.TLContainers.tblContainersRow = cnt.Rows(0)
 				' A tender container is open only to its owner; any other container is open to
 				' every user. The returned value is the container's Workshop_ID.
 				isTender = cr.Container_tender = 1
@@ -582,7 +582,7 @@ Partial Public Class TLFrameWorkBL
 		Dim hasAccess As Boolean = False
 		Me.tlconn.Connect()
 		Try
-			Dim permissionBL As New TLFrameworkBL.BLL.TBLPermissionsBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
+			Dim permissionBL As New BLL.TBLPermissionsBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
 			' With no plugin, the check is against the category. With a plugin, it is against
 			' the folder, and the plugin is appended to the permission path; for example,
 			' action "Edit" and plugin "Docs" give "CommonFolderPermission/Edit/Docs".
@@ -601,7 +601,7 @@ Partial Public Class TLFrameWorkBL
 		Dim hasAccess As Boolean = False
 		Me.tlconn.Connect()
 		Try
-			Dim permissionBl As New TLFrameworkBL.BLL.TBLPermissionsBL(tlconn.GetTransaction.Transaction(), tlconn.DatabaseServerType)
+			Dim permissionBl As New BLL.TBLPermissionsBL(tlconn.GetTransaction.Transaction(), tlconn.DatabaseServerType)
 			' A workshopID of 0 or less switches to the global permission, looked up by name.
 			If workshopID > 0 Then
 				Dim permissionID As Long = permissionBl.GetWorkshopPermissionID(workshopID, permissionName)
@@ -619,7 +619,7 @@ Partial Public Class TLFrameWorkBL
 		Dim hasAccess As Boolean = False
 		Me.tlconn.Connect()
 		Try
-			Dim permissionBl As New TLFrameworkBL.BLL.TBLPermissionsBL(tlconn.GetTransaction.Transaction, tlconn.DatabaseServerType)
+			Dim permissionBl As New BLL.TBLPermissionsBL(tlconn.GetTransaction.Transaction, tlconn.DatabaseServerType)
 			If workshopID > 0 Then
 				hasAccess = permissionBl.CheckUserPermission(permissionID, userID, workshopID, bCheckPreview)
 			Else
@@ -638,7 +638,7 @@ Partial Public Class TLFrameWorkBL
 		Dim hasAccess As Boolean = False
 		Me.tlconn.Connect()
 		Try
-			Dim permissionBL As New TLFrameworkBL.BLL.TBLPermissionsBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
+			Dim permissionBL As New BLL.TBLPermissionsBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
 			' Same path rules as CheckFolderPermission, but checked for a group instead of the
 			' current user.
 			If pluginName = "" Then

@@ -20,7 +20,7 @@ Public Class TBLAttachmentsBL
     Public NotifyClosed As Boolean
     Public NotifyTeamEntityAssigned As Boolean
 
-    Public Sub New(ByVal tran As OleDbTransaction, ByVal dbtype As Enumerations.TLDBTYPE)
+    Public Sub New(ByVal tran As OleDbTransaction, ByVal dbtype As TLDBUtils.Enumerations.TLDBTYPE)
         MyBase.New()
         m_dbtype = dbtype
         SQLTransaction = tran

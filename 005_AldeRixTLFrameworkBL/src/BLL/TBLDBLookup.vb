@@ -13,7 +13,7 @@ Public Class TBLDBLookup
     Inherits tblDBLookupTableAdapter
 
 
-    Public Sub New(ByVal tran As OleDbTransaction, ByVal dbtype As Enumerations.TLDBTYPE)
+    Public Sub New(ByVal tran As OleDbTransaction, ByVal dbtype As TLDBUtils.Enumerations.TLDBTYPE)
         MyBase.New()
         m_dbtype = dbtype
         MyBase.SQLTransaction = tran

@@ -38,8 +38,8 @@ Public Class TBLPermissionsBL
                             ByVal workshopID As Long, _
                             Optional ByVal objectTypeName As String = Nothing, _
                             Optional ByVal description As String = Nothing) As Long
-        Dim P As TLFrameworkBL.DAL.TLPermissions.tblPermissionsDataTable = New TLFrameworkBL.DAL.TLPermissions.tblPermissionsDataTable
-        Dim PermissionRow As TLFrameworkBL.DAL.TLPermissions.tblPermissionsRow = P.NewtblPermissionsRow
+        Dim P As DAL.TLPermissions.tblPermissionsDataTable = New DAL.TLPermissions.tblPermissionsDataTable
+        Dim PermissionRow As DAL.TLPermissions.tblPermissionsRow = P.NewtblPermissionsRow
         PermissionRow.Permission_ActionName = actionName
         PermissionRow.Permission_Description = description
         PermissionRow.Permission_Object_TypeName = objectTypeName
@@ -56,7 +56,7 @@ Public Class TBLPermissionsBL
     End Function
 
     Public Sub EditPermission(ByVal PermissionID As Long, ByVal description As String)
-        Dim P As TLFrameworkBL.DAL.TLPermissions.tblPermissionsDataTable
+        Dim P As DAL.TLPermissions.tblPermissionsDataTable
         P = Me.GetByID(PermissionID)
         ' An unknown ID is ignored.
         If P.Count = 0 Then Exit Sub
@@ -69,18 +69,18 @@ Public Class TBLPermissionsBL
     End Sub
 
     Public Sub DeletePermissionByWorkshopID(ByVal WorkshopID As Long)
-        Dim P As TLFrameworkBL.DAL.TLPermissions.tblPermissionsDataTable
+        Dim P As DAL.TLPermissions.tblPermissionsDataTable
         P = Me.GetByWorkshopID(WorkshopID)
-        For Each r As TLFrameworkBL.DAL.TLPermissions.tblPermissionsRow In P.Rows
+        For Each r As DAL.TLPermissions.tblPermissionsRow In P.Rows
             RemovePermissionFromAllGroups(r.Permission_ID)
             Me.DeleteByID(r.Permission_ID)
         Next
     End Sub
 
     Public Sub DeletePermissionByObjectID(ByVal ObjectID As Long)
-        Dim P As TLFrameworkBL.DAL.TLPermissions.tblPermissionsDataTable
+        Dim P As DAL.TLPermissions.tblPermissionsDataTable
         P = Me.GetByObjectID(ObjectID)
-        For Each r As TLFrameworkBL.DAL.TLPermissions.tblPermissionsRow In P.Rows
+        For Each r As DAL.TLPermissions.tblPermissionsRow In P.Rows
             RemovePermissionFromAllGroups(r.Permission_ID)
             Me.DeleteByID(r.Permission_ID)
         Next
@@ -93,27 +93,27 @@ Public Class TBLPermissionsBL
     ''' </summary>
     Private Sub RemovePermissionFromAllGroups(ByVal PermissionID As Long)
         Dim GPBL As TBLGroupPermissionBL = New TBLGroupPermissionBL(Me.SQLTransaction, m_dbtype)
-        Dim GroupPermission As TLFrameworkBL.DAL.TLGroupPermission.tblGroupPermissionDataTable = New TLFrameworkBL.DAL.TLGroupPermission.tblGroupPermissionDataTable
+        Dim GroupPermission As DAL.TLGroupPermission.tblGroupPermissionDataTable = New DAL.TLGroupPermission.tblGroupPermissionDataTable
         GroupPermission = GPBL.GetByPermissionID(PermissionID)
-        For Each r As TLFrameworkBL.DAL.TLGroupPermission.tblGroupPermissionRow In GroupPermission.Rows
+        For Each r As DAL.TLGroupPermission.tblGroupPermissionRow In GroupPermission.Rows
             r.Delete()
         Next
         GPBL.Update(GroupPermission)
     End Sub
 
     Public Sub DeletePermission(ByVal objectID As Long, ByVal actionName As String)
-        Dim P As TLFrameworkBL.DAL.TLPermissions.tblPermissionsDataTable
+        Dim P As DAL.TLPermissions.tblPermissionsDataTable
         P = Me.GetByObjectIDAndActionName(objectID, actionName)
-        For Each r As TLFrameworkBL.DAL.TLPermissions.tblPermissionsRow In P.Rows
+        For Each r As DAL.TLPermissions.tblPermissionsRow In P.Rows
             RemovePermissionFromAllGroups(r.Permission_ID)
             Me.DeleteByID(r.Permission_ID)
         Next
     End Sub
 
     Public Sub DeleteGlobalPermission(ByVal actionName As String)
-        Dim P As TLFrameworkBL.DAL.TLPermissions.tblPermissionsDataTable
+        Dim P As DAL.TLPermissions.tblPermissionsDataTable
         P = Me.GetGlobalPermissionByActionName(actionName)
-        For Each r As TLFrameworkBL.DAL.TLPermissions.tblPermissionsRow In P.Rows
+        For Each r As DAL.TLPermissions.tblPermissionsRow In P.Rows
             Me.DeleteByID(r.Permission_ID)
         Next
     End Sub
@@ -121,10 +121,10 @@ Public Class TBLPermissionsBL
     Public Function GetPermissionID(ByVal objectID As Long, _
                             ByVal actionName As String) As Long
 
-        Dim P As TLFrameworkBL.DAL.TLPermissions.tblPermissionsDataTable
+        Dim P As DAL.TLPermissions.tblPermissionsDataTable
         P = GetByObjectIDAndActionName(objectID, actionName)
         If P.Rows.Count > 0 Then
-            Dim PermissionRow As TLFrameworkBL.DAL.TLPermissions.tblPermissionsRow = P.Rows(0)
+            Dim PermissionRow As DAL.TLPermissions.tblPermissionsRow = P.Rows(0)
             Return PermissionRow.Permission_ID
         Else
             Return Nothing
@@ -132,10 +132,10 @@ Public Class TBLPermissionsBL
     End Function
 
     Public Function GetPermissionName(ByVal PermissionID As Long) As String
-        Dim P As TLFrameworkBL.DAL.TLPermissions.tblPermissionsDataTable
+        Dim P As DAL.TLPermissions.tblPermissionsDataTable
         P = GetByID(PermissionID)
         If P.Count > 0 Then
-            Dim PermissionRow As TLFrameworkBL.DAL.TLPermissions.tblPermissionsRow = P.Rows(0)
+            Dim PermissionRow As DAL.TLPermissions.tblPermissionsRow = P.Rows(0)
             Return PermissionRow.Permission_ActionName
         Else
             Return Nothing
@@ -144,10 +144,10 @@ Public Class TBLPermissionsBL
 
     Public Function GetWorkshopPermissionID(ByVal workshopID As Long, _
                                             ByVal actionName As String) As Long
-        Dim P As TLFrameworkBL.DAL.TLPermissions.tblPermissionsDataTable
+        Dim P As DAL.TLPermissions.tblPermissionsDataTable
         P = GetByWorkshopIDAndActionName(workshopID, actionName)
         If P.Rows.Count > 0 Then
-            Dim PermissionRow As TLFrameworkBL.DAL.TLPermissions.tblPermissionsRow = P.Rows(0)
+            Dim PermissionRow As DAL.TLPermissions.tblPermissionsRow = P.Rows(0)
             Return PermissionRow.Permission_ID
         Else
             Return Nothing
@@ -156,10 +156,10 @@ Public Class TBLPermissionsBL
 
     Public Function GetGlobalPermissionID(ByVal actionName As String) As Long
 
-        Dim P As TLFrameworkBL.DAL.TLPermissions.tblPermissionsDataTable
+        Dim P As DAL.TLPermissions.tblPermissionsDataTable
         P = GetGlobalPermissionByActionName(actionName)
         If P.Rows.Count > 0 Then
-            Dim PermissionRow As TLFrameworkBL.DAL.TLPermissions.tblPermissionsRow = P.Rows(0)
+            Dim PermissionRow As DAL.TLPermissions.tblPermissionsRow = P.Rows(0)
             Return PermissionRow.Permission_ID
         Else
             Return Nothing
@@ -172,9 +172,9 @@ Public Class TBLPermissionsBL
     ''' assignments.
     ''' </summary>
     Public Sub AssignPermissionToGroup(ByVal permissionID As Long, ByVal groupID As Long)
-        Dim TLGroupPermissionTableAdapter As DAL.TLGroupPermissionTableAdapters.tblGroupPermissionTableAdapter = New TLFrameworkBL.DAL.TLGroupPermissionTableAdapters.tblGroupPermissionTableAdapter
+        Dim TLGroupPermissionTableAdapter As DAL.TLGroupPermissionTableAdapters.tblGroupPermissionTableAdapter = New DAL.TLGroupPermissionTableAdapters.tblGroupPermissionTableAdapter
         TLGroupPermissionTableAdapter.SQLTransaction = Me.SQLTransaction
-        Dim GroupPermission As TLFrameworkBL.DAL.TLGroupPermission.tblGroupPermissionDataTable
+        Dim GroupPermission As DAL.TLGroupPermission.tblGroupPermissionDataTable
         GroupPermission = TLGroupPermissionTableAdapter.GetByGroupAndPermission(groupID, permissionID)
         If GroupPermission.Rows.Count = 0 Then
             TLGroupPermissionTableAdapter.Insert(groupID, permissionID)
@@ -193,7 +193,7 @@ Public Class TBLPermissionsBL
     End Sub
 
     Public Sub RemovePermissionFromGroup(ByVal permissionID As Long, ByVal groupID As Long)
-        Dim TLGroupPermissionTableAdapter As DAL.TLGroupPermissionTableAdapters.tblGroupPermissionTableAdapter = New TLFrameworkBL.DAL.TLGroupPermissionTableAdapters.tblGroupPermissionTableAdapter
+        Dim TLGroupPermissionTableAdapter As DAL.TLGroupPermissionTableAdapters.tblGroupPermissionTableAdapter = New DAL.TLGroupPermissionTableAdapters.tblGroupPermissionTableAdapter
         TLGroupPermissionTableAdapter.SQLTransaction = Me.SQLTransaction
 
         TLGroupPermissionTableAdapter.Delete(groupID, permissionID)
@@ -265,15 +265,15 @@ Public Class TBLPermissionsBL
 
 
         Else
-            Dim tblGroupMembershipTableAdapter As TLFrameworkBL.DAL.TLGroupMembershipTableAdapters.tblGroupMembershipTableAdapter = New TLFrameworkBL.DAL.TLGroupMembershipTableAdapters.tblGroupMembershipTableAdapter
-            Dim TLGroupMembership As TLFrameworkBL.DAL.TLGroupMembership.tblGroupMembershipDataTable
+            Dim tblGroupMembershipTableAdapter As DAL.TLGroupMembershipTableAdapters.tblGroupMembershipTableAdapter = New DAL.TLGroupMembershipTableAdapters.tblGroupMembershipTableAdapter
+            Dim TLGroupMembership As DAL.TLGroupMembership.tblGroupMembershipDataTable
             tblGroupMembershipTableAdapter.SQLTransaction = SQLTransaction
             If workshop_ID = Nothing Then
                 TLGroupMembership = tblGroupMembershipTableAdapter.GetGlobalByUserID(user_ID)
             Else
                 TLGroupMembership = tblGroupMembershipTableAdapter.GetByUserIDWorkshopID(user_ID, workshop_ID)
             End If
-            For Each GroupMembership As TLFrameworkBL.DAL.TLGroupMembership.tblGroupMembershipRow In TLGroupMembership.Rows
+            For Each GroupMembership As DAL.TLGroupMembership.tblGroupMembershipRow In TLGroupMembership.Rows
                 If CheckGroupPermission(permissionID, GroupMembership.Group_ID) Then
                     Return True
                 End If
@@ -321,7 +321,7 @@ Public Class TBLPermissionsBL
         'if permission is inheriting from parent then check parent
         Dim b As TBLFoldersBL = New TBLFoldersBL(SQLTransaction, m_dbtype)
         If b.IsFolderInheritsPermissions(folderID) Then
-            Dim pF As TLFrameworkBL.DAL.TLFolders.tblFoldersRow = b.GetParentFolder(folderID)
+            Dim pF As DAL.TLFolders.tblFoldersRow = b.GetParentFolder(folderID)
             If pF IsNot Nothing Then
                 If pF.IsFolder_Parent_IDNull = True Then
                     Return False
@@ -352,7 +352,7 @@ Public Class TBLPermissionsBL
         'if permission is inheriting from parent then check parent
         Dim b As TBLFoldersBL = New TBLFoldersBL(SQLTransaction, m_dbtype)
         If b.IsFolderInheritsPermissions(folderID) Then
-            Dim pF As TLFrameworkBL.DAL.TLFolders.tblFoldersRow = b.GetParentFolder(folderID)
+            Dim pF As DAL.TLFolders.tblFoldersRow = b.GetParentFolder(folderID)
             If pF IsNot Nothing Then
                 If pF.IsFolder_Parent_IDNull = True Then
                     Return False
@@ -388,7 +388,7 @@ Public Class TBLPermissionsBL
         'if permission is inheriting from parent then check parent
         Dim b As TBLCategoryBL = New TBLCategoryBL(SQLTransaction, m_dbtype)
         If b.IsCategoryInheritsPermissions(CategoryID) Then
-            Dim pF As TLFrameworkBL.DAL.TLCategory.tblCategoryRow = b.GetParentCategory(CategoryID)
+            Dim pF As DAL.TLCategory.tblCategoryRow = b.GetParentCategory(CategoryID)
             If pF IsNot Nothing Then
                 If pF.IsParent_Category_IDNull = False Then
                     Return CheckUserPermissionOnCategory(pF.Parent_Category_ID, _
@@ -419,7 +419,7 @@ Public Class TBLPermissionsBL
         'if permission is inheriting from parent then check parent
         Dim b As TBLCategoryBL = New TBLCategoryBL(SQLTransaction, m_dbtype)
         If b.IsCategoryInheritsPermissions(CategoryID) Then
-            Dim pF As TLFrameworkBL.DAL.TLCategory.tblCategoryRow = b.GetParentCategory(CategoryID)
+            Dim pF As DAL.TLCategory.tblCategoryRow = b.GetParentCategory(CategoryID)
             If pF IsNot Nothing Then
                 If pF.IsParent_Category_IDNull = False Then
                     Return CheckGroupPermissionOnCategory(pF.Parent_Category_ID, _

@@ -11,7 +11,7 @@ Namespace BLL
         Inherits TLReportsTableAdapters.tblReportsTableAdapter
 
 
-        Public Sub New(ByVal tran As OleDb.OleDbTransaction, ByVal dbtype As Enumerations.TLDBTYPE)
+        Public Sub New(ByVal tran As OleDb.OleDbTransaction, ByVal dbtype As TLDBUtils.Enumerations.TLDBTYPE)
             m_dbtype = dbtype
             SQLTransaction = tran
         End Sub

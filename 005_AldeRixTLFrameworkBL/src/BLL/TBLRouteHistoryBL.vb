@@ -24,7 +24,7 @@ Namespace BLL
         Private rhDT As TLRouteHistory.tblRouteHistoryDataTable
         Private isRHT As Boolean = False
 
-        Public Sub New(ByVal tran As OleDb.OleDbTransaction, ByVal dbtype As Enumerations.TLDBTYPE)
+        Public Sub New(ByVal tran As OleDb.OleDbTransaction, ByVal dbtype As TLDBUtils.Enumerations.TLDBTYPE)
             m_dbtype = dbtype
             SQLTransaction = tran
         End Sub
@@ -65,7 +65,7 @@ Namespace BLL
             rhDT.Rows.Add(rhRow)
 
             Dim tblAUD As New TBLAuditEventsBL(SQLTransaction, m_dbtype)
-            tblAUD.AddAuditEvent("ContainerID=" & containerID, "Container routing", TLFrameworkBL.Enumerations.AuditEventType.InformationEvent, id, routeDescription)
+            tblAUD.AddAuditEvent("ContainerID=" & containerID, "Container routing", Enumerations.AuditEventType.InformationEvent, id, routeDescription)
 
         End Sub
         Public Sub DeleteHistoryByContainer(ByVal ContainerID As Long)

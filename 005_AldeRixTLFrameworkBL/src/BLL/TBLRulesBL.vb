@@ -6,7 +6,7 @@ Namespace BLL
         Inherits TLRulesTableAdapters.tblRulesTableAdapter
 
 
-        Public Sub New(ByVal tran As OleDb.OleDbTransaction, ByVal dbtype As Enumerations.TLDBTYPE)
+        Public Sub New(ByVal tran As OleDb.OleDbTransaction, ByVal dbtype As TLDBUtils.Enumerations.TLDBTYPE)
             m_dbtype = dbtype
             SQLTransaction = tran
         End Sub

@@ -13,7 +13,7 @@ Namespace BLL
 Public Class TBLStatusReportBL
     Inherits tblStatusReportTableAdapter
 
-    Public Sub New(ByVal tran As OleDbTransaction, ByVal dbtype As Enumerations.TLDBTYPE)
+    Public Sub New(ByVal tran As OleDbTransaction, ByVal dbtype As TLDBUtils.Enumerations.TLDBTYPE)
         MyBase.New()
         m_dbtype = dbtype
         MyBase.SQLTransaction = tran

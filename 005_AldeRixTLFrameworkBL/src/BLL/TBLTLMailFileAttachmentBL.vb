@@ -10,7 +10,7 @@ Namespace BLL
 ''' </summary>
 Public Class TBLTLMailFileAttachmentBL
     Inherits tblMailFileAttachmentTableAdapter
-    Public Sub New(ByVal tran As OleDbTransaction, ByVal dbtype As Enumerations.TLDBTYPE)
+    Public Sub New(ByVal tran As OleDbTransaction, ByVal dbtype As TLDBUtils.Enumerations.TLDBTYPE)
         MyBase.New()
         m_dbtype = dbtype
         SQLTransaction = tran

@@ -3,7 +3,7 @@ Namespace BLL
 ''' Records, per user, workshop and object, which profile is selected.
 ''' </summary>
 Public Class TBLUserProfileSelectionBL
-    Inherits TLFrameworkBL.DAL.TLUserProfileSelectedTableAdapters.tblUserProfileSelectionTableAdapter
+    Inherits DAL.TLUserProfileSelectedTableAdapters.tblUserProfileSelectionTableAdapter
 
 #Region " Constructor "
     Public Sub New(ByVal tran As System.Data.OleDb.OleDbTransaction, ByVal dbtype As TLDBUtils.Enumerations.TLDBTYPE)

@@ -8,7 +8,7 @@ Namespace BLL
 ''' </summary>
 <DataObject> _
 Public Class TBLUserProfilesBL
-    Inherits TLFrameworkBL.DAL.TLUserProfilesTableAdapters.tblUserProfilesTableAdapter
+    Inherits DAL.TLUserProfilesTableAdapters.tblUserProfilesTableAdapter
 
 #Region " Constructor "
     ''' <summary>

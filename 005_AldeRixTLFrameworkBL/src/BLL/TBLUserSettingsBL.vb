@@ -38,7 +38,7 @@ Public Class TBLUserSettingsBL
 	Public Const PASSWORD_EXPIRE_DAYS As Integer = 180
 	Public Const PASSWORD_EXPIRE_REMINDER_DAYS As Integer = 10
 
-	Public Sub New(ByVal tran As OleDbTransaction, ByVal dbtype As Enumerations.TLDBTYPE)
+	Public Sub New(ByVal tran As OleDbTransaction, ByVal dbtype As TLDBUtils.Enumerations.TLDBTYPE)
 
 		MyBase.m_dbtype = dbtype
 		MyBase.SQLTransaction = tran

@@ -12,7 +12,7 @@ Namespace BLL
     Public Class TBLStageActionsBL
         Inherits TLStageActionsTableAdapters.tblStageActionsTableAdapter
 
-        Public Sub New(ByVal tran As OleDb.OleDbTransaction, ByVal dbtype As Enumerations.TLDBTYPE)
+        Public Sub New(ByVal tran As OleDb.OleDbTransaction, ByVal dbtype As TLDBUtils.Enumerations.TLDBTYPE)
             m_dbtype = dbtype
             SQLTransaction = tran
         End Sub

@@ -42,7 +42,7 @@ Namespace BLL
             Return StageType
         End Function
 
-        Public Sub New(ByVal tran As OleDb.OleDbTransaction, ByVal dbtype As Enumerations.TLDBTYPE)
+        Public Sub New(ByVal tran As OleDb.OleDbTransaction, ByVal dbtype As TLDBUtils.Enumerations.TLDBTYPE)
             m_dbtype = dbtype
             SQLTransaction = tran
         End Sub

@@ -9,7 +9,7 @@ Namespace BLL
     Public Class TBLUserPrefBL
         Inherits TLUserPrefTableAdapters.tblUserPrefTableAdapter
 
-        Public Sub New(ByVal tran As OleDb.OleDbTransaction, ByVal dbtype As Enumerations.TLDBTYPE)
+        Public Sub New(ByVal tran As OleDb.OleDbTransaction, ByVal dbtype As TLDBUtils.Enumerations.TLDBTYPE)
             m_dbtype = dbtype
             SQLTransaction = tran
         End Sub

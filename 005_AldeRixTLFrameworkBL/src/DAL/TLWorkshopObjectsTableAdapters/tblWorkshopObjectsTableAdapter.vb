@@ -24,7 +24,7 @@ Public Class tblWorkshopObjectsTableAdapter
     ''' Read only by the SQLTransaction setter, to decide whether the SQL goes to
     ''' DALUtils.PrepareSQLForFirebird.
     ''' </summary>
-    Protected m_dbtype As Enumerations.TLDBTYPE
+    Protected m_dbtype As TLDBUtils.Enumerations.TLDBTYPE
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
    Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
@@ -623,7 +623,7 @@ Public Class tblWorkshopObjectsTableAdapter
                     Me.InitAdapter()
                     ' m_dbtype is read only here. Reading CommandCollection for this call builds
                     ' the select commands first, so the helper receives all nine.
-                    If m_dbtype = Enumerations.TLDBTYPE.FIREBIRD Then DALUtils.PrepareSQLForFirebird(_adapter, CommandCollection)
+                    If m_dbtype = TLDBUtils.Enumerations.TLDBTYPE.FIREBIRD Then DALUtils.PrepareSQLForFirebird(_adapter, CommandCollection)
                 End If
                 ' This has to run before the loop below. The Connection setter reads
                 ' CommandCollection, which builds the select commands while the field is still
