@@ -261,9 +261,9 @@ Public Class TLTableJoinerList
             Case TLContainerUserType.__STAGE_OWNER
                 Return "Stage_Owner_User_ID"
             Case TLContainerUserType.__REQUESTOR
-                Return "Owner_User_ID"
-            Case TLContainerUserType.__USER
                 Return "User_ID"
+            Case TLContainerUserType.__USER
+                Return "Owner_User_ID"
             Case Else
                 Return ""
         End Select
@@ -275,11 +275,11 @@ Public Class TLTableJoinerList
     Private Function GetRealDateField(dt As TLContainerDateType) As String
         Select Case dt
             Case TLContainerDateType.__DUE_DATE
-                Return "EndDate"
+                Return "DueDate"
             Case TLContainerDateType.__START_DATE
                 Return "StartDate"
             Case TLContainerDateType.__COMPLETE_DATE
-                Return "DueDate"
+                Return "EndDate"
             Case TLContainerDateType.__VIEWED_DATE
                 Return "ViewedDate"
             Case TLContainerDateType.__ASSIGNED_DATE
@@ -340,7 +340,7 @@ Public Class TLTableJoinerList
                             ' The parts are not zero-padded and seconds are dropped, so 09:07 is
                             ' written as 9:7.
                             vals.Add(String.Format("{0}-{1}-{2} {3}:{4}", df.DateStart.Year, df.DateStart.Month,                                                                               df.DateStart.Day, df.DateStart.Hour, df.DateStart.Minute))
-                            vals.Add(String.Format("{0}-{1}-{2}  {3}:{4}", df.DateEnd.Year, df.DateEnd.Month,                                                                          df.DateEnd.Day, df.DateStart.Hour, df.DateStart.Minute))
+                            vals.Add(String.Format("{0}-{1}-{2}  {3}:{4}", df.DateEnd.Year, df.DateEnd.Month,                                                                          df.DateEnd.Day, df.DateEnd.Hour, df.DateEnd.Minute))
                             tabledef.AddCondition(GetRealDateField(df.DateField), TLCondition.__BETWEEN, vals)
                         End If
                     Next
