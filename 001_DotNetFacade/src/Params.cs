@@ -1,5 +1,6 @@
 using System.Collections.Generic;
 using TLPluginUtils;
+using Enumerations = TLPluginUtils.Enumerations;
 
 
 namespace DotNetFacade {

@@ -95,9 +95,8 @@ namespace DotNetFacade {
         }
 
         public string SubDomain {
-            // This calls GetPluginName, so SubDomain returns the same value as PluginName. It is
-            // cached in its own field.
-            get { return _subDomain ?? (_subDomain = _soapClient.GetPluginName(_apiKey)); }
+            // Cached in its own field.
+            get { return _subDomain ?? (_subDomain = _soapClient.GetSubDomain(_apiKey)); }
         }
 
         /// <summary>
@@ -401,8 +400,8 @@ namespace DotNetFacade {
         }
 
         public IList<THUserData> GetSpaceUsers(string keyField) {
-            // Only the key field is passed, without the API key.
-            return _soapClient.GetSpaceUsers(keyField);
+            // The service takes the API key and answers with the users of the current space.
+            return _soapClient.GetSpaceUsers(_apiKey);
         }
 
         public IList<long> GetPrivilegeIds(long userId){
@@ -421,7 +420,7 @@ namespace DotNetFacade {
             var woo = new WSPermissionData {
                 Key = _apiKey,
                 PermissionName = PermissionName,
-                PermissionType = WSPermissionType.Plugin
+                PermissionType = WSPermissionType.wsvPlugin
 
             }; 
             return _soapClient.GetPermissionID(woo);
@@ -570,26 +569,25 @@ namespace DotNetFacade {
 
             var tlCondList = new TLTableConditionList();
 
-            // Writes index 0 of ConditionSort, so that array must already exist in a new
-            // TLTableConditionList.
+            // The sort is sent as a one-entry ConditionSort array.
             if (getParams.Sort != null)
-                tlCondList.ConditionSort[0] = new TLConditionSort {
+                tlCondList.ConditionSort = new[] { new TLConditionSort {
                     Column = getParams.Sort.Column,
                                                                       Descent = getParams.Sort.Descent
-                };
+                } };
 
             if(getParams.Filters.Count > 0){
                 tlCondList.ConditionList = new TLJoinerCondition[getParams.Filters.Count];
                 for (int i = 0; i < getParams.Filters.Count; i++) {
                     tlCondList.ConditionList[i] = new TLJoinerCondition {
-                        Braket = getParams.Filters[i].Braket,
+                        Braket = (TLBraketType)getParams.Filters[i].Braket,
                         CoalesceValue = getParams.Filters[i].CoalesceValue,
                         column = getParams.Filters[i].column,
                         Comment = getParams.Filters[i].Comment,
-                        condType = getParams.Filters[i].condType,
+                        condType = (TLCondType)getParams.Filters[i].condType,
                         Core = getParams.Filters[i].Core,
-                        LinkType = getParams.Filters[i].LinkType,
-                        SQLCondition = getParams.Filters[i].SQLCondition,
+                        LinkType = (TLLinkType)getParams.Filters[i].LinkType,
+                        SQLCondition = (TLCondition)getParams.Filters[i].SQLCondition,
                         SQLParameters = ConvertList(getParams.Filters[i].SQLParameters)
                     };
                 }
@@ -604,7 +602,7 @@ namespace DotNetFacade {
                 for(int j=0; j < getParams.KernelFilter.DateFilters.Count; j++){
                     tlCondList.KernelFilter.DateFilters[j] = new TLKernelDateFilter {
                         DateEnd = getParams.KernelFilter.DateFilters[j].DateEnd,
-                        DateField = getParams.KernelFilter.DateFilters[j].DateField,
+                        DateField = (TLContainerDateType)getParams.KernelFilter.DateFilters[j].DateField,
                         DateStart = getParams.KernelFilter.DateFilters[j].DateStart
                     };
                 }
@@ -615,17 +613,15 @@ namespace DotNetFacade {
                 for (int j = 0; j < getParams.KernelFilter.UserFilters.Count; j++) {
                     tlCondList.KernelFilter.UserFilters[j] = new TLKernelUserFilter {
                         UserID = getParams.KernelFilter.UserFilters[j].UserID,
-                        UserType = getParams.KernelFilter.UserFilters[j].UserType
+                        UserType = (TLContainerUserType)getParams.KernelFilter.UserFilters[j].UserType
                     };
                 }
             }
 
             tlCondList.KernelFilter.FirstCount = getParams.KernelFilter.FirstCount;
-            tlCondList.KernelFilter.Status = getParams.KernelFilter.Status;
+            tlCondList.KernelFilter.Status = (TLContainerStatus)getParams.KernelFilter.Status;
             
-            // This assigns the property to itself and has no effect, so sensitive columns are not
-            // sent to the service.
-            getParams.KernelFilter.SensitiveColumns = getParams.KernelFilter.SensitiveColumns;
+            tlCondList.KernelFilter.SensitiveColumns = getParams.KernelFilter.SensitiveColumns;
             return tlCondList;
         }
 

@@ -7,6 +7,9 @@ using AldeRix.TLUpgradeManager;
 using TLPluginUtils;
 using AldeRix.TLFrameworkBL;
 using PluginWebService.PluginService;
+using TLKernelDataFilter = TLPluginUtils.TLKernelDataFilter;
+using TLTableConditionList = TLPluginUtils.TLTableConditionList;
+using TLConditionSort = TLPluginUtils.TLConditionSort;
 
 namespace DotNetFacade
 {

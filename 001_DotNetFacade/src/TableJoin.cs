@@ -1,5 +1,4 @@
 using System.Collections.Generic;
-using PluginWebService.PluginService;
 using TLPluginUtils;
 using TLPluginUtils.Enumerations;
 
@@ -50,7 +49,7 @@ namespace DotNetFacade
         /// Appends to this join's conditions; the place defaults to the first TLCondType value.
         /// Parameters and coalesce value are passed through unchanged to the host.
         /// </summary>
-        public void AddCondition(string columnName, TLCondition condition, ArrayOfString parameters, string CoalesceValue, TLCondType condPlace = default(TLCondType))
+        public void AddCondition(string columnName, TLCondition condition, PluginWebService.PluginService.ArrayOfString parameters, string CoalesceValue, TLCondType condPlace = default(TLCondType))
         {
             Conditions.Add(new TLJoinerCondition
             {
