@@ -190,8 +190,8 @@ namespace PluginServiceStub
             else if (kf.Status != 0) sb.Append(" AND " + c + ".Status = " + P(cmd, kf.Status));
             foreach (var u in kf.Users)
             {
-                // TLContainerUserType: Requester, Owner, StageOwner, LastOwner.
-                string col = new[] { null, "Owner_User_ID", "User_ID", "Stage_Owner_User_ID", "Last_Owner_User_ID" }[u.Item1];
+                // TLContainerUserType: Requester (who made the container), Owner, StageOwner, LastOwner.
+                string col = new[] { null, "User_ID", "Owner_User_ID", "Stage_Owner_User_ID", "Last_Owner_User_ID" }[u.Item1];
                 sb.Append(col == null ? " AND 0 = 1" : " AND " + c + "." + col + " = " + P(cmd, u.Item2));
             }
             foreach (var df in kf.Dates)
@@ -390,7 +390,7 @@ namespace PluginServiceStub
                  h != null && h.StartDate.Year > 1 ? h.StartDate : DateTime.Now, h != null && h.DueDate.Year > 1 ? (object)h.DueDate : DBNull.Value,
                  DateTime.Now, h != null && h.FirmTargetDate, h == null ? 0 : (int)h.Recurring);
             Exec("INSERT INTO tblContainers VALUES (?, ?, ?, ?, 1, ?, NULL, NULL, NULL, ?, ?, ?)", cid, publicName,
-                 h != null && h.OwnerID > 0 ? h.OwnerID : page.UserId, page.SpaceId, page.UserId, did,
+                 page.UserId, page.SpaceId, h != null && h.OwnerID > 0 ? h.OwnerID : page.UserId, did,
                  h != null && h.PriorityID > 0 ? (object)h.PriorityID : DBNull.Value, h == null ? null : h.Comments);
             Exec("INSERT INTO tblAttachments VALUES (?, 1, ?, ?, 1, ?, NULL)", aid, id, cid, ObjectTable(t));
         }

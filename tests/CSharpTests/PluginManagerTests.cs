@@ -257,6 +257,26 @@ namespace CSharpTests
         }
 
         [Fact]
+        public void KernelFilterNarrowsByTheContainersOwner()
+        {
+            var counts = site.Run("ann-sales", pm =>
+            {
+                var row = pm.GetTableSchema("Items").NewRow();
+                row["Title"] = "Assigned to Bob";
+                var save = new SaveParams { TableName = "Items", ContainerData = new ContainerData { OwnerID = 2, VisibilityType = TLContainerVisibility.cvProtected } };
+                save.AddRecord(row, "Item_ID", SaveType.Insert, 0, "Assigned to Bob");
+                long id = pm.SaveRecords(save).RecordIds[0];
+                return new[] { 2L, 1L }.Select(owner =>
+                {
+                    var get = new GetParams { TableName = "Items", KeyField = "Item_ID", RecordId = id };
+                    get.KernelFilter.AddUserFilter(owner);
+                    return pm.GetRecords(get).Rows.Count;
+                }).ToArray();
+            });
+            Assert.Equal(new[] { 1, 0 }, counts);
+        }
+
+        [Fact]
         public void GetRecordsOfATableShowsOnlyWhatTheUserMaySee()
         {
             site.Run("ann-sales", pm => AddItem(pm, "Sales only", 1));
