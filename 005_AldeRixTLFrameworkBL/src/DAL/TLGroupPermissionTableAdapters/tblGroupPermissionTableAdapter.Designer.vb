@@ -173,6 +173,25 @@ Namespace DAL.TLGroupPermissionTableAdapters
             Return Me.Adapter.Update(dataTable)
         End Function
         
+        Public Overloads Overridable Function Delete(ByVal Original_Group_ID As Long, ByVal Original_Permission_ID As Long) As Integer
+            Me.Adapter.DeleteCommand.Parameters(0).Value = CType(Original_Group_ID,Long)
+            Me.Adapter.DeleteCommand.Parameters(1).Value = CType(Original_Permission_ID,Long)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.DeleteCommand.Connection.State
+            If ((Me.Adapter.DeleteCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                Me.Adapter.DeleteCommand.Connection.Open
+            End If
+            Dim returnValue As Integer
+            Try 
+                returnValue = Me.Adapter.DeleteCommand.ExecuteNonQuery
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.DeleteCommand.Connection.Close
+                End If
+            End Try
+            Return returnValue
+        End Function
+        
         Public Overloads Overridable Function Insert(ByVal Group_ID As Long, ByVal Permission_ID As Long) As Integer
             Me.Adapter.InsertCommand.Parameters(0).Value = CType(Group_ID,Long)
             Me.Adapter.InsertCommand.Parameters(1).Value = CType(Permission_ID,Long)
