@@ -68,4 +68,5 @@ End Class
 ''' </summary>
 <Serializable> Public Class ContainerData
     Public Property Sensitive As Defines.TLSensitiveType
+    Public Property FolderID As Long
 End Class

@@ -1911,7 +1911,7 @@ Namespace PluginKit
                 If RecordID > 0 Then
                     cnt.DeleteAttachment(docID, RecordID, TableName)
                 End If
-                cid = cnt.CreateNewContainer(Me.PluginDef.PluginName, recordDesc, .UserID, .WorkshopID, cntData, 0)
+                cid = cnt.CreateNewContainer(Me.PluginDef.PluginName, recordDesc, .UserID, .WorkshopID, cntData.FolderID, 0)
 
                 att = New TBLAttachmentsBL(tr, .tlconn.DatabaseServerType)
                 att.AddAttachment(RecordID, docID, cid, True, recordDesc, Me.PluginDef.PluginName, True, TableName.ToUpper, False, True, 0)
