@@ -473,7 +473,8 @@ Partial Public Class TLFrameWorkBL
     End Function
 
     ''' <summary>
-    ''' Queues strAction as a push message for each device of the container's owner. Nothing is
+    ''' Queues strAction as a push message for the devices of the container's owner, at most four
+    ''' (sentCount counts them across all devices). Nothing is
     ''' queued for a zero attachment ID, a blank action, a container with no owner, or when the
     ''' current user is the owner.
     ''' </summary>
@@ -512,7 +513,6 @@ Partial Public Class TLFrameWorkBL
         dtDevices = devicesBL.GetByUserID(ownerID)
         If dtDevices.Count > 0 Then
             For Each device As DAL.TLUserDevices.tblUserDevicesRow In dtDevices
-                sentCount = 0
                 ' Devices with an empty or null ID are skipped.
                 If Not String.IsNullOrEmpty(device.deviceId) Then
                     cmd = signup.tlconn.Connection.CreateCommand()
