@@ -2,11 +2,9 @@ Imports System.Runtime.CompilerServices
 
 ''' <summary>Helpers for OleDb commands whose parameters are reused from call to call.</summary>
 Public Module Functions
-    ''' <summary>Sets every parameter of a reused command back to DBNull after it has run.</summary>
+    ''' <summary>Removes the parameters of a reused command after it has run, so its next text starts with none.</summary>
     <Extension()>
     Public Sub Override_And_Clear_Parameters(ByVal cmd As OleDbCommand)
-        For Each p As OleDbParameter In cmd.Parameters
-            p.Value = DBNull.Value
-        Next
+        cmd.Parameters.Clear()
     End Sub
 End Module
