@@ -51,18 +51,11 @@ Public Class SignupTests
     End Function
 
     <Fact>
-    Public Sub TrialWithoutStartDateNeverExpires()
+    Public Sub TrialRules()
+        ' No start date never expires; no days lasts the default period; -1 is unlimited.
         Assert.False(TrialExpired(Nothing, 5))
-    End Sub
-
-    <Fact>
-    Public Sub TrialWithoutDaysLastsTheDefaultPeriod()
         Assert.False(TrialExpired(Date.Now.AddDays(-SignupFramework.TRIAL_PERIOD_DAYS), Nothing))
         Assert.True(TrialExpired(Date.Now.AddDays(-SignupFramework.TRIAL_PERIOD_DAYS - 1), Nothing))
-    End Sub
-
-    <Fact>
-    Public Sub TrialOfMinusOneDaysIsUnlimitedAndOtherDaysExpire()
         Assert.False(TrialExpired(Date.Now.AddYears(-10), -1))
         Assert.False(TrialExpired(Date.Now.AddDays(-3), 3))
         Assert.True(TrialExpired(Date.Now.AddDays(-4), 3))
