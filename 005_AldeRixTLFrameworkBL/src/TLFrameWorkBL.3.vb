@@ -88,11 +88,10 @@ Partial Public Class TLFrameWorkBL
                             xret = String.Format(" in ('{0}'", EscapeLiteral(Pars(0)))
                         End If
 
+                    ElseIf bWithValue Then
+                        xret = String.Format("{0}, '{1}'", xret, EscapeLiteral(Pars(i)))
                     Else
                         xret = String.Format("{0}, :par" & (m_parNumber + i), xret)
-                        If bWithValue Then
-                            xret = String.Format("{0}, '{1}'", xret, EscapeLiteral(Pars(i)))
-                        End If
                     End If
                     If i = Pars.Count - 1 Then
                         xret = xret & ")"
