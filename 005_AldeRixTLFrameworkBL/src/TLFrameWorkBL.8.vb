@@ -499,6 +499,8 @@ Partial Public Class TLFrameWorkBL
         signup.tlconn.Connect()
         pushQueueBL = New TLSignupFrameworkBL.BLL.TLSPushQueueBL(signup.tlconn.GetTransaction().Transaction, SecureConfig.SettingAsDbType("DbTypeSignup"))
         tlconn.Connect()
+        ' Every exit goes through Finally, whose Disconnect commits the queued pushes.
+        Try
         ownerID = 0
         containerID = GetContainerIDByAttachmentID(AttachmentID)
         containersBL = New BLL.TBLContainersBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
@@ -532,6 +534,10 @@ Partial Public Class TLFrameWorkBL
                 End If
             Next
         End If
+        Finally
+            tlconn.Disconnect()
+            signup.tlconn.Disconnect()
+        End Try
     End Sub
 
 End Class
