@@ -192,25 +192,23 @@ Namespace BLL
 
         Public Function IsFirstStage(ByVal Stage_ID As Long) As Boolean
             Dim lcbl As New TBLLifecyclesBL(SQLTransaction, m_dbtype)
-            Dim dt As TLStages.tblStagesDataTable = GetByID(Stage_ID)
+            Dim dt As TLStages.tblStagesDataTable = GetByLifecycleID(GetLifecycleIDByStageID(Stage_ID))
 
             If dt.Rows.Count = 0 Then
                 Return False
             End If
-            dt.Select("", "Stage_Sequence_Number")
-            Dim row As TLStages.tblStagesRow = CType(dt.Rows(0), TLStages.tblStagesRow)
+            Dim row As TLStages.tblStagesRow = CType(dt.Select("", "Stage_Sequence_Number")(0), TLStages.tblStagesRow)
             Return row.Stage_ID = Stage_ID
 
         End Function
 
         Public Function IsLastStage(ByVal Stage_ID As Long) As Boolean
             Dim lcbl As New TBLLifecyclesBL(SQLTransaction, m_dbtype)
-            Dim dt As TLStages.tblStagesDataTable = GetByID(Stage_ID)
+            Dim dt As TLStages.tblStagesDataTable = GetByLifecycleID(GetLifecycleIDByStageID(Stage_ID))
             If dt.Rows.Count = 0 Then
                 Return False
             End If
-            dt.Select("", "Stage_Sequence_Number desc")
-            Dim row As TLStages.tblStagesRow = CType(dt.Rows(0), TLStages.tblStagesRow)
+            Dim row As TLStages.tblStagesRow = CType(dt.Select("", "Stage_Sequence_Number desc")(0), TLStages.tblStagesRow)
             Return row.Stage_ID = Stage_ID
         End Function
 

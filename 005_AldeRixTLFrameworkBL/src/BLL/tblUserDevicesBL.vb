@@ -24,17 +24,12 @@ Namespace BLL
         End Sub
 
         Public Sub DeleteUserDeviceByUserID(ByVal User_ID As Long)
-            Dim iCount As Integer
             Dim DT As TLUserDevices.tblUserDevicesDataTable = GetByUserID(User_ID)
             If DT.Rows.Count > 0 Then
-                Dim drow As TLUserDevices.tblUserDevicesRow
-                Do
-                    iCount = DT.Rows.Count
-                    drow = CType(DT.Rows(0), TLUserDevices.tblUserDevicesRow)
+                For Each drow As TLUserDevices.tblUserDevicesRow In DT.Rows
                     drow.Delete()
-                    Update(DT)
-                    If iCount = DT.Rows.Count Then Exit Do
-                Loop While DT.Rows.Count > 0
+                Next
+                Update(DT)
             End If
         End Sub
 
