@@ -33,6 +33,16 @@ Public Class FrameworkLogicTests
     End Sub
 
     <Fact>
+    Public Sub PluginAuthorizationAllowsListedTablesAndFieldsOnly()
+        Dim fw As New TLFrameWorkBL("", TLDBTYPE.SQLSERVER, 1, 7)
+        Assert.True(fw.IsTableAllowed(" TBLUSERS "))
+        Assert.True(fw.IsFieldAllowed("tblUsers", " user_email "))
+        Assert.False(fw.IsFieldAllowed("tblUsers", "User_Password"))
+        Assert.False(fw.IsTableAllowed("tblMail"))
+        Assert.False(fw.IsFieldAllowed("tblMail", "User_Email"))
+    End Sub
+
+    <Fact>
     Public Sub SelectedContactFlagsItsAddress()
         Dim contact As New MailSelectedContact()
         Assert.False(contact.EMailValid)
