@@ -604,6 +604,7 @@ Partial Public Class TLFrameWorkBL
             Next
             If Not FirstTable Then Result.Append(")")
         Next
+        FirstCondition = True
         For Each tlJ In sqlTableDefJoinerArray.Items
 
             'Add OrderBy statement
@@ -614,10 +615,12 @@ Partial Public Class TLFrameWorkBL
                 Alias_Renamed = tlJ.tablealias
                 If Alias_Renamed.Trim = "" Then Alias_Renamed = tableName
 
-                Result.Append(" Order by ")
-                ' Sort columns are upper-cased and double-quoted under the joiner's alias, and are
-                ' ascending unless Descent is set.
+                ' One Order by holds the sort columns of every joiner, in joiner order, separated
+                ' by commas. They are upper-cased and double-quoted under the joiner's alias, and
+                ' are ascending unless Descent is set.
                 For Each tlconditem6 As TLConditionSort In tlJ.ConditionSort
+                    Result.Append(If(FirstCondition, " Order by ", ", "))
+                    FirstCondition = False
                     Result.AppendFormat("{0}.""{1}"" ", Alias_Renamed, tlconditem6.Column.ToUpper)
                     If tlconditem6.Descent Then Result.AppendFormat(" desc ")
                 Next

@@ -77,15 +77,16 @@ Partial Public Class TLFrameWorkBL
                     ' form uses the value as given, so the caller supplies any wildcards.
                     xret = String.Format("like '%{0}%' ", EscapeLiteral(Pars(0)))
                 End If
-            Case TLPluginUtils.Enumerations.TLCondition.InList
+            Case TLPluginUtils.Enumerations.TLCondition.InList, TLPluginUtils.Enumerations.TLCondition.CondOut
                 ' At least one value is required, and each value gets its own consecutive
-                ' placeholder.
+                ' placeholder. CondOut writes the same list after not in.
                 If Not (Pars.Count >= 1) Then Throw New Exceptions.EParamsNotFound("Parameter(s) for 'in' condition not found")
+                Dim inWord As String = If(_sqlcondition = TLPluginUtils.Enumerations.TLCondition.CondOut, " not in (", " in (")
                 For i As Integer = 0 To Pars.Count - 1
                     If i = 0 Then
-                        xret = " in (:par" & (m_parNumber + i)
+                        xret = inWord & ":par" & (m_parNumber + i)
                         If bWithValue Then
-                            xret = String.Format(" in ('{0}'", EscapeLiteral(Pars(0)))
+                            xret = String.Format("{0}'{1}'", inWord, EscapeLiteral(Pars(0)))
                         End If
 
                     ElseIf bWithValue Then
@@ -468,9 +469,13 @@ Partial Public Class TLFrameWorkBL
     End Sub
     Public Function CreateNewContainer(ByVal _Name As String, ByVal _decsription As String, ByVal _Category_id As Long, ByVal _Container_tender As Short, Optional ByVal notifyOwnerUser As Boolean = True, Optional ByVal TimeZoneOffset As Integer = 0) As Long
         tlconn.Connect()
-        Dim tlContainers As New BLL.TBLContainersBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
-        ' The new container is owned by the current user and placed in the current workshop.
-        Return tlContainers.CreateNewContainer(_Name, _decsription, m_UserID, m_WorkshopID, _Category_id, _Container_tender, 0, 0, 0, 0, 0, 0, 0, notifyOwnerUser, TimeZoneOffset)
+        Try
+            Dim tlContainers As New BLL.TBLContainersBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
+            ' The new container is owned by the current user and placed in the current workshop.
+            Return tlContainers.CreateNewContainer(_Name, _decsription, m_UserID, m_WorkshopID, _Category_id, _Container_tender, 0, 0, 0, 0, 0, 0, 0, notifyOwnerUser, TimeZoneOffset)
+        Finally
+            tlconn.Disconnect()
+        End Try
     End Function
     Public Function GetObjectIDByName(ByVal ObjectName As String) As Long
         Dim flag As Boolean = TryToConnect()

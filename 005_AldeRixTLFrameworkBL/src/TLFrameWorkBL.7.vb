@@ -301,7 +301,7 @@ Partial Public Class TLFrameWorkBL
                 ' The external workflow path is taken only for Done on an active step that has a
                 ' work item id. Everything else falls through to a plain SetStatus, which carries
                 ' newPRID.
-                If NewStatus = TLPluginUtils.Enumerations.Defines.TLContainerStatus.Done And (Not ContainerR2.Isnist_stepNull AndAlso ContainerR2.pelsalio_step = BLL.TBLContainersBL.PELSALIOStep.nsOpStart) And Not ContainerR2.Isnist_work_item_idNull Then
+                If NewStatus = TLPluginUtils.Enumerations.Defines.TLContainerStatus.Done And (Not ContainerR2.Isnist_stepNull AndAlso ContainerR2.pelsalio_step = BLL.TBLContainersBL.PELSALIOStep.nsContainerUpdated) And Not ContainerR2.Isnist_work_item_idNull Then
                     Dim PelsaLioType As BLL.TLPelsalioType = ContainerBl.GetPelsalioType(ContainerID)
                     Dim NextOPID As Long = 0
                     If PelsaLioType = BLL.TLPelsalioType.ntRole Then

@@ -281,7 +281,8 @@ Partial Public Class TLFrameWorkBL
                 g.PluginGroup_Order = 0
                 g.PluginGroup_Workshop_ID = workshopID
                 gt.Rows.Add(g)
-                Return bPG.Update(gt)
+                bPG.Update(gt)
+                Return g.PluginGroup_ID
             End If
         Finally
             tlconn.Disconnect()
@@ -757,7 +758,7 @@ Partial Public Class TLFrameWorkBL
         For Each node As TLNode In nodes
             sb.Append("<I>")
             If node.NodeType = TLTreeNodeType.tntNode Then
-                sb.AppendFormat("<U N='Select' V='{0}'/>", node.NodeValue)
+                sb.AppendFormat("<U N='Select' V='{0}'/>", System.Security.SecurityElement.Escape(node.NodeValue))
             Else
                 Dim baseColumnCount As Integer = tree.NodesCount
                 ' Only columns from NodesCount onward are written. For example, with NodesCount 2
@@ -766,7 +767,7 @@ Partial Public Class TLFrameWorkBL
                     Dim column As DataColumn
                     column = CType(tree.DT.Columns(i), DataColumn)
                     If node.Data(i) IsNot Nothing Then
-                        sb.AppendFormat("<U N='{0}' V='{1}'/>", column.ColumnName, node.Data(i).ToString)
+                        sb.AppendFormat("<U N='{0}' V='{1}'/>", column.ColumnName, System.Security.SecurityElement.Escape(node.Data(i).ToString))
                     End If
                 Next
             End If

@@ -223,11 +223,24 @@ Partial Public Class TLFrameWorkBL
 
 	''' <summary>
 	''' OleDb binds parameters by position, so the order added here must match the order of the
-	''' placeholders in the text MakeQuery builds: every WHERE parameter of every join first,
-	''' then every JOIN parameter. Moving either loop shifts the values onto the wrong
-	''' placeholders.
+	''' placeholders in the text MakeQuery builds: the FROM/JOIN part (with the search function's
+	''' parameter) comes before WHERE, so every JOIN parameter of every join first, then every
+	''' WHERE parameter. Moving either loop shifts the values onto the wrong placeholders.
 	''' </summary>
 	Public Sub AddParameters(ByVal sqlTableDefJoinerArray As TLTableJoinerList, ByVal _dataadapter As System.Data.OleDb.OleDbDataAdapter)
+		For Each join As TLTableJoiner In sqlTableDefJoinerArray.Items 'table in joinlist
+			For Each cond As TLJoinerCondition In join.tableConditionList
+				If cond.condType = TLCondType.ctJoin Then
+					If Not cond.SQLParameters Is Nothing Then
+						For Each param As Object In cond.SQLParameters
+							_dataadapter.SelectCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("", param))
+						Next
+					End If
+				End If
+			Next 'cond
+		Next 'join in sqlTableDefJoinerArray.Items
+
+
 		For Each join As TLTableJoiner In sqlTableDefJoinerArray.Items 'table in joinlist
 			For Each cond As TLJoinerCondition In join.tableConditionList
 				If cond.condType = TLCondType.ctWhere Then
@@ -240,19 +253,6 @@ Partial Public Class TLFrameWorkBL
 							Else
 								_dataadapter.SelectCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("", param))
 							End If
-						Next
-					End If
-				End If
-			Next 'cond
-		Next 'join in sqlTableDefJoinerArray.Items
-
-
-		For Each join As TLTableJoiner In sqlTableDefJoinerArray.Items 'table in joinlist
-			For Each cond As TLJoinerCondition In join.tableConditionList
-				If cond.condType = TLCondType.ctJoin Then
-					If Not cond.SQLParameters Is Nothing Then
-						For Each param As Object In cond.SQLParameters
-							_dataadapter.SelectCommand.Parameters.Add(New System.Data.OleDb.OleDbParameter("", param))
 						Next
 					End If
 				End If

@@ -1,5 +1,6 @@
 Imports AldeRix.TLDBUtils.Enumerations
 Imports AldeRix.TLFrameworkBL
+Imports AldeRix.TLFrameworkBL.Enumerations
 Imports AldeRix.TLFrameworkBL.Exceptions
 Imports AldeRix.TLFrameworkBL.Mail
 Imports TLPluginUtils.Enumerations
@@ -21,6 +22,7 @@ Public Class FrameworkLogicTests
         Assert.Equal(" is null ", fw.GetConditionString(TLCondition.IsNull, Nothing, 0))
         Assert.Equal("between :par3 and :par4", fw.GetConditionString(TLCondition.Between, New List(Of String) From {"1", "9"}, 0))
         Assert.Equal("=upper(:par5)", fw.GetConditionString(TLCondition.Equal, New List(Of String) From {"x"}, 0, True))
+        Assert.Equal(" not in (:par6, :par7)", fw.GetConditionString(TLCondition.__NOT_IN, New List(Of String) From {"5", "8"}, 0))
         Assert.Throws(Of EParamsNotFound)(Function() fw.GetConditionString(TLCondition.Between, New List(Of String) From {"1"}, 0))
     End Sub
 
@@ -30,6 +32,16 @@ Public Class FrameworkLogicTests
         Assert.Equal("='it''s' ", fw.GetConditionString(TLCondition.Equal, New List(Of String) From {"it's"}, 0, False, True))
         Assert.Equal("like '%ab%' ", fw.GetConditionString(TLCondition.Like, New List(Of String) From {"ab"}, 0, False, True))
         Assert.Equal(" in ('a', 'b', 'c')", fw.GetConditionString(TLCondition.InList, New List(Of String) From {"a", "b", "c"}, 0, False, True))
+        Assert.Equal(" not in ('5', 'it''s')", fw.GetConditionString(TLCondition.__NOT_IN, New List(Of String) From {"5", "it's"}, 0, False, True))
+    End Sub
+
+    <Fact>
+    Public Sub TreeXmlEscapesNodeValues()
+        Dim fw As New TLFrameWorkBL("", TLDBTYPE.SQLSERVER, 1, 7)
+        Dim nodes As New TLNodesList()
+        nodes.AddItem("tblFolders", Nothing, TLTreeNodeType.tntNode, New ArrayList({1})).NodeValue = "R&D <x> 'q'"
+        Dim xml As XElement = XElement.Parse("<B>" & fw.RecurseConstructXML(New TLTree(Nothing), nodes) & "</B>")
+        Assert.Equal("R&D <x> 'q'", xml.<I>.<U>.@V)
     End Sub
 
     <Fact>
