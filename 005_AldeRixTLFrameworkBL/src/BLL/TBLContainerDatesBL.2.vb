@@ -276,14 +276,18 @@ Namespace BLL
         Public Sub UpdateRecuring(ByVal containerDateID As Long, ByVal recType As TLPluginUtils.Enumerations.RecurringType)
             Dim results As TLContainerDates.tblContainerDatesDataTable = GetByID(containerDateID)
             Dim cd As TLContainerDates.tblContainerDatesRow = results.Rows(0)
-            cd.Recurring = recType
+            If recType = TLPluginUtils.Enumerations.RecurringType.No Then
+                cd.SetRecurringNull()
+            Else
+                cd.Recurring = recType
+            End If
             Update(results)
         End Sub
 
         ''' <summary>
         ''' Inserts a date row and returns its new ContainerDate_ID. As in the setters above, a date
-        ''' left at its default value is stored as null; a created date left at its default becomes
-        ''' the current UTC time.
+        ''' left at its default value, and RecurringType.No, are stored as null; a created date left
+        ''' at its default becomes the current UTC time.
         ''' </summary>
         Public Function AddContainerDate(ByVal startDate As DateTime, ByVal dueDate As DateTime, ByVal endDate As DateTime, _
                                          ByVal viewedDate As DateTime, ByVal assignedDate As DateTime, _
@@ -313,7 +317,11 @@ Namespace BLL
             Else
                 cd.AssignedDate = assignedDate
             End If
-            cd.Recurring = recType
+            If recType = TLPluginUtils.Enumerations.RecurringType.No Then
+                cd.SetRecurringNull()
+            Else
+                cd.Recurring = recType
+            End If
             cd.FirmTargetDate = firmTargetDate
             If createdDate = Nothing Then
                 cd.CreatedDate = Date.Now.ToUniversalTime

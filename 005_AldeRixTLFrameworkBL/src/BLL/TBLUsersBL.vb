@@ -512,7 +512,8 @@ Public Class TBLUsersBL
 			Me.DataAdapter.SelectCommand = Me.CommandCollection(7)
 		End If
 
-		Dim cmd As String = Me.DataAdapter.SelectCommand.CommandText
+		Dim original As String = Me.DataAdapter.SelectCommand.CommandText
+		Dim cmd As String = original
 		If m_dbtype <> TLDBUtils.Enumerations.TLDBTYPE.FIREBIRD Then
 			' The row limit is written into the SQL as a literal. For example, with RowCount 25 "
 			' TOP (?)" becomes " top (25)". Firebird uses FIRST.
@@ -534,7 +535,7 @@ Public Class TBLUsersBL
 		Try
 			Me.DataAdapter.Fill(dataTable)
 		Finally
-			Me.DataAdapter.SelectCommand.CommandText = cmd
+			Me.DataAdapter.SelectCommand.CommandText = original
 		End Try
 		Return dataTable
 	End Function

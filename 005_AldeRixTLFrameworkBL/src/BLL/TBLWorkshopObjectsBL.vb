@@ -33,7 +33,7 @@ Public Class TBLWorkshopObjectsBL
     ''' change.
     ''' </summary>
     Public Sub UpdateOrder(ByVal Workshop_Id As Long, ByVal Plugin_Id As Long, ByVal Group_Id As Long, ByVal NewOrder As Integer)
-        Dim dt As DAL.TLWorkshopObjects.tblWorkshopObjectsDataTable = GetByGroupPlugin(Workshop_Id, Group_Id, Plugin_Id)
+        Dim dt As DAL.TLWorkshopObjects.tblWorkshopObjectsDataTable = GetByGroupPlugin(Workshop_Id, Plugin_Id, Group_Id)
         If dt.Count = 0 Then
             Return
         End If

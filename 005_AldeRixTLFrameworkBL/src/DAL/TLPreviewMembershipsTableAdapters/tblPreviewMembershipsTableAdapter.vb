@@ -202,7 +202,8 @@ Namespace DAL.TLPreviewMembershipsTableAdapters
         Public Overridable Function GetByUserIDWorkshopID(ByVal User_id As Long, ByVal Workshop_ID As System.Nullable(Of Long)) As TLPreviewMemberships.tblPreviewMembershipsDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(5)
             Me.Adapter.SelectCommand.Parameters(0).Value = CType(User_id, Long)
-            If (Workshop_ID.HasValue = True) Then
+            ' Workshop 0 is saved as null, so 0 finds the rows saved as null.
+            If (Workshop_ID.HasValue = True) AndAlso Workshop_ID.Value <> 0 Then
                 Me.Adapter.SelectCommand.Parameters(1).Value = CType(Workshop_ID.Value, Long)
                 Me.Adapter.SelectCommand.Parameters(2).Value = CType(0, Object)
             Else
