@@ -233,7 +233,7 @@ Public Class TLDatabaseVersions
         t.AddColumn("push_member_id", New TLColumnDataType(TLDataType.BigInt, -1, -1, True))
         t.AddForeignKey("FK_PQ_M", "push_member_id", "Members", "Member_ID")
 
-        t.AddColumn("push_msg", New TLColumnDataType(TLDataType.NText, Int32.MaxValue, -1, True))
+        t.AddColumn("push_msg", New TLColumnDataType(TLDataType.NVarChar, Int32.MaxValue, -1, True))
         t.AddColumn("push_device_id", New TLColumnDataType(TLDataType.Char, 250, -1, True))
         t.AddColumn("push_device_type", New TLColumnDataType(TLDataType.Int, -1, -1, True))
         t.AddColumn("push_url", New TLColumnDataType(TLDataType.Char, 512, -1, True))

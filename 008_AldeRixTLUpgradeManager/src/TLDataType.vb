@@ -22,6 +22,7 @@ Public Enum TLDataType
     <XmlEnum("SmallInt")> SmallInt
     ' Names the schemas in 005 and 007 use, each joined to the type whose SQL it needs. Long and
     ' the counters are the tables' generated keys; the Int columns that reference them are BigInt.
+    ' NText columns are read and written as bytes, so they are unbounded binary like EntireData.
     Int = BigInt
     [Long] = Identity
     [Boolean] = Bit
@@ -30,7 +31,7 @@ Public Enum TLDataType
     EntireData = VarBinary
     MultiLineText = SmallInt
     UniqueIdentifier = GUID
-    NText = NVarChar
+    NText = VarBinary
     tlInt = BigInt
     tlCounter = Identity
     tlString = VarChar

@@ -136,8 +136,8 @@ Public Class TLMsAccessTranslator
                 Return [String].Format("CREATE INDEX [{0}] ON [{1}] ( [{2}] )", command.FullIndexName, command.Table.FullName, _
                                        command.ColumnName)
             Case TLCommandAction.Drop
-                ' The index is addressed through its table, e.g. "DROP INDEX [tblX].[ixName]".
-                Return [String].Format("DROP INDEX [{0}].[{1}]", command.Table.FullName, command.FullIndexName)
+                ' Access names the table after ON, e.g. "DROP INDEX [ixName] ON [tblX]".
+                Return [String].Format("DROP INDEX [{0}] ON [{1}]", command.FullIndexName, command.Table.FullName)
             Case Else
                 Throw New TLUpgradeManagerException("Unknown command action")
         End Select
@@ -199,7 +199,7 @@ Public Class TLMsAccessTranslator
         Select Case command.CommandAction
             Case TLCommandAction.Add
                 If command.Unique Then
-                    Return [String].Format("ALTER TABLE [{0}] ADD CONSTRAINT [{1}] UNIQUE NONCLUSTERED ([{2}])", command.Table.FullName, _
+                    Return [String].Format("ALTER TABLE [{0}] ADD CONSTRAINT [{1}] UNIQUE ([{2}])", command.Table.FullName, _
                                            command.FullConstraintName, command.ColumnName)
                 Else
                     ' Only unique constraints can be expressed; anything else stops

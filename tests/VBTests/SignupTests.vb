@@ -15,16 +15,17 @@ Public Class SignupTests
         defs.Validate(TLServerType.Firebird)
         ' Process runs this check before it connects.
         GetType(TLTableDefArray).GetMethod("CheckForeignKeys", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(defs, Nothing)
-    End Sub
 
-    <Fact>
-    Public Sub SchemaTranslatesToSqlForMsSqlAndFirebird()
-        Dim seq As List(Of TLCommand) = New TLSeqGenerator().GetSequence(New TLTableDefInfoArray, New TLDatabaseVersions().TableDefs)
-        For Each st As TLServerType In {TLServerType.MsSql, TLServerType.Firebird}
-            Dim t As ITLTranslatorBase = TLTranslatorFactory.GetTranslator(st)
+        ' NText columns hold bytes: unbounded binary on every server.
+        Dim seq As List(Of TLCommand) = New TLSeqGenerator().GetSequence(New TLTableDefInfoArray, defs)
+        Dim body As TLCommand = seq.OfType(Of TLColumnCommand)().Single(Function(c) c.ColumnName = "queue_body")
+        For Each st In {New With {.Server = TLServerType.MsSql, .Body = "[queue_body] varbinary(max)"},
+                        New With {.Server = TLServerType.Firebird, .Body = "queue_body BLOB SUB_TYPE 0"}}
+            Dim t As ITLTranslatorBase = TLTranslatorFactory.GetTranslator(st.Server)
             Dim sql As List(Of String) = seq.Select(Function(c) t.TranslateCommand(c)).ToList()
             Assert.All(sql, Sub(s) Assert.False(String.IsNullOrWhiteSpace(s)))
             Assert.Equal(15, sql.Where(Function(s) s.StartsWith("CREATE TABLE")).Count())
+            Assert.Contains(st.Body, t.TranslateCommand(body))
         Next
     End Sub
 

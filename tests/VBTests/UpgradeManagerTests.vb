@@ -120,6 +120,8 @@ Public Class UpgradeManagerTests
         Dim access As String() = Translate(TLServerType.Access)
         Assert.Equal("CREATE TABLE [tblA] ( [A_ID] IDENTITY( 1, 1 ) NOT NULL )", access(0))
         Assert.Equal("ALTER TABLE [tblA] ADD [Name] TEXT(50) NULL", access(2))
+        Assert.Equal("ALTER TABLE [tblA] ADD CONSTRAINT [UQ_A_Name] UNIQUE ([Name])", access(4))
+        Assert.Equal("DROP INDEX [IX_A_Name] ON [tblA]", access(6))
         Assert.Equal("ALTER TABLE [tblA] ALTER [Name] TO [Title]", access(5))
         Assert.Equal("DELETE FROM tblA", access(7))
         Assert.Equal("ALTER TABLE [tblB] ADD [A_ID] INTEGER NOT NULL", access(10))

@@ -40,13 +40,20 @@ Namespace BLL
         End Function
 
         ''' <summary>
-        ''' Removes the objects with this name and company, their versions first.
+        ''' Removes the objects with this name and company, their action log and versions first.
         ''' </summary>
         Public Sub UnRegisterObject(Name As String, CompanyName As String)
             Dim ds As DAL.TLSObjects.SObjectsDataTable = GetByNameAnCompany(Name, CompanyName)
             Dim vbl As New TLSObjectVersionsBL(SQLTransaction, m_dbtype)
+            Dim abl As New TLSObjectActionsBL(SQLTransaction, m_dbtype)
 
             For Each dr As DAL.TLSObjects.SObjectsRow In ds
+                ' The action log rows reference the object (FK_OA_O), so they go first.
+                Dim actions As DAL.TLSObjectsAction.SObjectsActionDataTable = abl.GetByObjectID(dr.SObject_ID)
+                For Each ar As DAL.TLSObjectsAction.SObjectsActionRow In actions
+                    ar.Delete()
+                Next
+                abl.Update(actions)
                 Dim versions As DAL.TLSObjectVersions.SObjectVersionsDataTable = vbl.GetByObjectID(dr.SObject_ID)
                 For Each vr As DAL.TLSObjectVersions.SObjectVersionsRow In versions
                     vr.Delete()

@@ -126,14 +126,32 @@ Namespace DAL.TLSObjectsActionTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitCommandCollection()
-            Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(0) {}
+            Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(1) {}
             Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT SObjectsAction_ID, SObjectsAction_member_ID, SObjectsAction_user, SObject" & _
                 "sAction_datetime, SObjectsAction_type, SObjectsAction_Object_ID FROM SObjectsAct" & _
                 "ion"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(1) = New Global.System.Data.OleDb.OleDbCommand()
+            Me._commandCollection(1).Connection = Me.Connection
+            Me._commandCollection(1).CommandText = "SELECT SObjectsAction_ID, SObjectsAction_member_ID, SObjectsAction_user, SObject" & _
+                "sAction_datetime, SObjectsAction_type, SObjectsAction_Object_ID FROM SObjectsAct" & _
+                "ion WHERE (SObjectsAction_Object_ID = ?)"
+            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SObjectsAction_Object_ID", Global.System.Data.OleDb.OleDbType.BigInt, 0, Global.System.Data.ParameterDirection.Input, CType(0, Byte), CType(0, Byte), "SObjectsAction_Object_ID", Global.System.Data.DataRowVersion.Current, false, Nothing))
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overridable Overloads Function GetByObjectID(ByVal SObjectsAction_Object_ID As Long) As TLSObjectsAction.SObjectsActionDataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(1)
+            Me.Adapter.SelectCommand.Parameters(0).Value = CType(SObjectsAction_Object_ID,Long)
+            Dim dataTable As TLSObjectsAction.SObjectsActionDataTable = New TLSObjectsAction.SObjectsActionDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
