@@ -107,7 +107,7 @@ namespace DotNetFacade {
             get {
                 if (_onLineUserIds == null) {
                     _onLineUserIds = new List<long>();
-                    foreach (var groupId in _soapClient.GetSystemOnlineUsers(_apiKey)) {
+                    foreach (var groupId in _soapClient.GetSpaceOnlineUsers(_apiKey, CurrentUserId)) {
                         _onLineUserIds.Add(groupId);
                     }
                 }

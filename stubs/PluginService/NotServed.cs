@@ -58,6 +58,8 @@ namespace PluginServiceStub
 
         public GetGroupNameResponse GetGroupName(GetGroupNameRequest request) { throw NotServed("GetGroupName"); }
 
+        public GetSystemOnlineUsersResponse GetSystemOnlineUsers(GetSystemOnlineUsersRequest request) { throw NotServed("GetSystemOnlineUsers"); }
+
         public GetSpaceAdminsResponse GetSpaceAdmins(GetSpaceAdminsRequest request) { throw NotServed("GetSpaceAdmins"); }
 
         public GetSystemAdminsResponse GetSystemAdmins(GetSystemAdminsRequest request) { throw NotServed("GetSystemAdmins"); }
@@ -65,8 +67,6 @@ namespace PluginServiceStub
         public GetSpaceGroupsResponse GetSpaceGroups(GetSpaceGroupsRequest request) { throw NotServed("GetSpaceGroups"); }
 
         public GetGroupPermissionMapResponse GetGroupPermissionMap(GetGroupPermissionMapRequest request) { throw NotServed("GetGroupPermissionMap"); }
-
-        public GetSpaceOnlineUsersResponse GetSpaceOnlineUsers(GetSpaceOnlineUsersRequest request) { throw NotServed("GetSpaceOnlineUsers"); }
 
         public GetActiveSpaceGismosResponse GetActiveSpaceGismos(GetActiveSpaceGismosRequest request) { throw NotServed("GetActiveSpaceGismos"); }
 

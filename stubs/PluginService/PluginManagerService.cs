@@ -105,12 +105,12 @@ namespace PluginServiceStub
             return new GetMyGroupsResponse(new GetMyGroupsResponseBody(ids));
         }
 
-        public GetSystemOnlineUsersResponse GetSystemOnlineUsers(GetSystemOnlineUsersRequest request)
+        public GetSpaceOnlineUsersResponse GetSpaceOnlineUsers(GetSpaceOnlineUsersRequest request)
         {
-            m_store.Page(request.Body.plGuid);
+            var page = m_store.Page(request.Body.plGuid);
             var ids = new ArrayOfLong();
-            ids.AddRange(m_settings.Users.Values.Where(u => u.Online).Select(u => u.Id));
-            return new GetSystemOnlineUsersResponse(new GetSystemOnlineUsersResponseBody(ids));
+            ids.AddRange(m_settings.Users.Values.Where(u => u.Online && u.Spaces.Contains(page.SpaceId)).Select(u => u.Id));
+            return new GetSpaceOnlineUsersResponse(new GetSpaceOnlineUsersResponseBody(ids));
         }
 
         public GetSpaceUsersResponse GetSpaceUsers(GetSpaceUsersRequest request)

@@ -454,6 +454,8 @@ namespace PluginServiceStub
             if (value == null || type == null || type == typeof(string)) return value;
             if (type == typeof(bool)) return value == "1" || string.Equals(value, "true", StringComparison.OrdinalIgnoreCase);
             if (type == typeof(DateTime)) return DateTime.Parse(value, CultureInfo.InvariantCulture);
+            // SQLite binds a decimal as text, which never compares as a number with COALESCE's result.
+            if (type == typeof(decimal)) return double.Parse(value, CultureInfo.InvariantCulture);
             return System.Convert.ChangeType(value, type, CultureInfo.InvariantCulture);
         }
 

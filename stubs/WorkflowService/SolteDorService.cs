@@ -1,8 +1,9 @@
 // Stand-in for the platform's workflow service (SolteDorService), which can't be had here. It is
 // an ASMX service served by stubs/AspNetHost on 127.0.0.1 and speaks the SOAP 1.1 that 005's
 // nistws client sends. It keeps, per database key, the workflow definitions it is given
-// (SaveWorkflowDefinition) and the user and permission lists (PutUserList, PutPermissionList),
-// and answers from them: only the operations the code calls.
+// (SaveWorkflowDefinition) and answers the list and user queries from them. It takes the user
+// and permission lists (PutUserList, PutPermissionList) and stores them, but no operation reads
+// them. Only the operations the code calls.
 using System.Collections.Generic;
 using System.Linq;
 using System.Web.Services;

@@ -87,7 +87,8 @@ namespace CSharpTests
         [Fact]
         public void OnlineSpaceUsers()
         {
-            Assert.Equal(new List<long> { 1, 2 }, site.Run("ann-sales", pm => pm.OnlineSpaceUsers));
+            // Bob is online but not in Support; Cy is in Support but offline.
+            Assert.Equal(new List<long> { 1 }, site.Run("ann-support", pm => pm.OnlineSpaceUsers));
         }
 
         [Fact]
@@ -248,7 +249,7 @@ namespace CSharpTests
             {
                 long id = AddItem(pm, "Secret cost", 9);
                 var get = new GetParams { TableName = "Items", KeyField = "Item_ID", RecordId = id };
-                get.Filters.Add(new TLJoinerCondition { column = "Cost", SQLCondition = TLCondition.CondMore, SQLParameters = new List<string> { "1" } });
+                get.Filters.Add(new TLJoinerCondition { column = "Cost", CoalesceValue = "0", SQLCondition = TLCondition.CondMore, SQLParameters = new List<string> { "6" } });
                 object hidden = pm.GetRecords(get).Rows[0]["Cost"];
                 get.KernelFilter.SensitiveColumns = true;
                 return new[] { hidden, pm.GetRecords(get).Rows[0]["Cost"] };
@@ -421,6 +422,7 @@ namespace CSharpTests
                 pm.SendMail(new WSMailData { Key = pm.ApiKey, MailType = WSMailType.wsmInnerMail, MailHeader = "Hello", MailBody = "Hi Bob", UserList = new ArrayOfLong { 2 } });
                 return null;
             });
+            Assert.Equal("wsmInnerMail from Ann Lee to Bob Ray: Hello\nHi Bob", site.Service.Outbox.Last());
             var e = Assert.Throws<RemoteException>(() => site.Run("ann-sales", pm =>
             {
                 pm.SendMail(new WSMailData { Key = pm.ApiKey, MailHeader = "Hello", UserList = new ArrayOfLong { 99 } });
@@ -432,11 +434,12 @@ namespace CSharpTests
         [Fact]
         public void RaiseContainerError()
         {
-            Assert.Null(site.Run("ann-sales", pm =>
+            site.Run("ann-sales", pm =>
             {
                 pm.RaiseContainerError("Title is required");
                 return null;
-            }));
+            });
+            Assert.Equal("container error for Ann Lee: Title is required", site.Service.Outbox.Last());
         }
 
         [Fact]

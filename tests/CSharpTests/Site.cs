@@ -39,6 +39,12 @@ namespace CSharpTests
             m_web = AspNetHost.Program.Start(Folder, m_webPort);
         }
 
+        /// <summary>The stand-in serving the site's facade calls, with what it received.</summary>
+        public PluginServiceStub.PluginManagerService Service
+        {
+            get { return (PluginServiceStub.PluginManagerService)m_service.SingletonInstance; }
+        }
+
         private static int FreePort()
         {
             var l = new TcpListener(IPAddress.Loopback, 0);

@@ -51,7 +51,7 @@ Public Class FrameworkBLTests
     End Sub
 
     Private Shared Function PluginTables(defs As TLTableDefArray, pluginName As String, core As TLTableDefArray) As TLTableDefArray
-        defs.AddNamePrefix("X_" & pluginName & "_", core.Values.Select(Function(t) t.Name).ToArray())
+        defs.AddNamePrefix(PluginKit.TLPluginObjectList.GetPrefix(pluginName), core.Values.Select(Function(t) t.Name).ToArray())
         Return defs
     End Function
 

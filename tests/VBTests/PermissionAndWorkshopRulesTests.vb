@@ -3,7 +3,7 @@ Imports AldeRix.TLFrameworkBL.BLL
 Imports AldeRix.TLFrameworkBL.DAL
 Imports Xunit
 
-Public Class DalPartDTests
+Public Class PermissionAndWorkshopRulesTests
     <Fact>
     Public Sub OnlyTheTwoAdminActionsAreReadOnlyPermissions()
         Assert.True(TBLPermissionsBL.IsReadOnlyPermission("SystemAdmin"))
