@@ -276,12 +276,19 @@ Namespace BLL
         Public Sub UpdateRecuring(ByVal containerDateID As Long, ByVal recType As TLPluginUtils.Enumerations.RecurringType)
             Dim results As TLContainerDates.tblContainerDatesDataTable = GetByID(containerDateID)
             Dim cd As TLContainerDates.tblContainerDatesRow = results.Rows(0)
+            SetRecurring(cd, recType)
+            Update(results)
+        End Sub
+
+        ''' <summary>
+        ''' Any non-null Recurring counts as recurring, so RecurringType.No is stored as null.
+        ''' </summary>
+        Private Shared Sub SetRecurring(ByVal cd As TLContainerDates.tblContainerDatesRow, ByVal recType As TLPluginUtils.Enumerations.RecurringType)
             If recType = TLPluginUtils.Enumerations.RecurringType.No Then
                 cd.SetRecurringNull()
             Else
                 cd.Recurring = recType
             End If
-            Update(results)
         End Sub
 
         ''' <summary>
@@ -317,11 +324,7 @@ Namespace BLL
             Else
                 cd.AssignedDate = assignedDate
             End If
-            If recType = TLPluginUtils.Enumerations.RecurringType.No Then
-                cd.SetRecurringNull()
-            Else
-                cd.Recurring = recType
-            End If
+            SetRecurring(cd, recType)
             cd.FirmTargetDate = firmTargetDate
             If createdDate = Nothing Then
                 cd.CreatedDate = Date.Now.ToUniversalTime
