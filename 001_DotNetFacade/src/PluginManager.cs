@@ -195,11 +195,11 @@ namespace DotNetFacade {
             var result = new SaveRecordsResult();
 
             foreach (var recordData in accessParams.RecordsData) {
-                // A Delete entry recycles the record and stops the loop, so entries after it are
-                // not processed and no id is added for it.
+                // A Delete entry recycles the record and moves on to the next entry. No id is
+                // added for it.
                 if (recordData.Operation == SaveType.Delete) {
                     RecycleRecord(accessParams.TableName, recordData.KeyField, recordData.RecordId);
-                    break;
+                    continue;
                 }
                 
                 // Any operation other than Insert is treated as an update of the existing row.
@@ -238,10 +238,10 @@ namespace DotNetFacade {
             // not updated. Updates always search only the current workspace, and no result is
             // checked.
             foreach (var recordData in saveParams.RecordsData) {
-                // A Delete entry recycles the record and ends the loop, as in SaveRecords.
+                // A Delete entry recycles the record and moves on to the next entry, as in SaveRecords.
                 if (recordData.Operation == SaveType.Delete) {
                     RecycleRecord(saveParams.TableName, recordData.KeyField, recordData.RecordId);
-                    break;
+                    continue;
                 }
 
                 var data = recordData.Operation == SaveType.Insert

@@ -179,7 +179,7 @@ namespace CSharpTests
         }
 
         [Fact]
-        public void SaveRecordsRecyclesOnDeleteAndStopsThere()
+        public void SaveRecordsRecyclesOnDeleteAndSavesTheEntriesAfter()
         {
             var res = (object[])site.Run("ann-sales", pm =>
             {
@@ -192,7 +192,7 @@ namespace CSharpTests
                 var result = pm.SaveRecords(save);
                 return new object[] { result.RecordIds.Count, ItemById(pm, id).Rows.Count, pm.GetRecords("Items").Select("Title = 'After the delete'").Length };
             });
-            Assert.Equal(new object[] { 0, 0, 0 }, res);
+            Assert.Equal(new object[] { 1, 0, 1 }, res);
         }
 
         [Fact]
@@ -218,6 +218,7 @@ namespace CSharpTests
                 var row = pm.GetTableSchema("Items").NewRow();
                 row["Title"] = "Saved by table";
                 var save = new SaveTableParams { TableName = "Items" };
+                save.AddRecord(null, "Item_ID", SaveType.Delete, AddItem(pm, "Recycled by table", 1));
                 save.AddRecord(row, "Item_ID", SaveType.Insert, 0);
                 pm.SaveTable(save);
                 var get = new GetParams { TableName = "Items" };
