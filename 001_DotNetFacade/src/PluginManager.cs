@@ -107,8 +107,8 @@ namespace DotNetFacade {
             get {
                 if (_onLineUserIds == null) {
                     _onLineUserIds = new List<long>();
-                    foreach (var groupId in _soapClient.GetSpaceOnlineUsers(_apiKey, CurrentUserId)) {
-                        _onLineUserIds.Add(groupId);
+                    foreach (var onlineUserId in _soapClient.GetSpaceOnlineUsers(_apiKey, CurrentUserId)) {
+                        _onLineUserIds.Add(onlineUserId);
                     }
                 }
                 return _onLineUserIds;
@@ -405,9 +405,7 @@ namespace DotNetFacade {
         }
 
         public IList<long> GetPrivilegeIds(long userId){
-            var wsIDs = _soapClient.GetMyPermissionMap(_apiKey, userId);
-            var idList = wsIDs.ToList();
-            return idList;
+            return _soapClient.GetMyPermissionMap(_apiKey, userId).ToList();
         }
         #endregion
 
@@ -417,13 +415,13 @@ namespace DotNetFacade {
         /// Looks up the id of a permission of plugin type by its name.
         /// </summary>
         public long GetPermissionID(string PermissionName) {
-            var woo = new WSPermissionData {
+            var permissionData = new WSPermissionData {
                 Key = _apiKey,
                 PermissionName = PermissionName,
                 PermissionType = WSPermissionType.wsvPlugin
 
             }; 
-            return _soapClient.GetPermissionID(woo);
+            return _soapClient.GetPermissionID(permissionData);
         }
 
         public bool HasContainerPrivilege(long recordId, string tableName, 

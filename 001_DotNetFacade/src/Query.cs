@@ -48,7 +48,7 @@ namespace DotNetFacade
 
             // The primary table must be added first, with no foreign key, because later joins look
             // up their keys among tables already in the list.
-            tableJoiner = tableJoinerList.AddTableDef(primaryTableDef, null, 0, "", containerPluginName);
+            tableJoiner = tableJoinerList.AddTableDef(primaryTableDef, null, TLPluginUtils.Enumerations.TLRelations.None, "", containerPluginName);
 
             // Sorting applies only to the primary table; an empty name adds no sort.
             if (queryData.PrimaryFieldSort != "")
