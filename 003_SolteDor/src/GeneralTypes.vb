@@ -613,7 +613,7 @@ Public Class WFSegment
             If String.Compare(stepItem.Key, activityKey, True) = 0 Then
                 ' The removed activity is detached first so its ParentStepKey no longer names
                 ' this segment. An unknown key removes nothing and raises nothing.
-                DirectCast(stepItem, WFActivity).ParentStepKey = Nothing
+                stepItem.ParentStepKey = Nothing
                 ' Leaving the loop right after Remove matters: changing a List while For Each
                 ' walks it makes the enumerator throw InvalidOperationException on its next
                 ' step.
@@ -667,7 +667,7 @@ Public Class WFSegment
             For i As Integer = 0 To m_StepItemList.Count - 1
                 stIt1 = m_StepItemList.Item(i)
                 stIt2 = temp.StepItemList(i)
-                If DirectCast(stIt1, WFActivity).Equals(DirectCast(stIt2, WFActivity)) = False Then Return False
+                If stIt1.Equals(stIt2) = False Then Return False
             Next
         End If
         Return True

@@ -143,8 +143,8 @@ Public Class Workflow
                 Return False
             End If
             'Begin compare number of segments
-            Dim segmentnumberEquals As Integer = m_SegmentList.Count
-            If segmentnumberEquals <> wf.SegmentList.Count Then
+            Dim segmentCount As Integer = m_SegmentList.Count
+            If segmentCount <> wf.SegmentList.Count Then
                 Return False
             End If
             'Begin compare segments
