@@ -289,7 +289,7 @@ Public Class TLPluginWorkshopPage
         Dim pluginManager As TLPluginManager = GetPluginManager(pluginname, pluginVersion)
         If pluginManager Is Nothing Then Return Nothing
 
-        Return pluginManager.GetStatusList()
+        Return pluginManager.GetDateTypeList()
     End Function
 
     Public Function GetPluginDef(ByVal pluginname As String, ByVal pluginVersion As Integer) As TLPluginDef
