@@ -173,17 +173,17 @@ Public Class TLFirebirdTranslator
                     Throw New TLValidateCommandException("Index '" & comm.FullIndexName & "' has empty column name")
                 End If
 
-                Dim isPresentedTable As Boolean = False
+                Dim columnExists As Boolean = False
 
                 ' The column must appear as a Column command among this table's own commands,
                 ' compared case-insensitively. A column created by other means does not count.
                 For Each col As TLCommand In command.Table.Commands
                     If col.CommandType = TLCommandType.Column AndAlso String.Equals(DirectCast(col, TLColumnCommand).ColumnName.ToUpper(), comm.ColumnName.ToUpper()) Then
-                        isPresentedTable = True
+                        columnExists = True
                     End If
                 Next
 
-                If (isPresentedTable = False) Then
+                If (columnExists = False) Then
                     Throw New TLValidateCommandException("Index '" & comm.FullIndexName & "' is related to not existing column")
                 End If
             Case TLCommandType.PrimaryKey
@@ -199,7 +199,7 @@ Public Class TLFirebirdTranslator
                     Throw New TLValidateCommandException("Primary Key '" & comm.FullKeyName & "' has empty column list")
                 End If
 
-                Dim isPresentedTable As Boolean = False
+                Dim columnExists As Boolean = False
 
                 ' This passes as soon as any one of the listed key columns matches a Column
                 ' command of the table.
@@ -207,13 +207,13 @@ Public Class TLFirebirdTranslator
                     If col.CommandType = TLCommandType.Column Then
                         For Each column As String In comm.ColumnNames
                             If (String.Equals(DirectCast(col, TLColumnCommand).ColumnName.ToUpper(), column.ToUpper())) Then
-                                isPresentedTable = True
+                                columnExists = True
                             End If
                         Next
                     End If
                 Next
 
-                If (isPresentedTable = False) Then
+                If (columnExists = False) Then
                     Throw New TLValidateCommandException("Primary Key '" & comm.FullKeyName & "' contains not not existing column")
                 End If
             Case TLCommandType.ForeignKey
@@ -223,15 +223,15 @@ Public Class TLFirebirdTranslator
                     Throw New TLValidateCommandException("Foreign key name '" & comm.FullKeyName & "' exceeds max length")
                 End If
 
-                Dim isPresentedTable As Boolean = False
+                Dim columnExists As Boolean = False
 
                 For Each col As TLCommand In command.Table.Commands
-                    If col.CommandType = TLCommandType.Column AndAlso String.Equals(DirectCast(col, TLColumnCommand).ColumnName.ToUpper(), DirectCast(command, TLForeignKeyCommand).ColumnName.ToUpper()) Then
-                        isPresentedTable = True
+                    If col.CommandType = TLCommandType.Column AndAlso String.Equals(DirectCast(col, TLColumnCommand).ColumnName.ToUpper(), comm.ColumnName.ToUpper()) Then
+                        columnExists = True
                     End If
                 Next
 
-                If (isPresentedTable = False) Then
+                If (columnExists = False) Then
                     Throw New TLValidateCommandException("Foreign key '" & comm.FullKeyName & "' is related to not existing column")
                 End If
 
@@ -242,15 +242,15 @@ Public Class TLFirebirdTranslator
                     Throw New TLValidateCommandException("Constraint name '" & comm.ConstraintName & "' exceeds max length")
                 End If
 
-                Dim isPresentedTable As Boolean = False
+                Dim columnExists As Boolean = False
 
                 For Each col As TLCommand In command.Table.Commands
-                    If col.CommandType = TLCommandType.Column AndAlso String.Equals(DirectCast(col, TLColumnCommand).ColumnName.ToUpper(), DirectCast(command, TLConstraintCommand).ColumnName.ToUpper()) Then
-                        isPresentedTable = True
+                    If col.CommandType = TLCommandType.Column AndAlso String.Equals(DirectCast(col, TLColumnCommand).ColumnName.ToUpper(), comm.ColumnName.ToUpper()) Then
+                        columnExists = True
                     End If
                 Next
 
-                If (isPresentedTable = False) Then
+                If (columnExists = False) Then
                     Throw New TLValidateCommandException("Constraint '" & comm.ConstraintName & "' is related to not existing column")
                 End If
 

@@ -188,8 +188,7 @@ Public Class TLMsAccessTranslator
                 ' refused.
                 Throw New TLUpgradeManagerException("TLCommandAction.Add is not supported on TLTableCommand")
             Case TLCommandAction.Drop
-                Dim sql As String = [String].Format("DROP TABLE [{0}]", command.Table.FullName)
-                Return sql
+                Return [String].Format("DROP TABLE [{0}]", command.Table.FullName)
             Case Else
                 Throw New TLUpgradeManagerException("Unknown command action")
         End Select

@@ -187,8 +187,7 @@ Public Class TLMsSqlTranslator
                 ' Tables are created by their first column command, so an Add here is refused.
                 Throw New TLUpgradeManagerException("TLCommandAction.Add is not supported on TLTableCommand")
             Case TLCommandAction.Drop
-                Dim sql As String = [String].Format("DROP TABLE [{0}]", command.Table.FullName)
-                Return sql
+                Return [String].Format("DROP TABLE [{0}]", command.Table.FullName)
             Case Else
                 Throw New TLUpgradeManagerException("Unknown command action")
         End Select

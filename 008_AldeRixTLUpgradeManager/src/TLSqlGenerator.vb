@@ -98,7 +98,7 @@ Public Class TLSqlGenerator
         Next
 
         If Not includeTableVerTable Then
-            tdList.Remove("tblTableVersions")
+            tdList.Remove(TLTableVerName)
         End If
         Return tdList
     End Function
@@ -113,7 +113,7 @@ Public Class TLSqlGenerator
 
     Private Function IsTableVerTableExist() As Boolean
         Dim tvArr As TLTableDefInfoArray = GetTablesList(True)
-        If tvArr.ContainsKey("tblTableVersions") Then
+        If tvArr.ContainsKey(TLTableVerName) Then
             Return True
         Else
             Return False
@@ -121,7 +121,7 @@ Public Class TLSqlGenerator
     End Function
 
     Private Function GetTableVerTableDef() As TLTableDef
-        Dim tv As New TLTableDef("tblTableVersions")
+        Dim tv As New TLTableDef(TLTableVerName)
         tv.AddColumn("Name", New TLColumnDataType(TLDataType.VarChar, 200, -1, False))
         tv.AddColumn("Version", New TLColumnDataType(TLDataType.Integer, -1, -1, False))
         tv.AddColumn("OwnerID", New TLColumnDataType(TLDataType.BigInt, -1, -1, True))
@@ -147,10 +147,10 @@ Public Class TLSqlGenerator
 
     Private Sub UpgradeTableVerTable()
         Dim actual As TLTableDefInfoArray = GetActualState()
-        If Not actual.ContainsKey("tblTableVersions") Then
-            Throw New TLUpgradeManagerException(String.Format("Cannot find {0} version information", "tblTableVersions"))
+        If Not actual.ContainsKey(TLTableVerName) Then
+            Throw New TLUpgradeManagerException(String.Format("Cannot find {0} version information", TLTableVerName))
         End If
-        Dim dbVer As Integer = actual("tblTableVersions").Version
+        Dim dbVer As Integer = actual(TLTableVerName).Version
 
         Dim tv As TLTableDef = GetTableVerTableDef()
         Dim desiredVer As Integer = tv.Version
@@ -159,7 +159,7 @@ Public Class TLSqlGenerator
         End If
 
         If desiredVer < dbVer Then
-            Throw New TLUpgradeManagerException(String.Format("Actual version of table {0} is higher than desired version.", "tblTableVersions"))
+            Throw New TLUpgradeManagerException(String.Format("Actual version of table {0} is higher than desired version.", TLTableVerName))
         End If
 
         If desiredVer > dbVer Then

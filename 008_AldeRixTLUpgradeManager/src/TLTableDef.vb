@@ -532,7 +532,7 @@ Public Class TLTableDef
             If c.CommandType = TLCommandType.PrimaryKey AndAlso c.CommandAction = TLCommandAction.Add Then
                 pkCommand = c
                 If Not pkCommand.Deleted AndAlso _primaryKeys.ContainsKey(pkCommand.KeyName) Then
-                  res.Add(CType(c, TLPrimaryKeyCommand))
+                  res.Add(pkCommand)
                 End If
             End If
         Next
@@ -569,7 +569,7 @@ Public Class TLTableDef
         For i = 0 To _commands.Count - 1
             If _commands(i).CommandType = TLCommandType.ForeignKey AndAlso _commands(i).CommandAction = TLCommandAction.Add Then
                 fkCommand = CType(_commands(i), TLForeignKeyCommand)
-                If Not fkCommand.Deleted AndAlso FKExist(i, fkCommand) Then res.Add(CType(_commands(i), TLForeignKeyCommand))
+                If Not fkCommand.Deleted AndAlso FKExist(i, fkCommand) Then res.Add(fkCommand)
             End If
         Next
         Return res

@@ -19,7 +19,7 @@ Public Class TLTableDefArray
             Dim etd As TLTableDef = Me(td.FullName.ToUpper)
             If Not etd Is Nothing Then
                 For Each newcmd As TLCommand In td.GetCommands
-                    newcmd.Version = CInt(etd.Version) + 1
+                    newcmd.Version = etd.Version + 1
                     etd.Commands.Add(newcmd)
                 Next
             End If
