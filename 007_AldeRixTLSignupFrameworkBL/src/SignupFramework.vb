@@ -450,8 +450,7 @@ Public Class SignupFramework
             End If
             ' Only a stored value of exactly 1 counts as published, and the first matching row
             ' decides. Unknown names return False.
-            Dim pid As Integer = drs(0).SObject_store_published
-            Return pid = 1
+            Return drs(0).SObject_store_published = 1
         Finally
             tlconn.Disconnect()
         End Try

@@ -106,7 +106,7 @@ Namespace BLL
                 ' When the subdomain equals the company name, only account type 2 keeps the
                 ' subdomain. Other types search with an empty one.
                 If Object.Equals(companyName.ToUpper(), subDomain.ToUpper()) Then
-                    If Account_type = 2 Then
+                    If Account_type = SignupFramework.MEMBER_TYPE_SINGLE_USER Then
 
                     Else
                         Return GetByCompanyTypeNameBL(Account_type, companyName, username, "")
@@ -124,7 +124,7 @@ Namespace BLL
                 ' Same rule as GetByCompanyTypeName: only account type 2 keeps a subdomain that
                 ' equals the company name.
                 If Object.Equals(companyName.ToUpper(), subDomain.ToUpper()) Then
-                    If Account_type = 2 Then
+                    If Account_type = SignupFramework.MEMBER_TYPE_SINGLE_USER Then
 
                     Else
                         Return GetByCompanyAndTypeBL(Account_type, companyName, "")
