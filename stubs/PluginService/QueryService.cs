@@ -16,6 +16,9 @@ using System.Xml.Serialization;
 using AldeRix.TLFrameworkBL;
 using AldeRix.TLUpgradeManager;
 using PluginWebService.PluginService;
+using TLCondition = TLPluginUtils.Enumerations.TLCondition;
+using TLCondType = TLPluginUtils.Enumerations.TLCondType;
+using TLRelations = TLPluginUtils.Enumerations.TLRelations;
 
 namespace PluginServiceStub
 {
@@ -144,7 +147,7 @@ namespace PluginServiceStub
                     foreach (var fk in s.Joiner.foreignKeyList ?? new List<TLTableDefJoinerFK>())
                         on.Add(aliasOf(fk.TableAlias, fk.FKey.TableName) + "." + Store.Q(fk.FKey.ColumnName) + " = " +
                                aliasOf(fk.DepTableAlias, fk.FKey.DepTableName) + "." + Store.Q(fk.FKey.DepColumnName));
-                    foreach (var c in s.Joiner.tableConditionList.Where(c => (int)c.condType == 1))
+                    foreach (var c in s.Joiner.tableConditionList.Where(c => c.condType == TLCondType.ctJoin))
                     {
                         // A container's attachment with no object id given is the main plugin table's row.
                         if (string.Equals(c.column, "Attachment_Object_ID", StringComparison.OrdinalIgnoreCase) && (c.SQLParameters == null || c.SQLParameters.Count == 0))
@@ -160,13 +163,13 @@ namespace PluginServiceStub
                     }
                     if (on.Count == 0) throw new FaultException(string.Format("Foreign key for table '{0}' not assigned", s.Joiner.tabledef.Name));
                     if (visible != null) on.Add(visible);
-                    var rel = (int)s.Joiner.relation;
-                    sql.Append(rel == 1 ? " LEFT OUTER JOIN " : rel == 2 ? " RIGHT OUTER JOIN " : " INNER JOIN ");
+                    var rel = s.Joiner.relation;
+                    sql.Append(rel == TLRelations.LeftOuterJoin ? " LEFT OUTER JOIN " : rel == TLRelations.RightOuterJoin ? " RIGHT OUTER JOIN " : " INNER JOIN ");
                     sql.Append(source + " ON " + string.Join(" AND ", on));
                 }
                 // WHERE conditions count when they carry a value or test for null.
                 var conds = s.Joiner.tableConditionList
-                    .Where(c => (int)c.condType == 0 && ((c.SQLParameters != null && c.SQLParameters.Count > 0) || (int)c.SQLCondition == 10))
+                    .Where(c => c.condType == TLCondType.ctWhere && ((c.SQLParameters != null && c.SQLParameters.Count > 0) || c.SQLCondition == TLCondition.CondISNULL))
                     .Select(ToCond).ToList();
                 if (conds.Count > 0) where.Add("(" + m_store.Conditions(cmd, conds, resolve) + ")");
                 if (s.Plugin == null && string.IsNullOrEmpty(s.Joiner.pluginName))
