@@ -20,7 +20,6 @@ Public Class TLEncryption
         Dim saltBytes As Byte()
         saltBytes = New Byte(SaltSize) {}
         csp.GetBytes(saltBytes)
-        Dim stbsalt As String = Convert.ToBase64String(saltBytes)
-        Return stbsalt
+        Return Convert.ToBase64String(saltBytes)
     End Function
 End Class

@@ -215,7 +215,7 @@ Public Class TLTableJoiner
     ''' </summary>
     Public Sub New()
         m_table = Nothing
-        m_relation = 0
+        m_relation = TLRelations.InnerJoin
         m_foreignKeyList = Nothing
         m_tableAlias = ""
         m_pluginName = ""

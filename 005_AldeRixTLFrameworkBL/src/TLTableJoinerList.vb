@@ -15,7 +15,7 @@ Public Class TLTableJoinerList
     Private m_MainPluginTable As String = ""
     Private m_MainPluginField As String = ""
     Private m_Distinct As Boolean = False
-    Private m_tabledefarray As New List(Of TLTableJoiner)
+    Private m_joiners As New List(Of TLTableJoiner)
     Private m_ContainerAdded As Boolean
 
     ''' <summary>
@@ -24,7 +24,7 @@ Public Class TLTableJoinerList
     ''' </summary>
     Public Function FindTableDefByName(tableName As String) As List(Of TLTableJoiner)
         Dim res As New List(Of TLTableJoiner)()
-        For Each _tableDef In m_tabledefarray
+        For Each _tableDef In m_joiners
             If SameText(_tableDef.TableDef.Name, tableName) Then
                 res.Add(_tableDef)
             End If
@@ -38,7 +38,7 @@ Public Class TLTableJoinerList
     ''' </summary>
     Public Function FindTableDefByAlias(tableName As String, table_alias As String) As TLTableJoiner
         Dim res As TLTableJoiner = Nothing
-        For Each _tableDef In m_tabledefarray
+        For Each _tableDef In m_joiners
             If SameText(_tableDef.TableDef.Name, tableName) And SameText(_tableDef.TableAlias, table_alias) Then
                 res = _tableDef
                 Exit For
@@ -300,40 +300,40 @@ Public Class TLTableJoinerList
             Return
         End If
 
-        For Each tabledef As TLTableJoiner In m_tabledefarray
-            If tabledef.PluginName = "" And SameText( tabledef.TableDef.Name, "tblContainers")
+        For Each joiner As TLTableJoiner In m_joiners
+            If joiner.PluginName = "" And SameText( joiner.TableDef.Name, "tblContainers")
                 ' __UNDEFINED adds no status condition. __ALL_CONTAINERS_EXCLUDE_UNSHARED excludes
                 ' UNSHARED and NEW. Any other value must match exactly. CByte throws
                 ' OverflowException for enum values outside 0 to 255.
                 If datafilter.Status <> TLContainerStatus.__UNDEFINED Then
                     If datafilter.Status <> TLContainerStatus.__ALL_CONTAINERS_EXCLUDE_UNSHARED Then
-                        tabledef.AddCondition("Status", TLCondition.__EQUALS, CStr(CByte(datafilter.Status)))
+                        joiner.AddCondition("Status", TLCondition.__EQUALS, CStr(CByte(datafilter.Status)))
                     Else
                         Dim st_vals As New List(Of String)
                         st_vals.Add(CStr(CByte(TLContainerStatus.__UNSHARED)))
                         st_vals.Add(CStr(CByte(TLContainerStatus.__NEW)))
-                        tabledef.AddCondition("Status", TLCondition.__NOT_IN, st_vals)
+                        joiner.AddCondition("Status", TLCondition.__NOT_IN, st_vals)
                     End If
                 End If
             End If
 
-            If tabledef.PluginName = "" And SameText( tabledef.TableDef.Name, "tblContainers")
+            If joiner.PluginName = "" And SameText( joiner.TableDef.Name, "tblContainers")
                 If datafilter.UserFilters.Count > 0 Then
                     For Each uf As TLPluginUtils.TLKernelUserFilter In datafilter.UserFilters
                         ' Each user filter adds its own condition. A user type with no mapping
                         ' passes an empty field name.
-                        tabledef.AddCondition(GetRealUserField(uf.UserType), TLCondition.__EQUALS, uf.UserID.ToString)
+                        joiner.AddCondition(GetRealUserField(uf.UserType), TLCondition.__EQUALS, uf.UserID.ToString)
                     Next
                 End If
             End If
 
-            If tabledef.PluginName = "" And SameText( tabledef.TableDef.Name, "tblContainerDates")
+            If joiner.PluginName = "" And SameText( joiner.TableDef.Name, "tblContainerDates")
                 If datafilter.DateFilters.Count > 0 Then
                     For Each df As TLPluginUtils.TLKernelDateFilter In datafilter.DateFilters
                         ' Year 1 is what an unset DateTime holds. If either bound is unset, the
                         ' filter becomes a null-date test instead of a range.
                         If df.DateStart.Year <= 1 Or df.DateEnd.Year <= 1 Then
-                            tabledef.AddCondition(GetRealDateField(df.DateField), TLCondition.__NULL_DATE, New List(Of String))
+                            joiner.AddCondition(GetRealDateField(df.DateField), TLCondition.__NULL_DATE, New List(Of String))
                         Else
 
                             Dim vals As New List(Of String)
@@ -341,7 +341,7 @@ Public Class TLTableJoinerList
                             ' written as 9:7.
                             vals.Add(String.Format("{0}-{1}-{2} {3}:{4}", df.DateStart.Year, df.DateStart.Month,                                                                               df.DateStart.Day, df.DateStart.Hour, df.DateStart.Minute))
                             vals.Add(String.Format("{0}-{1}-{2}  {3}:{4}", df.DateEnd.Year, df.DateEnd.Month,                                                                          df.DateEnd.Day, df.DateEnd.Hour, df.DateEnd.Minute))
-                            tabledef.AddCondition(GetRealDateField(df.DateField), TLCondition.__BETWEEN, vals)
+                            joiner.AddCondition(GetRealDateField(df.DateField), TLCondition.__BETWEEN, vals)
                         End If
                     Next
                 End If
@@ -350,11 +350,10 @@ Public Class TLTableJoinerList
     End Sub
     Public Function AddTableDefByList(tableDef As TLTableDef, fkeyList As List(Of TLTableDefJoinerFK), Optional relation As TLRelations = Nothing, Optional table_alias As String = "", _
                                       Optional plugin_Name As String = "") As TLTableJoiner
-        Dim tbj As TLTableJoiner = Nothing
         ' Non-blank aliases are matched with SameText, and a clash throws before anything is
         ' added. Blank aliases never clash, so any number of unaliased joiners may share the list.
         plugin_Name = Trim(plugin_Name)
-        For Each tablejoiner In m_tabledefarray
+        For Each tablejoiner In m_joiners
             If SameText(tablejoiner.TableAlias, table_alias) And Not Trim(table_alias) = "" Then
                 Throw New ETableDefJoinerAlreadyExists(String.Format("Table with alias {0} already exists", table_alias))
             End If
@@ -363,10 +362,9 @@ Public Class TLTableJoinerList
         Dim _tbDefaList As New TLTableDefArray
         _tbDefaList.Add(tableDef)
         Dim _tbj As New TLTableJoiner(_tbDefaList, fkeyList, table_alias, relation, plugin_Name, True)
-        m_tabledefarray.Add(_tbj)
-        tbj = _tbj
+        m_joiners.Add(_tbj)
 
-        Return tbj
+        Return _tbj
     End Function
 
     Public Function AddTableDef(tableDef As TLTableDef, fkey As TLTableDefJoinerFK, Optional relation As TLRelations = Nothing, Optional table_alias As String = "", _
@@ -385,12 +383,12 @@ Public Class TLTableJoinerList
     End Function
 
     Public Sub RemoveTableDef(tableDefJoiner As TLTableJoiner)
-        m_tabledefarray.Remove(tableDefJoiner)
+        m_joiners.Remove(tableDefJoiner)
     End Sub
 
     Public Sub DeleteTableDef(index As Int32)
         ' An index outside the list throws ArgumentOutOfRangeException.
-        m_tabledefarray.RemoveAt(index)
+        m_joiners.RemoveAt(index)
     End Sub
 
     Public Property MainPlugin() As String
@@ -426,19 +424,19 @@ Public Class TLTableJoinerList
     ''' </summary>
     Public Property Items As List(Of TLTableJoiner)
         Get
-            Return m_tabledefarray
+            Return m_joiners
         End Get
 
         Set(value As List(Of TLTableJoiner))
 
-            m_tabledefarray = value
+            m_joiners = value
         End Set
     End Property
 
     Public Default ReadOnly Property Item(index As Int32) As TLTableJoiner
         Get
             ' An index outside the list throws ArgumentOutOfRangeException.
-            Return m_tabledefarray(index)
+            Return m_joiners(index)
         End Get
     End Property
 

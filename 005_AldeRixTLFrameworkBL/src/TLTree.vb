@@ -37,18 +37,18 @@ Public Class TLTree
     End Sub
 
     ''' <summary>
-    ''' Returns the first row of playtable whose idfield equals idvalue, or Nothing when none
+    ''' Returns the first row of tableName whose idfield equals idvalue, or Nothing when none
     ''' matches. Only idvalue goes in as a positional parameter for the ? placeholder; table and
     ''' field names are put into the SQL text.
     ''' </summary>
-    Private Function GetSubDBRow(ByVal playtable As String, ByVal idfield As String, ByVal idvalue As String) As DataRow
+    Private Function GetSubDBRow(ByVal tableName As String, ByVal idfield As String, ByVal idvalue As String) As DataRow
         'SELECT record from subtable
         Dim sSQL As String
         Dim pDataAdapter As OleDbDataAdapter
         Dim pCommandBuilder As OleDbCommandBuilder
         Dim tlfw As TLFrameWorkBL
         'build sql string with needed parameters
-        sSQL = "SELECT * from " & playtable & " WHERE " & idfield & "=?"
+        sSQL = "SELECT * from " & tableName & " WHERE " & idfield & "=?"
 
         'create temporary table
         Dim dtTemp As New DataTable
@@ -87,7 +87,7 @@ Public Class TLTree
     ''' chain must end in an empty value; a chain that loops back never finds its nodes in the
     ''' tree and keeps recursing.
     ''' </summary>
-    Private Function RecurseAddSubDB(ByRef _nodelist As TLNodesList, ByVal tfd As TLTreeFieldsDef, ByVal playtable As String, ByVal parentfield As String, ByVal comparefield As String, ByVal compareval As String, ByVal outputfield As String, ByVal _num As Integer, ByVal _data As TLTreeParameters) As TLNodesList
+    Private Function RecurseAddSubDB(ByRef _nodelist As TLNodesList, ByVal tfd As TLTreeFieldsDef, ByVal tableName As String, ByVal parentfield As String, ByVal comparefield As String, ByVal compareval As String, ByVal outputfield As String, ByVal _num As Integer, ByVal _data As TLTreeParameters) As TLNodesList
         'recursively adds SubTable nodes
         Dim NewNode As TLNode
         Dim SubNodes As TLNodesList
@@ -96,7 +96,7 @@ Public Class TLTree
         Dim strKeyValue As String
         Dim strValue As String
 
-        drRow = GetSubDBRow(playtable, comparefield, compareval)
+        drRow = GetSubDBRow(tableName, comparefield, compareval)
         If IsDBNull(drRow(comparefield)) OrElse IsNothing(drRow(comparefield)) Then
             strKeyValue = ""
         Else
@@ -134,7 +134,7 @@ Public Class TLTree
             ' The parent is resolved before NewNode is added, so each node goes into the
             ' SubNodes of the node built for its parent.
             If compareval.Length > 0 Then
-                SubNodes = RecurseAddSubDB(_nodelist, tfd, playtable, parentfield, comparefield, compareval, outputfield, _num, _data)
+                SubNodes = RecurseAddSubDB(_nodelist, tfd, tableName, parentfield, comparefield, compareval, outputfield, _num, _data)
             Else
                 'it's a root node!
                 SubNodes = _nodelist

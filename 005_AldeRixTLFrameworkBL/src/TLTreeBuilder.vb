@@ -70,15 +70,15 @@ Friend Class TLTreeBuilder
             End If
 
             If bFirstNodeCriteria Then
-                Dim FolderID As String = ""
+                Dim nodeTypeName As String = ""
                 If fld.NodeType = TLTreeViewType.tvtCategory Then
-                    FolderID = CategoryTreeNodeName
+                    nodeTypeName = CategoryTreeNodeName
                 ElseIf fld.NodeType = TLTreeViewType.tvtFolder Then
-                    FolderID = FolderTreeNodeName
+                    nodeTypeName = FolderTreeNodeName
                 ElseIf fld.NodeType = TLTreeViewType.tvtUser Then
-                    FolderID = UserTreeNodeName
+                    nodeTypeName = UserTreeNodeName
                 End If
-                Dim nFld As TreeNode = New TreeNode(fld.Text, FolderID & ";" & fld.ID)
+                Dim nFld As TreeNode = New TreeNode(fld.Text, nodeTypeName & ";" & fld.ID)
                 If ParentKey = "" Then
                     ' The key is the bare ID on the first level, otherwise the parent level's key
                     ' plus "/" and the ID, e.g. "3/10".
@@ -121,14 +121,14 @@ Friend Class TLTreeBuilder
         Try
             For index As Integer = 0 To treeNodes.NodeList.Count - 1
 
-                Dim TLNode As TLTreeViewNode = treeNodes.NodeList(index)
-                If TLNode.NodeType = TLTreeViewType.tvtCategory Then
+                Dim levelDef As TLTreeViewNode = treeNodes.NodeList(index)
+                If levelDef.NodeType = TLTreeViewType.tvtCategory Then
 
                     Dim dicCategory As List(Of TLFolderTree) = tblCategory.LoadCategoryAsList(m_frw.WorkshopID, False)
                     ' The first level that produces any node goes to the root; later levels hang
                     ' under the nodes of the previous level.
                     If treeViewCtrl.Nodes.Count = 0 Then
-                        MakeTreeFromDictionary(treeViewCtrl, dicCategory, Nothing, WorkshopRoot, FolderParentKey, index, TLNode.IsMandatory, True)
+                        MakeTreeFromDictionary(treeViewCtrl, dicCategory, Nothing, WorkshopRoot, FolderParentKey, index, levelDef.IsMandatory, True)
                     Else
                         ' The bounds are fixed when the loop starts, so nodes appended by this
                         ' level are not taken as parents in the same pass.
@@ -144,13 +144,13 @@ Friend Class TLTreeBuilder
                                 ' The user's own root category, when above 0, replaces the
                                 ' workshop root.
                                 If categoryRoot > 0 Then WSRoot = categoryRoot
-                                MakeTreeFromDictionary(treeViewCtrl, dicCategory, m_TreeList(PanelIndex).node, WSRoot, FolderParentKey, index, TLNode.IsMandatory, True)
+                                MakeTreeFromDictionary(treeViewCtrl, dicCategory, m_TreeList(PanelIndex).node, WSRoot, FolderParentKey, index, levelDef.IsMandatory, True)
                             End If
                         Next
 
                     End If
 
-                ElseIf TLNode.NodeType = TLTreeViewType.tvtFolder Then
+                ElseIf levelDef.NodeType = TLTreeViewType.tvtFolder Then
                     ' Without a plugin name the folder level adds nothing.
                     If Not Trim(PluginName) = "" Then
                         Dim FoldersList As List(Of TLFolderTree)
@@ -158,28 +158,28 @@ Friend Class TLTreeBuilder
                         Dim objPluginID As Long = tblObjects.GetObjectID(PluginName, False)
                         FoldersList = tblFolders.LoadFoldersAsList(m_frw.WorkshopID, objPluginID)
                         If treeViewCtrl.Nodes.Count = 0 Then
-                            MakeTreeFromDictionary(treeViewCtrl, FoldersList, Nothing, WorkshopRoot, FolderParentKey, index, TLNode.IsMandatory, True)
+                            MakeTreeFromDictionary(treeViewCtrl, FoldersList, Nothing, WorkshopRoot, FolderParentKey, index, levelDef.IsMandatory, True)
                         Else
                             For PanelIndex As Integer = m_TreeList.Count - 1 To 0 Step -1
                                 If index = 1 Or m_TreeList(PanelIndex).Level = index - 1 Then
                                     FolderParentKey = m_TreeList(PanelIndex).key
                                     ' RootCategory 0 attaches the top folders (ParentID 0) under
                                     ' each parent; the recursion adds their subfolders.
-                                    MakeTreeFromDictionary(treeViewCtrl, FoldersList, m_TreeList(PanelIndex).node, 0, FolderParentKey, index, TLNode.IsMandatory, True)
+                                    MakeTreeFromDictionary(treeViewCtrl, FoldersList, m_TreeList(PanelIndex).node, 0, FolderParentKey, index, levelDef.IsMandatory, True)
                                 End If
                             Next
                         End If
                     End If
-                ElseIf TLNode.NodeType = TLTreeViewType.tvtUser Then
+                ElseIf levelDef.NodeType = TLTreeViewType.tvtUser Then
                     Dim FoldersList As List(Of TLFolderTree)
                     FoldersList = tblWorkshopUsers.LoadUsersAsList(m_frw.WorkshopID)
                     If treeViewCtrl.Nodes.Count = 0 Then
-                        MakeTreeFromDictionary(treeViewCtrl, FoldersList, Nothing, 0, FolderParentKey, index, TLNode.IsMandatory, True)
+                        MakeTreeFromDictionary(treeViewCtrl, FoldersList, Nothing, 0, FolderParentKey, index, levelDef.IsMandatory, True)
                     Else
                         For PanelIndex As Integer = m_TreeList.Count - 1 To 0 Step -1
                             If index = 1 Or m_TreeList(PanelIndex).Level = index - 1 Then
                                 FolderParentKey = m_TreeList(PanelIndex).key
-                                MakeTreeFromDictionary(treeViewCtrl, FoldersList, m_TreeList(PanelIndex).node, 0, FolderParentKey, index, TLNode.IsMandatory, True)
+                                MakeTreeFromDictionary(treeViewCtrl, FoldersList, m_TreeList(PanelIndex).node, 0, FolderParentKey, index, levelDef.IsMandatory, True)
                             End If
                         Next
                     End If

@@ -293,8 +293,7 @@ Namespace PluginKit
         ''' Each call builds a new, fully populated list from the constructor.
         ''' </summary>
         Function GetFrameworkTableArray() As TLFrameworkTableArray
-            Dim tablelist As New TLFrameworkTableArray()
-            Return tablelist
+            Return New TLFrameworkTableArray()
         End Function
 
         ''' <summary>

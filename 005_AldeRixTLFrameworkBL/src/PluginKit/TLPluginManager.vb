@@ -479,8 +479,7 @@ Namespace PluginKit
                     Dim dt_lookup As TLDBLookup.tblDBLookupDataTable
                     dt_lookup = tbl_lookup.GetByWUID(.WorkshopID, .UserID)
                     If dt_lookup.Count = 0 Then Return 0
-                    Dim local_tableId As Long = dt_lookup(0).Lookup_DBTable_ID
-                    Return local_tableId
+                    Return dt_lookup(0).Lookup_DBTable_ID
                 Finally
                     .tlconn.Disconnect()
                 End Try
@@ -713,7 +712,7 @@ Namespace PluginKit
             Dim info As TLTableJoinerList
 
             Dim fta As TLFrameworkTableArray = New TLFrameworkTableArray()
-            Dim vDbType As TLDatabaseVersions
+            Dim coreTables As TLDatabaseVersions
 
             info = New TLTableJoinerList()
             Dim inf As TLTableJoiner = Nothing
@@ -724,9 +723,9 @@ Namespace PluginKit
             Dim condType As Defines.CntVisibilityType
 
             If String.Compare(Trim(PluginName), "") = 0 Then
-                vDbType = New TLDatabaseVersions()
+                coreTables = New TLDatabaseVersions()
                 'NOTE: Only tables listed into TLFrameworkTable array (auth module) will be available for reading
-                plTable = vDbType.TableDefs.FindByFullName(TableName)
+                plTable = coreTables.TableDefs.FindByFullName(TableName)
                 If Not plTable Is Nothing Then
                     fta = TLPluginAuthorization.GetFrameworkTableArray()
                     If Not fta.IsTableAllowed(TableName) Then
@@ -1047,9 +1046,7 @@ Namespace PluginKit
                     .tlconn.Connect()
 
                     Dim tblUsers As New TBLUsersBL(.tlconn.GetTransaction().Transaction, .tlconn.DatabaseServerType)
-                    Dim tbl As TLUsers.tblUsersDataTable
-                    tbl = tblUsers.GetByWorkshopID(WID)
-                    Return tbl
+                    Return tblUsers.GetByWorkshopID(WID)
                 Finally
                     .tlconn.Disconnect()
                 End Try
@@ -1625,8 +1622,8 @@ Namespace PluginKit
                 fkName = New TLTableDefJoinerFK(fkJoin, "", "")
                 inf = dtList.AddTableDef(o_table2Def, fkName, TLRelations.None, "", "")
                 inf.AddColumn("Category_ID", TLTreeDefs.CategoryTreeNodeName, False) 'default src name
-                Dim sort As Boolean
-                sort = False
+                Dim foldersJoined As Boolean
+                foldersJoined = False
                 tableDef = vDb.TableDefs.FindByFullName("tblFolders")
                 For Each inf In dtList.FindTableDefByName(_plugin.PluginXmlDef.WorkshopTableName)
                     For Each t_command As TLCommand In inf.tabledef.Commands
@@ -1637,14 +1634,14 @@ Namespace PluginKit
                                 fkName.FKey.Table = inf.tabledef
                                 inf = dtList.AddTableDef(tableDef, fkName, TLRelations.LeftJoin, "", "")
                                 inf.AddColumn("Folder_ID", TLTreeDefs.FolderTreeNodeName, False) 'default src name
-                                sort = True
+                                foldersJoined = True
                                 Exit For
                             End If
                         End If
                     Next
                 Next
 
-                If Not sort Then
+                If Not foldersJoined Then
                     treeNodes.RemoveFolders()
                 End If
 
@@ -1682,24 +1679,24 @@ Namespace PluginKit
 
             If _dt.Rows.Count > 0 Then
                 Dim dr As DataRow
-                Dim treenode_list As TLTreeViewNode
+                Dim levelNode As TLTreeViewNode
                 For Each dr In _dt.Rows
 
                     Dim key As String = ""
-                    For Each treenode_list In treeNodes.NodeList
-                        If treenode_list.NodeType = Enumerations.TLTreeViewType.tvtUser Then
+                    For Each levelNode In treeNodes.NodeList
+                        If levelNode.NodeType = Enumerations.TLTreeViewType.tvtUser Then
                             If key = "" Then
                                 key = dr(TLTreeDefs.UserTreeNodeName).ToString()
                             Else
                                 key = key & "/" & dr(TLTreeDefs.UserTreeNodeName).ToString()
                             End If
-                        ElseIf treenode_list.NodeType = Enumerations.TLTreeViewType.tvtCategory Then
+                        ElseIf levelNode.NodeType = Enumerations.TLTreeViewType.tvtCategory Then
                             If key = "" Then
                                 key = dr(TLTreeDefs.CategoryTreeNodeName).ToString()
                             Else
                                 key = key & "/" & dr(TLTreeDefs.CategoryTreeNodeName).ToString()
                             End If
-                        ElseIf treenode_list.NodeType = Enumerations.TLTreeViewType.tvtFolder Then
+                        ElseIf levelNode.NodeType = Enumerations.TLTreeViewType.tvtFolder Then
                             If key = "" Then
                                 key = dr(TLTreeDefs.FolderTreeNodeName).ToString()
                             Else
@@ -1895,26 +1892,26 @@ Namespace PluginKit
         'Creates main container for cntData and attaches the given record to it
         Private Function CreateContainerFromData(ByVal tr As System.Data.OleDb.OleDbTransaction, ByVal RecordID As Long, ByVal recordDesc As String, ByVal TableName As String, ByVal cntData As TLPluginUtils.ContainerData) As Long
             If tr Is Nothing Then Return 0
-            Dim docID As Long 'Plug-in object ID
+            Dim pluginObjectID As Long
             Dim cid As Long 'Container ID
             Dim att As TBLAttachmentsBL
             Dim cnt As TBLContainersBL
             Dim r As Defines.TLSensitiveType
             With Me.tlFrameWork
-                docID = .GetObjectIDByName(Me.PluginDef.PluginName) 'Plug-in object ID
-                If docID = 0 Then
+                pluginObjectID = .GetObjectIDByName(Me.PluginDef.PluginName)
+                If pluginObjectID = 0 Then
                     Return Nothing
                 End If
                 r = cntData.Sensitive
                 'Do not use SQLTranslator or other MS SQL dependent things
                 cnt = New TBLContainersBL(tr, .tlconn.DatabaseServerType)
                 If RecordID > 0 Then
-                    cnt.DeleteAttachment(docID, RecordID, TableName)
+                    cnt.DeleteAttachment(pluginObjectID, RecordID, TableName)
                 End If
                 cid = cnt.CreateNewContainer(Me.PluginDef.PluginName, recordDesc, .UserID, .WorkshopID, cntData.FolderID, 0)
 
                 att = New TBLAttachmentsBL(tr, .tlconn.DatabaseServerType)
-                att.AddAttachment(RecordID, docID, cid, True, recordDesc, Me.PluginDef.PluginName, True, TableName.ToUpper, False, True, 0)
+                att.AddAttachment(RecordID, pluginObjectID, cid, True, recordDesc, Me.PluginDef.PluginName, True, TableName.ToUpper, False, True, 0)
             End With
         End Function
 
@@ -2095,14 +2092,14 @@ Namespace PluginKit
 
         Private Function GetParamValue(ByVal ParamsStr As String, ByVal param_name As String) As String
             If ParamsStr Is Nothing Then Return Nothing
-            Dim arr As String
-            Dim arr_param As String()
+            Dim pair As String
+            Dim nameAndValue As String()
             Dim ht As Hashtable
             ht = New Hashtable
-            For Each arr In ParamsStr.Split(";"c)
-                arr_param = arr.Split("="c)
-                If arr_param.Length = 2 Then
-                    ht.Add(arr_param(0), arr_param(1))
+            For Each pair In ParamsStr.Split(";"c)
+                nameAndValue = pair.Split("="c)
+                If nameAndValue.Length = 2 Then
+                    ht.Add(nameAndValue(0), nameAndValue(1))
 
                 End If
             Next

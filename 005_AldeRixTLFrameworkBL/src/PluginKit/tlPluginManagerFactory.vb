@@ -36,13 +36,11 @@ Public Class TLPluginManagerFactory
         If UserSession(DATABASE_SERVER_KEY) Is Nothing Then
             Return Nothing
         End If
-        Dim ServerKey As String
         Dim value As String = CStr(UserSession(DATABASE_SERVER_KEY))
         If String.IsNullOrEmpty(value) Then
             Return Nothing
         End If
-        ServerKey = value
-        Return GenerateKey(ServerKey)
+        Return GenerateKey(value)
     End Function
     Private m_ConnectionString As String
     Private m_DBType As TLDBTYPE

@@ -150,8 +150,7 @@ Public Class StatusEmailSender
         Me.ContainerLinkURLTemplate = ContainerLinkURLTemplate
     End Sub
     Private Function GetContainerURL(ByVal ContainerID As Long) As String
-        Dim Buf As String = String.Format(ContainerLinkURLTemplate, Subdomain, ContainerID)
-        Return Buf
+        Return String.Format(ContainerLinkURLTemplate, Subdomain, ContainerID)
     End Function
     ''' <summary>
     ''' Sends Classic Status Email
@@ -241,7 +240,7 @@ Public Class StatusEmailSender
                 Dim PastTasks As StringBuilder = New StringBuilder()
                 If Settings.ShowPastTasks Then
                     If Not IsDBNull(DR("DueDate")) Then 'Skip tasks without due date
-                        If CInt(DR("Status")) = 1 And CDate(DR("DueDate")) < _
+                        If CInt(DR("Status")) = Defines.TLContainerStatus.Active And CDate(DR("DueDate")) < _
                             System.DateTime.Now.AddDays(-Settings.PastDays) Then
 
                             PastTasks.Append("<tr style=""font-size: 10pt"">")
@@ -260,7 +259,7 @@ Public Class StatusEmailSender
                 Dim WithinTasks As StringBuilder = New StringBuilder()
                 If Settings.ShowWithinDueTasks Then
                     If Not IsDBNull(DR("DueDate")) Then 'Skip tasks without due date
-                        If CInt(DR("Status")) = 1 And _
+                        If CInt(DR("Status")) = Defines.TLContainerStatus.Active And _
                         CDate(DR("DueDate")) >= System.DateTime.Now And _
                         CDate(DR("DueDate")) <= System.DateTime.Now.AddDays(Settings.WithinDays) Then
                             WithinTasks.Append("<tr style=""font-size: 10pt"">")
@@ -279,7 +278,7 @@ Public Class StatusEmailSender
                 Dim ClosedPastTasks As StringBuilder = New StringBuilder()
                 If Settings.ShowClosedPastTasks Then
                     If Not IsDBNull(DR("EndDate")) Then 'Skip tasks without end date
-                        If Not CInt(DR("Status")) = 1 And _
+                        If Not CInt(DR("Status")) = Defines.TLContainerStatus.Active And _
                          CDate(DR("EndDate")) >= System.DateTime.Now.AddDays(-Settings.ClosedDays) Then
                             ClosedPastTasks.Append("<tr style=""font-size: 10pt"">")
                             ClosedPastTasks.AppendFormat("<td> <a href={0}>{1}</a></td>", GetContainerURL(CLng(DR("Container_ID"))), DR("Task_Title"))
