@@ -177,9 +177,8 @@ Partial Public Class TLFrameWorkBL
         Dim FirstNodeList As Boolean
         Dim td As TLTableDefJoinerFK
         Dim s As Boolean
-        Dim zk As String
         Dim permID As Int64
-        Dim retAlias As String
+        Dim permissionColumnSql As String
         Dim ColParts() As String
         Dim expr As String
         Dim i As Integer
@@ -319,7 +318,6 @@ Partial Public Class TLFrameWorkBL
 
                 '-------------------------------- Code for sm$GetPermission function implementarion ---------
                 If tld.field.Contains("SM$GetPermissionType") Then
-                    zk = Nothing
 
 
                     expr = tld.field
@@ -336,12 +334,12 @@ Partial Public Class TLFrameWorkBL
                     If permID > 0 Then
                         ' Attachment_Container_ID is unqualified here, so it must be unambiguous
                         ' across the joined tables.
-                        retAlias = "(select c_id from CanUserViewContainer(" & Me.UserID & "," & Me.WorkshopID & ", Attachment_Container_ID," & permID & ",0,''))"
+                        permissionColumnSql = "(select c_id from CanUserViewContainer(" & Me.UserID & "," & Me.WorkshopID & ", Attachment_Container_ID," & permID & ",0,''))"
 
                         If FirstTable Then
                             Result.Append(",")
                         End If
-                        Result.AppendFormat("{0} {1}", retAlias, tld.ItemAlias)
+                        Result.AppendFormat("{0} {1}", permissionColumnSql, tld.ItemAlias)
 
                     End If
 
@@ -414,14 +412,14 @@ Partial Public Class TLFrameWorkBL
                 ' A joiner with no foreign keys must carry at least one tlcJoin condition to
                 ' supply its ON clause; otherwise EForeignKeyNotAssigned is thrown.
                 If tlJ.foreignKeyList Is Nothing OrElse tlJ.foreignKeyList.Count = 0 Then
-                    Dim bHasNestedQuery As Boolean = False
+                    Dim bHasJoinCondition As Boolean = False
                     For Each cond As TLJoinerCondition In tlJ.tableConditionList
                         If cond.condType = TLPluginUtils.Enumerations.TLCondType.tlcJoin Then
-                            bHasNestedQuery = True
+                            bHasJoinCondition = True
                         End If
                     Next
 
-                    If Not bHasNestedQuery Then
+                    If Not bHasJoinCondition Then
                         Throw New EForeignKeyNotAssigned(String.Format("Foreign key for table '{0}' not assigned", tlJ.tabledef.Name))
                     End If
                 Else
@@ -543,7 +541,7 @@ Partial Public Class TLFrameWorkBL
                     Dim AddCondition As Boolean = False
                     AddCondition = tlCondItem1.SQLParameters IsNot Nothing AndAlso tlCondItem1.SQLParameters.Count > 0
                     If AddCondition Then AddCondition = tlCondItem1.SQLParameters.Count > 0
-                    If Not AddCondition Then AddCondition = tlCondItem1.SQLCondition = 10
+                    If Not AddCondition Then AddCondition = tlCondItem1.SQLCondition = TLPluginUtils.Enumerations.TLCondition.IsNull
                     If AddCondition Then
                         ' Each joiner's conditions form one parenthesised group, and the groups
                         ' are ANDed together. The first group opens with WHERE (, later groups

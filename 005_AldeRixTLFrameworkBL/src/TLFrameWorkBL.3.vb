@@ -138,7 +138,7 @@ Partial Public Class TLFrameWorkBL
         authtable = TLPluginAuthorization.GetFrameworkTableArray()
 
         tr = _tr
-        Dim smsearchjoiner As TLPluginUtils.TLJoinerCondition = Nothing
+        Dim smSearchCondition As TLPluginUtils.TLJoinerCondition = Nothing
         For Each tj As TLTableJoiner In _tr.Items
             ' Only framework tables, those with an empty pluginName, are checked against the
             ' authorization table here; plugin tables are not checked in this loop.
@@ -163,7 +163,7 @@ Partial Public Class TLFrameWorkBL
                     ' the first search condition of each joiner is taken, and a later joiner's
                     ' condition replaces an earlier one.
                     tj.tableConditionList.Remove(tlcond)
-                    smsearchjoiner = tlcond
+                    smSearchCondition = tlcond
                     Exit For
                 End If
             Next
@@ -177,12 +177,12 @@ Partial Public Class TLFrameWorkBL
         ElseIf OnlyCurrentWorkshop = Defines.CntVisibilityType.cvtPublic Then 'for containers in public workshops
             AddKernelPublicWorkshops(tr)
         End If
-        If Not smsearchjoiner Is Nothing Then 'itis smsearch in docsearch-handler
+        If Not smSearchCondition Is Nothing Then 'itis smsearch in docsearch-handler
             Dim fkColumn As String = Nothing
             ' The column may carry a mode after a colon. Example: "SM$Search:1" selects
             ' TS$Select_OR with a last argument of 1, while any other suffix, or none, keeps
             ' TS$Select_AND with 0.
-            Dim zz As String() = smsearchjoiner.column.Split(New Char() {":"c})
+            Dim zz As String() = smSearchCondition.column.Split(New Char() {":"c})
             Dim TS_function As String = "TS$Select_AND"
             Dim dis As Integer = 0
             If zz.Length = 2 AndAlso zz(1) = "1" Then
@@ -208,7 +208,7 @@ Partial Public Class TLFrameWorkBL
             Next
             Dim ftsjoiner As TLTableJoiner = tr.AddTableDef(fts, New TLTableDefJoinerFK(fsk, "", ""), TLPluginUtils.Enumerations.TLRelations.AllColumns, "S_TS", "")
             ' Only the first value of the removed search condition becomes the search value.
-            ftsjoiner.AddCondition("SM$SEARCH", TLPluginUtils.Enumerations.TLCondition.Equal, smsearchjoiner.SQLParameters.Item(0), TLPluginUtils.Enumerations.TLCondType.conAnd, TLPluginUtils.Enumerations.TLLinkType.lnkAND, TLPluginUtils.Enumerations.TLBraketType.bktNone, Nothing, Nothing)
+            ftsjoiner.AddCondition("SM$SEARCH", TLPluginUtils.Enumerations.TLCondition.Equal, smSearchCondition.SQLParameters.Item(0), TLPluginUtils.Enumerations.TLCondType.conAnd, TLPluginUtils.Enumerations.TLLinkType.lnkAND, TLPluginUtils.Enumerations.TLBraketType.bktNone, Nothing, Nothing)
         End If
         Return MakeSQL(tr, ParentCntID, bCheckLookup, False)
     End Function

@@ -495,8 +495,8 @@ Partial Public Class TLFrameWorkBL
                         Exit For
                     End If
                 Else
-                    ' If GetPrefix returns P, ObjPrefix is P followed by TableName, upper-cased.
-                    Dim ObjPrefix = String.Format("{0}{1}", GetPrefix(objectName), TableName).ToUpper
+                    ' If GetPrefix returns P, prefixedTableName is P followed by TableName, upper-cased.
+                    Dim prefixedTableName = String.Format("{0}{1}", GetPrefix(objectName), TableName).ToUpper
                     ' Here the plugin name check is case-sensitive, unlike the one above.
                     If String.Equals("TLDatabasePlugin", objectName) Then
                         If Not row.IsAttachment_Object_TableNull AndAlso String.Equals(row.Attachment_Object_Table.ToUpper, TableName.ToUpper) Then
@@ -506,7 +506,7 @@ Partial Public Class TLFrameWorkBL
                     Else
                         ' For other plugins, a row with no table name matches any TableName.
                         If Not row.IsAttachment_Object_TableNull Then
-                            If String.Equals(row.Attachment_Object_Table.ToUpper, ObjPrefix.ToUpper) OrElse String.Equals(row.Attachment_Object_Table.ToUpper, TableName.ToUpper) Then
+                            If String.Equals(row.Attachment_Object_Table.ToUpper, prefixedTableName.ToUpper) OrElse String.Equals(row.Attachment_Object_Table.ToUpper, TableName.ToUpper) Then
                                 ID = row.Attachment_ID
                                 Exit For
                             End If

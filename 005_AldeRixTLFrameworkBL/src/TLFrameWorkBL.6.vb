@@ -494,8 +494,8 @@ Partial Public Class TLFrameWorkBL
     ''' query.
     ''' </summary>
     Friend Function GetNextOrderInPluginGroup(ByVal GroupID As Int64) As Int32
-        Dim _First_plugin_Order As Int32 = 1
-        If GroupID = 0 Then Return _First_plugin_Order
+        Dim nextOrder As Int32 = 1
+        If GroupID = 0 Then Return nextOrder
         tlconn.Connect()
         Try
             Dim poBL As New TBLWorkshopObjectsBL(tlconn.GetTransaction.Transaction, tlconn.DatabaseServerType)
@@ -503,11 +503,11 @@ Partial Public Class TLFrameWorkBL
             Dim PO_Row As TLWorkshopObjects.tblWorkshopObjectsRow
             If PO_TBL.Rows.Count = 0 Then Exit Try
             PO_Row = CType(PO_TBL.Rows(PO_TBL.Rows.Count - 1), TLWorkshopObjects.tblWorkshopObjectsRow)
-            _First_plugin_Order = PO_Row.Object_Order + 1
+            nextOrder = PO_Row.Object_Order + 1
         Finally
             tlconn.Disconnect()
         End Try
-        Return _First_plugin_Order
+        Return nextOrder
     End Function
     ''' <summary>
     ''' Disconnects only when TryToConnect returned True. IsPluginDisabled and AddPluginToWorkshop
@@ -563,8 +563,8 @@ Partial Public Class TLFrameWorkBL
             Dim cmd As New OleDb.OleDbCommand("select * from tblTableVersions where upper(name)='TBLSTATUSREPORT'")
             cmd.Connection = tlconn.Connection
             cmd.Transaction = tlconn.GetTransaction().Transaction
-            Dim adp As OleDb.OleDbDataReader = cmd.ExecuteReader
-            Return adp.HasRows
+            Dim reader As OleDb.OleDbDataReader = cmd.ExecuteReader
+            Return reader.HasRows
 
 
         Finally

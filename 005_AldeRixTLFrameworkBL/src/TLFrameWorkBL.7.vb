@@ -206,8 +206,7 @@ Partial Public Class TLFrameWorkBL
         tlconn.Connect()
         Try
             Dim ContainerDBl As New BLL.TBLContainerDatesBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
-            Dim dateRow As TLContainerDates.tblContainerDatesRow = ContainerDBl.GetByContainerID(ContainerID)
-            Return dateRow
+            Return ContainerDBl.GetByContainerID(ContainerID)
         Finally
             tlconn.Disconnect()
         End Try
@@ -246,10 +245,10 @@ Partial Public Class TLFrameWorkBL
         Dim ContainerRow As TLContainers.tblContainersRow = GetContainerRow(ContainerID)
         Dim ContainerDates As TLContainerDates.tblContainerDatesRow = GetContainerDatesRow(ContainerID)
         Dim AttachID As Long = GetMainAttachmentID(ContainerID)
-        Dim TBL_ID As String = GetAttachmentObjectTable(AttachID)
+        Dim objectTableName As String = GetAttachmentObjectTable(AttachID)
         Dim pluginName As String = Nothing
-        Dim attachObjectName As String = Nothing
-        Dim pluginRecordID As Long = GetAttachmentRecordID(AttachID, attachObjectName)
+        Dim attachObjectTable As String = Nothing
+        Dim pluginRecordID As Long = GetAttachmentRecordID(AttachID, attachObjectTable)
         Dim PluginVersion As Integer = 0
         GetObjectNameByContainerID(ContainerID, pluginName, PluginVersion)
         Dim newPRID As Long = 0
@@ -271,7 +270,7 @@ Partial Public Class TLFrameWorkBL
             ' newPRID stays 0.
             Dim pluginManager As TLPluginManager = handlerPlugin(pluginName, PluginVersion)
             If Not pluginManager Is Nothing Then
-                newPRID = pluginManager.CopyPluginRow(pluginRecordID, TBL_ID)
+                newPRID = pluginManager.CopyPluginRow(pluginRecordID, objectTableName)
             End If
         End If
 

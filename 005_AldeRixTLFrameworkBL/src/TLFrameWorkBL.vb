@@ -586,7 +586,7 @@ Partial Public Class TLFrameWorkBL
     Public Sub UnRegisterPlugin(ByVal PluginManager As PluginKit.TLPluginManager, ByVal PluginName As String)
 
         'Unregister all plugin tables
-        Dim prevTableDef As AldeRix.TLUpgradeManager.TLTableDef = Nothing
+        Dim pluginTable As AldeRix.TLUpgradeManager.TLTableDef = Nothing
         Dim plugintabledef = PluginManager.PluginDef.PluginTableDef
 
         If plugintabledef IsNot Nothing Then
@@ -605,9 +605,9 @@ Partial Public Class TLFrameWorkBL
 
                 Dim sKey As String
                 For Each sKey In plugintabledef.Keys()
-                    prevTableDef = plugintabledef(sKey)
+                    pluginTable = plugintabledef(sKey)
 
-                    Dim table = databasetabledef.FindByFullName(prevTableDef.FullName)
+                    Dim table = databasetabledef.FindByFullName(pluginTable.FullName)
 
 
                     For Each FKey In table.GetForeignKeys()
@@ -622,8 +622,8 @@ Partial Public Class TLFrameWorkBL
 
 
                 For Each sKey In plugintabledef.Keys()
-                    prevTableDef = plugintabledef(sKey)
-                    Dim table = databasetabledef.FindByFullName(prevTableDef.FullName)
+                    pluginTable = plugintabledef(sKey)
+                    Dim table = databasetabledef.FindByFullName(pluginTable.FullName)
                     table.DropTable()
                 Next
 
@@ -764,8 +764,7 @@ Partial Public Class TLFrameWorkBL
                 ' Only columns from NodesCount onward are written. For example, with NodesCount 2
                 ' and 5 columns, columns 2, 3 and 4 are output, and Nothing values are skipped.
                 For i As Integer = baseColumnCount To tree.DT.Columns.Count - 1
-                    Dim column As DataColumn
-                    column = CType(tree.DT.Columns(i), DataColumn)
+                    Dim column As DataColumn = tree.DT.Columns(i)
                     If node.Data(i) IsNot Nothing Then
                         sb.AppendFormat("<U N='{0}' V='{1}'/>", column.ColumnName, System.Security.SecurityElement.Escape(node.Data(i).ToString))
                     End If

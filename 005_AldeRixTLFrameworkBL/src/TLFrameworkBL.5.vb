@@ -392,10 +392,10 @@ Partial Public Class TLFrameWorkBL
 	Public Function GetStatusList() As Dictionary(Of Byte, String)
 		' Keys are not contiguous (0, 1, 2, 6), so callers must not treat them as a range.
 		Dim StatusList As New Dictionary(Of Byte, String)
-		StatusList.Add(0, "None")
-		StatusList.Add(1, "Active")
-		StatusList.Add(2, "Complete")
-		StatusList.Add(6, "Incomplete")
+		StatusList.Add(Defines.TLContainerStatus.None, "None")
+		StatusList.Add(Defines.TLContainerStatus.Active, "Active")
+		StatusList.Add(Defines.TLContainerStatus.Complete, "Complete")
+		StatusList.Add(Defines.TLContainerStatus.Incomplete, "Incomplete")
 		Return StatusList
 	End Function
 
@@ -547,7 +547,7 @@ Partial Public Class TLFrameWorkBL
 		Dim hasAccess As Boolean = False
 		Me.tlconn.Connect()
 		Dim isTender As Boolean
-		Dim LockedUserId As Long
+		Dim containerWorkshopID As Long
 		Dim containerBL As BLL.TBLContainersBL
 		Try
 			containerBL = New BLL.TBLContainersBL(Me.tlconn.GetTransaction.Transaction(), Me.tlconn.DatabaseServerType)
@@ -558,7 +558,7 @@ Partial Public Class TLFrameWorkBL
 				' A tender container is open only to its owner; any other container is open to
 				' every user. The returned value is the container's Workshop_ID.
 				isTender = cr.Container_tender = 1
-				LockedUserId = cr.Workshop_ID
+				containerWorkshopID = cr.Workshop_ID
 				If isTender Then
 					If Me.UserID = cr.Owner_User_ID Then
 						hasAccess = True
@@ -572,7 +572,7 @@ Partial Public Class TLFrameWorkBL
 		End Try
 		' Returns 0 both when the container does not exist and when access is refused.
 		If hasAccess = True Then
-			Return LockedUserId
+			Return containerWorkshopID
 		Else
 			Return 0
 		End If

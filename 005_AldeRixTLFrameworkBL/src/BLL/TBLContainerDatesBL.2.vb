@@ -184,8 +184,7 @@ Namespace BLL
 
             ' Rows with status 5 and rows with unpublished attachments are removed last, after all
             ' other filters.
-            Dim iStatus As Byte
-            iStatus = 5
+            Dim iStatus As Byte = TLPluginUtils.Enumerations.Defines.TLContainerStatus.Deleted
 
             dv2 = result.DefaultView
             dv2.RowFilter = String.Format("Status <> {0} and Attachment_Publish <> 0", iStatus)
@@ -365,8 +364,8 @@ Namespace BLL
             Dim strDescription As String, strName As String
             Dim iOwnerID As Long
 
-            Dim _sStatus As String
-            _sStatus = ""
+            Dim routeAction As String
+            routeAction = ""
             Dim cBL As TBLContainersBL
             cBL = New TBLContainersBL(SQLTransaction, m_dbtype)
 
@@ -390,9 +389,9 @@ Namespace BLL
             ' "Due Assigned" is used only the first time: the stored due date is null and no
             ' earlier due-date entry exists. Every other case is logged as "Due Changed".
             If cd.IsDueDateNull And HasDueDateChanges(drc.Container_ID) = False Then
-                _sStatus = DUE_ASSIGNED_STRING
+                routeAction = DUE_ASSIGNED_STRING
             Else
-                _sStatus = DUE_CHANGED_STRING
+                routeAction = DUE_CHANGED_STRING
             End If
 
             ' A null stored date is held as Nothing, so clearing an already empty due date counts
@@ -427,7 +426,7 @@ Namespace BLL
                     Dim routeHistoryBL As New TBLRouteHistoryBL(SQLTransaction, m_dbtype)
                     ' The history text reads "old to new", with "[empty]" standing for a missing
                     ' date on either side.
-                    routeHistoryBL.NewEntry(_sStatus, sOldDueDate & " to " & sDueDate, drc.Container_ID, CurrentUserId)
+                    routeHistoryBL.NewEntry(routeAction, sOldDueDate & " to " & sDueDate, drc.Container_ID, CurrentUserId)
                     routeHistoryBL.SubmitEntry()
                 End If
 

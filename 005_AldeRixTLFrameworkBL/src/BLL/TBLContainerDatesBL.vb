@@ -25,9 +25,7 @@ Namespace BLL
         ''' with the same bounds.
         ''' </summary>
         Public Overloads Function GetByDateRange(ByVal startDate As Date, ByVal endDate As Date) As TLContainerDates.tblContainerDatesDataTable
-            Dim result As TLContainerDates.tblContainerDatesDataTable
-            result = GetByDateRange(startDate, endDate, startDate, endDate)
-            Return result
+            Return GetByDateRange(startDate, endDate, startDate, endDate)
         End Function
 
         ''' <summary>
