@@ -86,14 +86,14 @@ Public Class TBLAttachmentsBL
             Dim tblAttachments As TBLAttachmentsBL
             Dim attachmentTbl As TLAttachments.tblAttachmentsDataTable
             Dim attachment As TLAttachments.tblAttachmentsRow
-            Dim attachments As TBLTLMailAttachmentBL
+            Dim mailAttachments As TBLTLMailAttachmentBL
             ' Helpers share this adapter's transaction and database type, so every delete runs in
             ' the same unit of work.
             tblAttachments = New TBLAttachmentsBL(SQLTransaction, m_dbtype)
             attachmentTbl = tblAttachments.GetByParentAttachmentID(AttachmentID)
-            attachments = New TBLTLMailAttachmentBL(SQLTransaction, m_dbtype)
+            mailAttachments = New TBLTLMailAttachmentBL(SQLTransaction, m_dbtype)
             For Each attachment In attachmentTbl.Rows
-                attachments.DeleteAttachmentsByID(attachment.Attachment_ID)
+                mailAttachments.DeleteAttachmentsByID(attachment.Attachment_ID)
                 attachment.Delete()
             Next
             tblAttachments.Update(attachmentTbl)

@@ -18,18 +18,14 @@ Public Class TBLBusIntellSavedReportsBL
     Public Function GetSavedReportsByReportId(ByVal ReportID As Int64, ByVal Workshop_ID As Int64) _
         As TLBusIntellSavedReports.tblBusIntellSavedReportsDataTable
 
-        Dim SavedReports As TLBusIntellSavedReports.tblBusIntellSavedReportsDataTable = Me.GetSavedReportByReportID(ReportID, Workshop_ID)
-
-        Return SavedReports
+        Return Me.GetSavedReportByReportID(ReportID, Workshop_ID)
     End Function
 
     <DataObjectMethod(DataObjectMethodType.[Select], False)> _
     Public Function GetSavedReportsByWorkshopID(ByVal Workshop_ID As Int64) _
         As TLBusIntellSavedReports.tblBusIntellSavedReportsDataTable
 
-        Dim SavedReports As TLBusIntellSavedReports.tblBusIntellSavedReportsDataTable = Me.GetReportsByWorkshopID(Workshop_ID)
-
-        Return SavedReports
+        Return Me.GetReportsByWorkshopID(Workshop_ID)
         
     End Function
 

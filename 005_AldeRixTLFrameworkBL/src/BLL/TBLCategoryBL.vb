@@ -267,22 +267,22 @@ Namespace BLL
 
             Dim dt As TLCategory.tblCategoryDataTable = Me.GetAll
 
-            Dim rootNode As TLFolderTree
+            Dim folderNode As TLFolderTree
             For Each row As TLCategory.tblCategoryRow In dt.Rows
                 ' A disabled folder is left out but its children are kept, so a ParentID may refer
                 ' to a node that is not in the list.
                 If bShowDisabled Or Not (Not row.IsDisabledNull AndAlso row.Disabled) Then
-                    rootNode = New TLFolderTree()
-                    rootNode.ID = row.Category_ID
-                    rootNode.NodeType = TLTreeViewType.tvtCategory
+                    folderNode = New TLFolderTree()
+                    folderNode.ID = row.Category_ID
+                    folderNode.NodeType = TLTreeViewType.tvtCategory
                     If Not row.IsParent_Category_IDNull Then
-                        rootNode.ParentID = row.Parent_Category_ID
+                        folderNode.ParentID = row.Parent_Category_ID
                     Else
-                        rootNode.ParentID = 0
+                        folderNode.ParentID = 0
                     End If
-                    rootNode.Text = row.Category_Name
+                    folderNode.Text = row.Category_Name
 
-                    lst.Add(rootNode)
+                    lst.Add(folderNode)
                 End If
             Next
 
@@ -418,8 +418,7 @@ Namespace BLL
             If dt.Rows.Count > 0 Then
                 Dim row As TLCategory.tblCategoryRow = CType(dt.Rows(0), TLCategory.tblCategoryRow)
                 If Not row.IsParent_Category_IDNull Then
-                    Dim parent As TLCategory.tblCategoryRow = Me.GetByID(row.Parent_Category_ID)(0)
-                    Return parent
+                    Return Me.GetByID(row.Parent_Category_ID)(0)
                 Else
                     Return Nothing
                 End If

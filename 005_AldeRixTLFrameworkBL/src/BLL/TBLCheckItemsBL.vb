@@ -189,13 +189,13 @@ Namespace BLL
         Public Function UpdateLifecycleStageChecklist(ByVal Stage_ID As Long, ByVal Checklist_ID As ArrayList) As Integer
             Dim GenChecklistID As Long
             Dim WorkIndex As Integer = 0
-            Dim iIndex As Integer = 0
+            Dim iLinkedCount As Integer = 0
 
             If Checklist_ID.Count <> 0 Then
                 While WorkIndex <= Checklist_ID.Count - 1
                     GenChecklistID = CLng(Checklist_ID(WorkIndex))
                     ' The return value counts only rows linked here.
-                    iIndex += Me.UpdateStageID(Stage_ID, GenChecklistID)
+                    iLinkedCount += Me.UpdateStageID(Stage_ID, GenChecklistID)
                     WorkIndex += 1
                 End While
             Else
@@ -204,7 +204,7 @@ Namespace BLL
                 ClearUnwantedChecklists(Stage_ID, Checklist_ID)
             End If
 
-            Return iIndex
+            Return iLinkedCount
         End Function
 
     End Class

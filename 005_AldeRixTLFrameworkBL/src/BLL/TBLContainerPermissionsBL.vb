@@ -240,17 +240,17 @@ Namespace BLL
         End Function
 
         Public Sub SavePermissionToGroup(ByVal ContainerID As Long, ByVal PermissionName As String, ByVal GroupId As Long, ByVal Value As Boolean)
-            Dim group_adp As TBLPermissionsBL
-            Dim group_tbl As AldeRix.TLFrameworkBL.DAL.TLPermissions.tblPermissionsDataTable
+            Dim perm_adp As TBLPermissionsBL
+            Dim perm_table As AldeRix.TLFrameworkBL.DAL.TLPermissions.tblPermissionsDataTable
             Dim PermissionID As Long
 
-            group_adp = New TBLPermissionsBL(SQLTransaction, m_dbtype)
-            group_tbl = group_adp.GetByName(PermissionName)
+            perm_adp = New TBLPermissionsBL(SQLTransaction, m_dbtype)
+            perm_table = perm_adp.GetByName(PermissionName)
             ' An unknown permission name is ignored silently, and nothing is saved.
-            If group_tbl.Count = 0 Then
+            If perm_table.Count = 0 Then
                 Exit Sub
             End If
-            PermissionID = group_tbl(0).Permission_ID
+            PermissionID = perm_table(0).Permission_ID
 
             Dim cp_tbl As AldeRix.TLFrameworkBL.DAL.TLContainerPermissions.tblContainerPermissionsDataTable
             Dim cp_row As AldeRix.TLFrameworkBL.DAL.TLContainerPermissions.tblContainerPermissionsRow

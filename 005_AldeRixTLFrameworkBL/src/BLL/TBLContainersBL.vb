@@ -76,12 +76,12 @@ Public Class TBLContainersBL
         Dim usr As New TBLUserSettingsBL(Me.SQLTransaction, m_dbtype)
         Dim i As Integer = usr.GetUserNotificationValue(UserID)
         If i Then
-            Me.NotifyDueDateChange = (i And 2) > 0
-            Me.NotifyNewEntityAssigned = (i And 8) > 0
-            Me.NotifyOwnershipChanged = (i And 4) > 0
-            Me.NotifyClosed = (i And 1) > 0
-            Me.NotifyTeamEntityAssigned = (i And 16) > 0
-            Me.NotifyAll = (i And 64) > 0
+            Me.NotifyDueDateChange = (i And TBLUserSettingsBL.NOTIFICATION_TARGET_DATES_CHANGED) > 0
+            Me.NotifyNewEntityAssigned = (i And TBLUserSettingsBL.NOTIFICATION_NEW_ITEM_ASSIGNED) > 0
+            Me.NotifyOwnershipChanged = (i And TBLUserSettingsBL.NOTIFICATION_OWNERSHIP_CHANGED) > 0
+            Me.NotifyClosed = (i And TBLUserSettingsBL.NOTIFICATION_REQUESTS_CLOSED) > 0
+            Me.NotifyTeamEntityAssigned = (i And TBLUserSettingsBL.NOTIFICATION_NEW_ITEM_ASSIGNED_TO_TEAM) > 0
+            Me.NotifyAll = (i And TBLUserSettingsBL.NOTIFICATION_CONTAINER_ALL) > 0
         End If
     End Sub
 
@@ -359,7 +359,7 @@ Public Class TBLContainersBL
         If notifyOwnerUser Then
             ' The notice (bit 8) goes to the creator, container_User_ID, not to the owner
             ' argument.
-            If MustNotify(container_User_ID, 8) Then
+            If MustNotify(container_User_ID, TBLUserSettingsBL.NOTIFICATION_NEW_ITEM_ASSIGNED) Then
                 'Add record to email notification queue
                 Dim eBL As New TBLEmailNotificationQueueBL(Me.SQLTransaction, m_dbtype)
                 eBL.AddNotification_EntityCreated(container_User_ID, row.Container_ID, container_Name, container_Decsription, container_Workshop_ID)
@@ -387,13 +387,9 @@ Public Class TBLContainersBL
     ''' assignment), 4 (ownership change) and 1 (closed).
     ''' </summary>
     Private Function MustNotify(ByVal _userID As Long, ByVal _notification As Integer) As Boolean
-        Dim bReturn As Boolean = False
-
         Dim usr As New TBLUserSettingsBL(Me.SQLTransaction, m_dbtype)
         Dim i As Integer = usr.GetUserNotificationValue(_userID)
-        bReturn = (i And _notification) > 0
-
-        Return bReturn
+        Return (i And _notification) > 0
     End Function
 
     Public Sub DeleteAttachmentsByObjectID(ByVal ObjectID As Long)
@@ -460,8 +456,7 @@ Public Class TBLContainersBL
             Dim cbl As New TBLCategoryBL(Me.SQLTransaction, Me.m_dbtype)
             Dim ct As TLCategory.tblCategoryDataTable = cbl.GetByID(CntR.Container_Category_ID)
             If ct.Rows.Count > 0 Then
-                Dim cr As TLCategory.tblCategoryRow = CType(ct.Rows(0), TLCategory.tblCategoryRow)
-                Return cr
+                Return CType(ct.Rows(0), TLCategory.tblCategoryRow)
             End If
         End If
 
@@ -605,14 +600,14 @@ Public Class TBLContainersBL
         ' when notifyOriginalOwner is set, bit 4 also goes to the previous owner.
         If isNewContainer Then
             'SEND NOTIFY NewEntityAssigned
-            If MustNotify(ownerUserID, 8) Then
+            If MustNotify(ownerUserID, TBLUserSettingsBL.NOTIFICATION_NEW_ITEM_ASSIGNED) Then
                 'Add record to email notification queue
                 Dim eBL As New TBLEmailNotificationQueueBL(Me.SQLTransaction, m_dbtype)
                 eBL.AddNotification_NewEntityAssigned(ownerUserID, containerID, ContainerTitle, ContainerDescription, row.Workshop_ID)
             End If
         Else
             'SEND NOTIFY EntityAssigned
-            If MustNotify(ownerUserID, 4) Then
+            If MustNotify(ownerUserID, TBLUserSettingsBL.NOTIFICATION_OWNERSHIP_CHANGED) Then
                 'Add record to email notification queue
                 Dim eBL As New TBLEmailNotificationQueueBL(Me.SQLTransaction, m_dbtype)
                 eBL.AddNotification_EntityAssigned(ownerUserID, containerID, ContainerTitle, ContainerDescription, UserFrom, row.Workshop_ID)
@@ -620,7 +615,7 @@ Public Class TBLContainersBL
 
             If notifyOriginalOwner Then
                 'SEND NOTIFY EntityOwnerChangedToUser to notifyOriginalOwner
-                If MustNotify(cOwnerID, 4) Then
+                If MustNotify(cOwnerID, TBLUserSettingsBL.NOTIFICATION_OWNERSHIP_CHANGED) Then
                     'Add record to email notification queue
                     Dim eBL As New TBLEmailNotificationQueueBL(Me.SQLTransaction, m_dbtype)
                     eBL.AddNotification_EntityOwnerChangedToUser(cOwnerID, containerID, ContainerTitle, ContainerDescription, _
@@ -702,7 +697,7 @@ Public Class TBLContainersBL
         hBL.SubmitEntry()
 
         'SEND NOTIFY EntityOwnerChangedToWorkshop
-        If MustNotify(PrevOwnerID, 4) Then
+        If MustNotify(PrevOwnerID, TBLUserSettingsBL.NOTIFICATION_OWNERSHIP_CHANGED) Then
             'Add record to email notification queue
             Dim wsRow As TLWorkshops.tblWorkshopsRow = CType(wsT.Rows(0), TLWorkshops.tblWorkshopsRow)
             Dim eBL As New TBLEmailNotificationQueueBL(Me.SQLTransaction, m_dbtype)
@@ -1037,8 +1032,8 @@ Public Class TBLContainersBL
         Dim DateID As Long = 0
         If Not row.IsContainerDate_IDNull Then DateID = row.ContainerDate_ID
 
-        Dim DBLocal As New TBLContainerDatesBL(Me.SQLTransaction, m_dbtype)
-        Dim dt As TLContainerDates.tblContainerDatesDataTable = DBLocal.GetByID(row.ContainerDate_ID)
+        Dim datesBL As New TBLContainerDatesBL(Me.SQLTransaction, m_dbtype)
+        Dim dt As TLContainerDates.tblContainerDatesDataTable = datesBL.GetByID(row.ContainerDate_ID)
         ' A container whose dates record is missing keeps its status.
         If dt.Rows.Count = 0 Then Exit Sub
 
@@ -1054,7 +1049,7 @@ Public Class TBLContainersBL
             ' Recurrence is cleared on the source dates record and saved before cloning. Only the
             ' new container gets the type back, through UpdateRecuring below.
             row2.SetRecurringNull()
-            DBLocal.Update(dt)
+            datesBL.Update(dt)
             Dim dNext As Date
             ' AddMonths and AddYears clamp to the last valid day. A monthly due date on the 31st
             ' lands on the 30th or at the end of February, and an annual one on 29 February lands
@@ -1091,11 +1086,11 @@ Public Class TBLContainersBL
 
             'Update Container End Date
             If DateID > 0 Then
-                DBLocal.UpdateEndDate(DateID, Now.ToUniversalTime)
+                datesBL.UpdateEndDate(DateID, Now.ToUniversalTime)
             End If
 
             'SEND NOTIFY Closed
-            If MustNotify(ContainerCreator, 1) Then
+            If MustNotify(ContainerCreator, TBLUserSettingsBL.NOTIFICATION_REQUESTS_CLOSED) Then
                 'Add record to email notification queue
                 Dim eBL As New TBLEmailNotificationQueueBL(Me.SQLTransaction, m_dbtype)
                 eBL.AddNotification_EntityClosed(ContainerCreator, ContainerID, ContainerTitle, ContainerDescription, row.Workshop_ID)
@@ -1103,7 +1098,7 @@ Public Class TBLContainersBL
 
         Else
             If DateID > 0 Then
-                DBLocal.UpdateEndDate(DateID, Nothing)
+                datesBL.UpdateEndDate(DateID, Nothing)
             End If
         End If
 
@@ -1124,7 +1119,7 @@ Public Class TBLContainersBL
         End If
 
         'Update Last Modified Date
-        DBLocal.UpdateLastModifiedDate(DateID, Now.ToUniversalTime)
+        datesBL.UpdateLastModifiedDate(DateID, Now.ToUniversalTime)
     End Sub
 
     Public Sub BeginLC(ByVal ContainerID As Long, ByVal LifecyleID As Long)
@@ -1412,7 +1407,7 @@ Public Class TBLContainersBL
         End If
 
         If JuSNB Then
-            Dim cPrevCtOwnerID As Long = cntR.User_ID
+            Dim creatorUserID As Long = cntR.User_ID
 
             If Not JuSB Then
                 stT = sBL.GetByStageSequenceNumberLifecycleID(prevSNum + 1, cntR.LifeCycle_ID)
@@ -1446,10 +1441,10 @@ Public Class TBLContainersBL
                     Dim rT As TLRules.tblRulesDataTable = rlBL.GetByID(stR.Stage_Rule_ID)
                     If rT.Rows.Count = 1 Then
                         Dim rR As TLRules.tblRulesRow = CType(rT.Rows(0), TLRules.tblRulesRow)
-                        ' The rule receives the creator (User_ID) as cPrevCtOwnerID. tryCompile is
+                        ' The rule receives the creator (User_ID) as creatorUserID. tryCompile is
                         ' not wrapped in Try here, unlike in BeginLC, so a failing rule aborts the
                         ' step.
-                        rlBL.tryCompile(rR.Rule_Specification, NewWSUser, Seq, cPrevCtOwnerID, cntR.Workshop_ID, stR.Stage_Owner_ID)
+                        rlBL.tryCompile(rR.Rule_Specification, NewWSUser, Seq, creatorUserID, cntR.Workshop_ID, stR.Stage_Owner_ID)
                     End If
                 End If
 
@@ -1872,7 +1867,7 @@ Public Class TBLContainersBL
 
         Dim NewPELSALIOType As TLPelsalioType = GetPelsalioType(ContainerID)
 
-        Dim OwnerList As nistws.PELSALIOOperationList = Nothing
+        Dim ActiveOps As nistws.PELSALIOOperationList = Nothing
 
         Try
             CanMove = Service.SuccessCompleteOperation(opID, Request_User_ID.ToString)
@@ -1882,15 +1877,15 @@ Public Class TBLContainersBL
 
         ' Step 2 is saved whether or not the service accepted the completion. The container stays
         ' in the workflow when CanMove is False.
-        cntR.pelsalio_step = 2
+        cntR.pelsalio_step = PELSALIOStep.nsWFStart
         Update(cntT)
 
         If CanMove = False Then Exit Sub
 
         'get opened list of operations of this workflow
-        OwnerList = Nothing
+        ActiveOps = Nothing
         Try
-            OwnerList = Service.GetActiveOperations(cntR.pelsalio_wfi_id)
+            ActiveOps = Service.GetActiveOperations(cntR.pelsalio_wfi_id)
         Catch ex As Exception
 
         End Try
@@ -1900,7 +1895,7 @@ Public Class TBLContainersBL
         cntT = Me.GetByID(ContainerID)
         cntR = cntT.Item(0)
         'if list is null then workflow completed and finished
-        If OwnerList Is Nothing OrElse OwnerList.opList.Length = 0 Then
+        If ActiveOps Is Nothing OrElse ActiveOps.opList.Length = 0 Then
 
             cntR.Setnist_stepNull()
             cntR.Setnist_wfi_idNull()
@@ -1921,11 +1916,11 @@ Public Class TBLContainersBL
             End If
         Else
             'we found next operation 
-            Dim NewSegmentKey As String = Me.ExtractSegmentKey(OwnerList.segmentKey)
+            Dim NewSegmentKey As String = Me.ExtractSegmentKey(ActiveOps.segmentKey)
 
 
             'this is a loop inside of current segment
-            If String.Compare(NewSegmentKey, cntR.pelsalio_segment_key, False) = 0 And OwnerList.opListType = 1 Then
+            If String.Compare(NewSegmentKey, cntR.pelsalio_segment_key, False) = 0 And ActiveOps.opListType = 1 Then
                 'if container owned by its own user then close them all
                 If NewPELSALIOType = TLPelsalioType.ntOwner Then
                     'Update records
@@ -1951,11 +1946,11 @@ Public Class TBLContainersBL
                 End If
             Else
                 ' we found next segment
-                cntR.pelsalio_step = 3
+                cntR.pelsalio_step = PELSALIOStep.nsOpStart
                 ' A new segment sets step 3 and points the container at the first returned
                 ' operation. PELSALIO_GotoOperaiton handles the rest of the list below.
-                cntR.pelsalio_work_item_id = OwnerList.opList(0).opID
-                cntR.pelsalio_op_description = OwnerList.opList(0).opDescription
+                cntR.pelsalio_work_item_id = ActiveOps.opList(0).opID
+                cntR.pelsalio_op_description = ActiveOps.opList(0).opDescription
 
             End If
 
@@ -1976,12 +1971,12 @@ Public Class TBLContainersBL
 
                 ' The first operation reuses this container and every further operation gets a
                 ' clone.
-                For x = 0 To OwnerList.opList.Length - 1
+                For x = 0 To ActiveOps.opList.Length - 1
                     If x = 0 Then
                         'put Permissions and update container
-                        Me.PELSALIO_GotoOperaiton(ContainerID, OwnerList.opList(x).opID, False, TimeZoneOffset, NewSegmentKey, OwnerList.opList(x).opDescription)
+                        Me.PELSALIO_GotoOperaiton(ContainerID, ActiveOps.opList(x).opID, False, TimeZoneOffset, NewSegmentKey, ActiveOps.opList(x).opDescription)
                     Else
-                        Me.PELSALIO_GotoOperaiton(ContainerID, OwnerList.opList(x).opID, True, TimeZoneOffset, NewSegmentKey, OwnerList.opList(x).opDescription)
+                        Me.PELSALIO_GotoOperaiton(ContainerID, ActiveOps.opList(x).opID, True, TimeZoneOffset, NewSegmentKey, ActiveOps.opList(x).opDescription)
                     End If
                 Next
             Else
@@ -1990,9 +1985,9 @@ Public Class TBLContainersBL
                 ' For role types the group of the finished operation is removed; each new
                 ' operation creates its own group.
                 grp.DeletePelsalioGroup(GroupName)
-                For x = 0 To OwnerList.opList.Length - 1
+                For x = 0 To ActiveOps.opList.Length - 1
                     'put Permissions and update the container
-                    Me.PELSALIO_GotoOperaiton(ContainerID, OwnerList.opList(x).opID, False, TimeZoneOffset, NewSegmentKey, OwnerList.opList(x).opDescription, NewPELSALIOType)
+                    Me.PELSALIO_GotoOperaiton(ContainerID, ActiveOps.opList(x).opID, False, TimeZoneOffset, NewSegmentKey, ActiveOps.opList(x).opDescription, NewPELSALIOType)
                 Next
 
             End If
@@ -2059,7 +2054,7 @@ Public Class TBLContainersBL
                         cntDt = Me.GetByID(containerID)
                         cntR = cntDt.Item(0)
                         cntR.pelsalio_segment_key = SegmentKey
-                        cntR.pelsalio_step = 4
+                        cntR.pelsalio_step = PELSALIOStep.nsContainerUpdated
                         Me.Update(cntDt)
                     Else
                         'assign to others
@@ -2077,7 +2072,7 @@ Public Class TBLContainersBL
                         cntR.pelsalio_wfi_id = NewWorkflowID
                         cntR.pelsalio_session_guid = NewSessionID
                         cntR.pelsalio_segment_key = SegmentKey
-                        cntR.pelsalio_step = 4
+                        cntR.pelsalio_step = PELSALIOStep.nsContainerUpdated
                         cntR.pelsalio_work_item_id = OpID
                         cntR.pelsalio_op_description = OpDescription
                         Me.Update(cntDt)
@@ -2154,7 +2149,7 @@ Public Class TBLContainersBL
         ' Step 1, a new session GUID and open status are saved before calling the service. Every
         ' failure below clears the pelsalio fields again, so a container is never left half started.
         cntR.pelsalio_session_guid = NewSessionID.ToString
-        cntR.pelsalio_step = 1
+        cntR.pelsalio_step = PELSALIOStep.nsInitWF
         cntR.Status = TLPluginUtils.Enumerations.Defines.TLContainerStatus.csOpen
         Update(cntT)
 
@@ -2189,19 +2184,19 @@ Public Class TBLContainersBL
 
         cntT = Me.GetByID(ContainerID)
         cntR = cntT.Item(0)
-        cntR.pelsalio_step = 2
+        cntR.pelsalio_step = PELSALIOStep.nsWFStart
         cntR.pelsalio_wfi_id = NewWorkflowID
         Update(cntT)
 
-        Dim OwnerList As nistws.PELSALIOOperationList = Nothing
+        Dim ActiveOps As nistws.PELSALIOOperationList = Nothing
 
         Try
-            OwnerList = Service.GetActiveOperations(NewWorkflowID)
+            ActiveOps = Service.GetActiveOperations(NewWorkflowID)
         Catch ex As Exception
 
         End Try
 
-        If OwnerList Is Nothing OrElse OwnerList.opList.Length = 0 Then
+        If ActiveOps Is Nothing OrElse ActiveOps.opList.Length = 0 Then
             'SOMETHING IS WRONG
             cntT = Me.GetByID(ContainerID)
             cntR = cntT.Item(0)
@@ -2217,14 +2212,14 @@ Public Class TBLContainersBL
             'WF STARTED OPERATION GENERATED
             ' SegmentKey -"Session"+"item id"
 
-            Dim SegmentKey As String = Me.ExtractSegmentKey(OwnerList.segmentKey)
+            Dim SegmentKey As String = Me.ExtractSegmentKey(ActiveOps.segmentKey)
 
             cntT = Me.GetByID(ContainerID)
             cntR = cntT.Item(0)
-            cntR.pelsalio_step = 3
+            cntR.pelsalio_step = PELSALIOStep.nsOpStart
             cntR.pelsalio_wfi_id = NewWorkflowID
-            cntR.pelsalio_work_item_id = OwnerList.opList(0).opID
-            cntR.pelsalio_op_description = OwnerList.opList(0).opDescription
+            cntR.pelsalio_work_item_id = ActiveOps.opList(0).opID
+            cntR.pelsalio_op_description = ActiveOps.opList(0).opDescription
             Update(cntT)
 
             ' Check type of this segment
@@ -2238,22 +2233,22 @@ Public Class TBLContainersBL
             If NewType = TLPelsalioType.ntOwner Then
 
                 Dim x As Integer = 0
-                For x = 0 To OwnerList.opList.Length - 1
+                For x = 0 To ActiveOps.opList.Length - 1
 
                     If x = 0 Then
                         'put Permissions and update container
-                        Me.PELSALIO_GotoOperaiton(ContainerID, OwnerList.opList(x).opID, False, TimeZoneOffset, SegmentKey, OwnerList.opList(x).opDescription, TLPelsalioType.ntOwner)
+                        Me.PELSALIO_GotoOperaiton(ContainerID, ActiveOps.opList(x).opID, False, TimeZoneOffset, SegmentKey, ActiveOps.opList(x).opDescription, TLPelsalioType.ntOwner)
                     Else
-                        Me.PELSALIO_GotoOperaiton(ContainerID, OwnerList.opList(x).opID, True, TimeZoneOffset, SegmentKey, OwnerList.opList(x).opDescription, TLPelsalioType.ntOwner)
+                        Me.PELSALIO_GotoOperaiton(ContainerID, ActiveOps.opList(x).opID, True, TimeZoneOffset, SegmentKey, ActiveOps.opList(x).opDescription, TLPelsalioType.ntOwner)
                     End If
 
                 Next
             Else
                 Dim x As Integer
-                For x = 0 To OwnerList.opList.Length - 1
+                For x = 0 To ActiveOps.opList.Length - 1
                     'put Permissions and update the container
 
-                    Me.PELSALIO_GotoOperaiton(ContainerID, OwnerList.opList(x).opID, False, TimeZoneOffset, SegmentKey, OwnerList.opList(x).opDescription, NewType)
+                    Me.PELSALIO_GotoOperaiton(ContainerID, ActiveOps.opList(x).opID, False, TimeZoneOffset, SegmentKey, ActiveOps.opList(x).opDescription, NewType)
                 Next
 
             End If
@@ -2392,7 +2387,7 @@ Public Class TBLContainersBL
             cntR = cntDT.Item(0)
 
             cntR.pelsalio_segment_key = SegmentKey
-            cntR.pelsalio_step = 4
+            cntR.pelsalio_step = PELSALIOStep.nsContainerUpdated
             Update(cntDT)
             'Container segment key is remembered for next step
 

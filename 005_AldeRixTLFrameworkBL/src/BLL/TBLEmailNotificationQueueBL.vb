@@ -121,13 +121,13 @@ Public Class TBLEmailNotificationQueueBL
             mailGenerator.init(SQLTransaction, m_dbtype)
             Dim notificationsQueue As New TLSignupFrameworkBL.BLL.TLSNotificationsQueueBL(signup.tlconn.GetTransaction().Transaction, signup.tlconn.DatabaseServerType)
 
-            Dim additionalTlUsrId As Date? = Nothing
+            Dim queueLastTry As Date? = Nothing
 
             ' With no member ID nothing is inserted, but the signup transaction is still committed
             ' and the connection closed.
             If memberID > 0 Then
                 ' The body is stored as UTF-8 bytes, so readers must decode it as UTF-8.
-                notificationsQueue.Insert(Date.Now, memberID, userID, emailAddress, Text.Encoding.UTF8.GetBytes(mailGenerator.GenerateBody()), subject, additionalTlUsrId)
+                notificationsQueue.Insert(Date.Now, memberID, userID, emailAddress, Text.Encoding.UTF8.GetBytes(mailGenerator.GenerateBody()), subject, queueLastTry)
             End If
             ' This commit is reached only if generation and insert did not throw. Finally
             ' disconnects in every case.

@@ -130,15 +130,13 @@ Public Class TBLFoldersBL
     ''' </summary>
     Public Function GetParentFolder(ByVal folderID As Long) As DAL.TLFolders.tblFoldersRow
         Dim tmpFolder As DAL.TLFolders.tblFoldersRow
-        Dim parentFolder As DAL.TLFolders.tblFoldersRow
 
         Dim tmpDT As DAL.TLFolders.tblFoldersDataTable = GetByID(folderID)
         If tmpDT.Rows.Count > 0 Then
             tmpFolder = CType(tmpDT.Rows(0), DAL.TLFolders.tblFoldersRow)
             If Not tmpFolder.IsFolder_Parent_IDNull Then
                 'get parent id row in the Fodler table
-                parentFolder = GetByID(tmpFolder.Folder_Parent_ID)(0)
-                Return parentFolder
+                Return GetByID(tmpFolder.Folder_Parent_ID)(0)
             Else
                 Return Nothing
             End If
@@ -244,7 +242,7 @@ Public Class TBLFoldersBL
                 tmpS = ""
 
                 'we add the indentation marks for the child's level
-                For i = CType(1, Long) To childIdentNumber
+                For i = 1 To childIdentNumber
                     tmpS = tmpS & "--"
                 Next
 

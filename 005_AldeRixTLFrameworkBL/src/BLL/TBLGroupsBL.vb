@@ -16,25 +16,22 @@ Namespace BLL
 #End Region
 #Region "ActionMethods"
         Public Function GetUsersGroups(ByVal User_ID As Long, ByVal Workshop_ID As Long) As AldeRix.TLFrameworkBL.DAL.TLGroups.tblGroupsDataTable
-            Dim dt As AldeRix.TLFrameworkBL.DAL.TLGroups.tblGroupsDataTable
-
-            dt = GetByUserID_WorkshopID(User_ID, Workshop_ID)
-            Return dt
+            Return GetByUserID_WorkshopID(User_ID, Workshop_ID)
         End Function
         ''' <summary>
         ''' A missing group ID does nothing. For a found group, preview memberships are removed
         ''' before group memberships.
         ''' </summary>
         Private Sub DisableGroup(ByVal Group_ID As Long)
-            Dim lcBL As New TBLGroupsBL(SQLTransaction, m_dbtype)
+            Dim groupsBL As New TBLGroupsBL(SQLTransaction, m_dbtype)
             Dim dr As AldeRix.TLFrameworkBL.DAL.TLGroups.tblGroupsRow
             Dim dt As AldeRix.TLFrameworkBL.DAL.TLGroups.tblGroupsDataTable
-            dt = lcBL.GetByID(Group_ID)
+            dt = groupsBL.GetByID(Group_ID)
             If dt.Count = 0 Then
             Else
                 dr = dt.Item(0)
                 dr.Group_Disabled = True
-                lcBL.Update(dt)
+                groupsBL.Update(dt)
 
                 ' Edit the "tblPreviewMemberships" table
                 Dim PMbl As New TBLPreviewMembershipsBL(SQLTransaction, m_dbtype)

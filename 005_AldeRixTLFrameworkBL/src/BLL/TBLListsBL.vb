@@ -3,7 +3,6 @@ Imports AldeRix.TLFrameworkBL.DAL
 Imports AldeRix.TLFrameworkBL.Exceptions
 Imports AldeRix.TLDBUtils
 Imports AldeRix.TLFrameworkBL.DATA
-Imports Lantelix.MimeMapping
 Imports System.Web
 Imports System.Web.SessionState
 

@@ -30,25 +30,25 @@ Public Class TBLTLMailFileAttachmentBL
         Me.Update(ds)
     End Sub
     Public Sub DeleteAttachments(ByVal Mail_ID As Long)
-        Dim mails As TLMailFileAttachment.tblMailFileAttachmentDataTable
-        Dim emails As TLMailFileAttachment.tblMailFileAttachmentRow
+        Dim links As TLMailFileAttachment.tblMailFileAttachmentDataTable
+        Dim link As TLMailFileAttachment.tblMailFileAttachmentRow
         ' Only link rows are deleted, matched by mail here and by file in DeleteMailFileByID.
-        mails = GetByMailID(Mail_ID)
-        For Each emails In mails.Rows
-            emails.Delete()
+        links = GetByMailID(Mail_ID)
+        For Each link In links.Rows
+            link.Delete()
         Next
-        Update(mails)
+        Update(links)
 
     End Sub
 
     Public Sub DeleteMailFileByID(ByVal Attachment_ID As Long)
-        Dim mails As TLMailFileAttachment.tblMailFileAttachmentDataTable
-        Dim emails As TLMailFileAttachment.tblMailFileAttachmentRow
-        mails = GetByMailFileID(Attachment_ID)
-        For Each emails In mails.Rows
-            emails.Delete()
+        Dim links As TLMailFileAttachment.tblMailFileAttachmentDataTable
+        Dim link As TLMailFileAttachment.tblMailFileAttachmentRow
+        links = GetByMailFileID(Attachment_ID)
+        For Each link In links.Rows
+            link.Delete()
         Next
-        Update(mails)
+        Update(links)
     End Sub
 
 End Class

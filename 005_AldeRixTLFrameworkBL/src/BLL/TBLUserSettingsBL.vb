@@ -51,7 +51,7 @@ Public Class TBLUserSettingsBL
 	''' </summary>
 	Public Function GetUserNotificationValue(ByVal UserID As Long) As Integer
 		Dim tmpTLUserSettings As DAL.TLUserSettings.tblUserSettingsDataTable = GetByUserIDSettingName(UserID, SETTINGS_NAME_NOTIFICATION)
-		If tmpTLUserSettings.Rows.Count = 0 Then Return 0
+		If tmpTLUserSettings.Rows.Count = 0 Then Return NOTIFICATION_ALLOFF
 		Dim tmpTLUserSetting As DAL.TLUserSettings.tblUserSettingsRow = tmpTLUserSettings.Rows(0)
 
 		Dim result As Int32
@@ -59,7 +59,7 @@ Public Class TBLUserSettingsBL
 		If Int32.TryParse(tmpTLUserSetting.UserSettings_Setting_Value, result) Then
 			Return result
 		Else
-			Return 0
+			Return NOTIFICATION_ALLOFF
 		End If
 
 	End Function
@@ -116,7 +116,7 @@ Public Class TBLUserSettingsBL
 		' Users with no recorded change get a fixed fallback change date instead of an error.
 		If tmpTLUserSettings.Rows.Count = 0 Then
 			passwordChanged = Date.ParseExact("20080819", DATETIME_FORMAT, Nothing)
-			passwordChanged = passwordChanged.AddDays(-1 * (PASSWORD_EXPIRE_DAYS - 10))
+			passwordChanged = passwordChanged.AddDays(-1 * (PASSWORD_EXPIRE_DAYS - PASSWORD_EXPIRE_REMINDER_DAYS))
 		Else
 			Dim tmpTLUserSetting As DAL.TLUserSettings.tblUserSettingsRow = tmpTLUserSettings.Rows(0)
 			Dim dateString As String = tmpTLUserSetting.UserSettings_Setting_Value
@@ -124,7 +124,7 @@ Public Class TBLUserSettingsBL
 			passwordChanged = Date.ParseExact(dateString, DATETIME_FORMAT, Nothing)
 		End If
 
-        Dim expireReminder As Date = passwordChanged.AddDays(PASSWORD_EXPIRE_DAYS - 10)
+        Dim expireReminder As Date = passwordChanged.AddDays(PASSWORD_EXPIRE_DAYS - PASSWORD_EXPIRE_REMINDER_DAYS)
 		Dim expireDate As DateTime = passwordChanged.AddDays(PASSWORD_EXPIRE_DAYS)
 
 		' Expiry is checked before the reminder, because an expired date is also past the reminder

@@ -216,7 +216,7 @@ Public Class TBLUsersBL
     Public Function AddUserToWorkshop(ByVal UID As Long, ByVal WID As Long) As Boolean
         Dim tblWorkshopUsers As New TBLWorkshopUsersBL(SQLTransaction, m_dbtype)
         Dim tblWorkshop As New TBLWorkshopsBL(SQLTransaction, m_dbtype)
-        Dim rootWorkshopID As Long = tblWorkshop.GetRootCategoryIDByWorkshopID(WID)
+        Dim rootCategoryID As Long = tblWorkshop.GetRootCategoryIDByWorkshopID(WID)
         Dim tblWorkshopUser As DAL.TLWorkshopUsers.tblWorkshopUsersDataTable = _
             tblWorkshopUsers.GetByWorkshopIDUserID(WID, UID)
         Dim workshopUser As DAL.TLWorkshopUsers.tblWorkshopUsersRow
@@ -224,7 +224,7 @@ Public Class TBLUsersBL
             workshopUser = tblWorkshopUser.NewtblWorkshopUsersRow
             workshopUser.Workshop_ID = WID
             workshopUser.User_ID = UID
-            workshopUser.Category_ID = rootWorkshopID
+            workshopUser.Category_ID = rootCategoryID
             tblWorkshopUser.Rows.Add(workshopUser)
             tblWorkshopUsers.Update(tblWorkshopUser)
             Return True

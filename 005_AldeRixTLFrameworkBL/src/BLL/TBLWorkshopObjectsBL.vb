@@ -87,16 +87,16 @@ Public Class TBLWorkshopObjectsBL
     ''' </summary>
     Public Sub CreateWO(ByVal Object_Order As Int32, ByVal Object_PluginGroup As Int64, ByVal Workshop_ID As Int64, ByVal Object_ID As Int64, ByVal Item_Sensitive As Int16, ByVal IsWorkshopTemplate As Boolean)
         Dim dtwo As New DAL.TLWorkshopObjects.tblWorkshopObjectsDataTable
-        Dim roww0 As DAL.TLWorkshopObjects.tblWorkshopObjectsRow = dtwo.NewtblWorkshopObjectsRow
-        roww0.Object_Order = Object_Order
-        roww0.Object_PluginGroup = Object_PluginGroup
-        roww0.Workshop_ID = Workshop_ID
-        roww0.Object_ID = Object_ID
-        roww0.Item_Sensitive = Item_Sensitive
-        roww0.IsWorkshopTemplate = IsWorkshopTemplate
+        Dim newRow As DAL.TLWorkshopObjects.tblWorkshopObjectsRow = dtwo.NewtblWorkshopObjectsRow
+        newRow.Object_Order = Object_Order
+        newRow.Object_PluginGroup = Object_PluginGroup
+        newRow.Workshop_ID = Workshop_ID
+        newRow.Object_ID = Object_ID
+        newRow.Item_Sensitive = Item_Sensitive
+        newRow.IsWorkshopTemplate = IsWorkshopTemplate
 
 
-        dtwo.AddtblWorkshopObjectsRow(roww0)
+        dtwo.AddtblWorkshopObjectsRow(newRow)
 
         Update(dtwo)
     End Sub

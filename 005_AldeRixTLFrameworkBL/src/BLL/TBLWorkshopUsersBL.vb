@@ -34,8 +34,8 @@ Public Class TBLWorkshopUsersBL
     ''' A CID of 0 clears the root category by storing null. When the user has no row in the
     ''' workshop, nothing is written. Only the first matching row is changed.
     ''' </summary>
-    Public Sub UpdateRootCategory(ByVal WUD As Int64, ByVal UID As Int64, ByVal CID As Int64)
-        Dim workshopUsers As TLWorkshopUsers.tblWorkshopUsersDataTable = Me.GetByWorkshopIDUserID(WUD, UID)
+    Public Sub UpdateRootCategory(ByVal WID As Int64, ByVal UID As Int64, ByVal CID As Int64)
+        Dim workshopUsers As TLWorkshopUsers.tblWorkshopUsersDataTable = Me.GetByWorkshopIDUserID(WID, UID)
         If workshopUsers.Rows.Count = 0 Then Exit Sub
         Dim workshopUsersRow As TLWorkshopUsers.tblWorkshopUsersRow = workshopUsers.Rows(0)
         If CID = 0 Then
@@ -49,8 +49,8 @@ Public Class TBLWorkshopUsersBL
     ''' Returns 0 both when the user is not in the workshop and when no root category is set, so
     ''' callers cannot tell these cases apart.
     ''' </summary>
-    Public Function GetRootCategory(ByVal WUD As Int64, ByVal UID As Int64) As Int64
-        Dim workshopUsers As TLWorkshopUsers.tblWorkshopUsersDataTable = Me.GetByWorkshopIDUserID(WUD, UID)
+    Public Function GetRootCategory(ByVal WID As Int64, ByVal UID As Int64) As Int64
+        Dim workshopUsers As TLWorkshopUsers.tblWorkshopUsersDataTable = Me.GetByWorkshopIDUserID(WID, UID)
         If workshopUsers.Rows.Count = 0 Then Return 0
         Dim workshopUsersRow As TLWorkshopUsers.tblWorkshopUsersRow = workshopUsers.Rows(0)
         If workshopUsersRow.IsCategory_IDNull Then Return 0
@@ -128,8 +128,7 @@ Public Class TBLWorkshopUsersBL
             groupsMembershipBL.RemoveUserFromGroup(userID, groupRow.Group_ID)
         Next
         Me.DeleteByWorkshopIDUserID(workshopID, userID)
-        Dim actWorkshopID As Int64 = Me.GetInitialWorkshop(userID)
-        Return actWorkshopID
+        Return Me.GetInitialWorkshop(userID)
     End Function
 
     ''' <summary>

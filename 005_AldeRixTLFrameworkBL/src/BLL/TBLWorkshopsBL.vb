@@ -70,14 +70,13 @@ Public Class TBLWorkshopsBL
     ''' caller decides about commit or rollback.
     ''' </summary>
     Function CreateNewWorkshop(ByVal WorkshopName As String, ByVal WorkshopDescription As String, ByVal userID As Int64, Optional ByVal bCreateWorkshopDefault As Boolean = False) As Long
-        Dim newworkshopID As Long = 0
         Dim catbl As New TBLCategoryBL(SqlTransaction, m_dbtype)
         ' The category is created first because the workshop row needs its id as the root
         ' category.
         Dim idCategory As Int64 = catbl.AddCategory(WorkshopName, 0, False)
 
 
-        Dim newid As Int64
+        Dim adminGroupID As Int64
         Dim wstbl As DAL.TLWorkshops.tblWorkshopsDataTable
         Dim wsrow As DAL.TLWorkshops.tblWorkshopsRow
 
@@ -118,7 +117,7 @@ Public Class TBLWorkshopsBL
         grpbl.Update(dtGroups)
         ' The admin group id is kept here because grprow is reused for the Default group. Only the
         ' admin group gets the permission and the creator's membership.
-        newid = grprow.Group_ID
+        adminGroupID = grprow.Group_ID
         If bCreateWorkshopDefault Then
             dtGroups = New DAL.TLGroups.tblGroupsDataTable
             grprow = dtGroups.NewtblGroupsRow
@@ -151,12 +150,12 @@ Public Class TBLWorkshopsBL
         Dim gprbl As New TBLGroupPermissionBL(SqlTransaction, m_dbtype)
 
         ' Permission_ID is read after prbl.Update has stored the permission row.
-        gprbl.Insert(newid, rowPerm.Permission_ID)
+        gprbl.Insert(adminGroupID, rowPerm.Permission_ID)
 
         'and the group-membership
         Dim gublbl As New TBLGroupMembershipBL(SqlTransaction, m_dbtype)
 
-        gublbl.Insert(newid, userID)
+        gublbl.Insert(adminGroupID, userID)
 
 
         'and the pluginGroup
@@ -194,8 +193,7 @@ Public Class TBLWorkshopsBL
         ds.Rows.Add(dr)
         pbl.Update(ds)
 
-        newworkshopID = idworkshop
-        Return newworkshopID
+        Return idworkshop
     End Function
 
     ''' <summary>
@@ -218,8 +216,8 @@ Public Class TBLWorkshopsBL
         'zuerst die gruppe löschen
         Dim wsobl As New TBLWorkshopObjectsBL(SqlTransaction, m_dbtype)
         Dim prbl As New TBLPriorityBL(SqlTransaction, m_dbtype)
-        Dim permbl As New TBLPreviewMembershipsBL(SqlTransaction, m_dbtype)
-        permbl.DeleteByWorkshopID(Workshop_id)
+        Dim pmbl As New TBLPreviewMembershipsBL(SqlTransaction, m_dbtype)
+        pmbl.DeleteByWorkshopID(Workshop_id)
         'first unsubscribe all users
         Dim wsbl As New TBLWorkshopUsersBL(SqlTransaction, m_dbtype)
 
@@ -348,15 +346,15 @@ Public Class TBLWorkshopsBL
     ''' Returns Nothing when the workshop does not exist.
     ''' </summary>
     Function GetWorkshopNameByWorkshopID(ByVal WorkshopID As Int64) As String
-        Dim paddp As DAL.TLWorkshops.tblWorkshopsDataTable = GetByID(WorkshopID)
+        Dim dt As DAL.TLWorkshops.tblWorkshopsDataTable = GetByID(WorkshopID)
 
-        If paddp.Rows.Count = 0 Then
+        If dt.Rows.Count = 0 Then
             Return Nothing
         End If
 
-        Dim prow As DAL.TLWorkshops.tblWorkshopsRow
-        prow = paddp.Rows(0)
-        Return prow.Workshop_Name
+        Dim row As DAL.TLWorkshops.tblWorkshopsRow
+        row = dt.Rows(0)
+        Return row.Workshop_Name
 
     End Function
 
@@ -364,33 +362,33 @@ Public Class TBLWorkshopsBL
     ''' Returns 0 when the workshop does not exist.
     ''' </summary>
     Function GetRootCategoryIDByWorkshopID(ByVal WorkshopID As Int64) As Long
-        Dim paddp As DAL.TLWorkshops.tblWorkshopsDataTable = GetByID(WorkshopID)
+        Dim dt As DAL.TLWorkshops.tblWorkshopsDataTable = GetByID(WorkshopID)
 
-        If paddp.Rows.Count = 0 Then
+        If dt.Rows.Count = 0 Then
             Return 0
         End If
 
-        Dim prow As DAL.TLWorkshops.tblWorkshopsRow
-        prow = paddp.Rows(0)
-        Return prow.Workshop_Root_Category_ID
+        Dim row As DAL.TLWorkshops.tblWorkshopsRow
+        row = dt.Rows(0)
+        Return row.Workshop_Root_Category_ID
 
     End Function
     ''' <summary>
     ''' Returns Nothing when the workshop is missing or has no GUID.
     ''' </summary>
     Function GetWorkshopGUIDByWorkshopID(ByVal WorkshopID As Int64) As String
-        Dim paddp As DAL.TLWorkshops.tblWorkshopsDataTable = GetByID(WorkshopID)
+        Dim dt As DAL.TLWorkshops.tblWorkshopsDataTable = GetByID(WorkshopID)
 
-        If paddp.Rows.Count = 0 Then
+        If dt.Rows.Count = 0 Then
             Return Nothing
         End If
 
-        Dim prow As DAL.TLWorkshops.tblWorkshopsRow = paddp.Rows(0)
-        If prow.IsWorkshop_GUIDNull() Then
+        Dim row As DAL.TLWorkshops.tblWorkshopsRow = dt.Rows(0)
+        If row.IsWorkshop_GUIDNull() Then
             Return Nothing
 
         Else
-            Return prow.Workshop_GUID
+            Return row.Workshop_GUID
 
         End If
 
@@ -400,18 +398,18 @@ Public Class TBLWorkshopsBL
     ''' A missing workshop counts as disabled, and a null flag counts as enabled.
     ''' </summary>
     Function IsWorkshopDisabled(ByVal WorkshopID As Int64) As Boolean
-        Dim paddp As DAL.TLWorkshops.tblWorkshopsDataTable = GetByID(WorkshopID)
+        Dim dt As DAL.TLWorkshops.tblWorkshopsDataTable = GetByID(WorkshopID)
 
-        If paddp.Rows.Count = 0 Then
+        If dt.Rows.Count = 0 Then
             Return True
         End If
 
-        Dim prow As DAL.TLWorkshops.tblWorkshopsRow = paddp.Rows(0)
-        If prow.IsWorkshop_DisabledNull() Then
+        Dim row As DAL.TLWorkshops.tblWorkshopsRow = dt.Rows(0)
+        If row.IsWorkshop_DisabledNull() Then
             Return False
 
         Else
-            Return prow.Workshop_Disabled
+            Return row.Workshop_Disabled
 
         End If
     End Function

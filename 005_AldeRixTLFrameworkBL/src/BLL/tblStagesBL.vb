@@ -36,9 +36,9 @@ Namespace BLL
         ''' <returns>A dictionary containing defined workflow Stage owner Type</returns>
         Public Function GetStageOwnerTypeList() As Generic.Dictionary(Of Byte, String)
             Dim StageType As New Generic.Dictionary(Of Byte, String)
-            StageType.Add(1, "Other " & GetUserAlias)
-            StageType.Add(2, GetWorkshopAlias)
-            StageType.Add(3, "Myself")
+            StageType.Add(StageOwnerType.User, "Other " & GetUserAlias)
+            StageType.Add(StageOwnerType.Workshop, GetWorkshopAlias)
+            StageType.Add(StageOwnerType.Myself, "Myself")
             Return StageType
         End Function
 
@@ -178,8 +178,7 @@ Namespace BLL
             For Each chrow As TLChecklist.tblChecklistRow In chlist.Rows
                 cbl.DeleteChecklist(chrow.Checklist_ID)
             Next
-            Dim ret As Integer = MyBase.DeleteByStageID(Stage_ID)
-            Return ret
+            Return MyBase.DeleteByStageID(Stage_ID)
         End Function
         Public Overrides Function DeleteByLifecycleID(ByVal Lifecycle_ID As Long) As Integer
             Dim dt As TLStages.tblStagesDataTable = Me.GetByLifecycleID(Lifecycle_ID)
