@@ -260,17 +260,16 @@ Public Class TBLAttachmentsBL
             Throw New EObjectTypeIDNotFound(String.Format("Plugin with ID = {0} not found", ObjectTypeID))
 
         End If
-        ' Only the first attachment found for the object is compared. A match on type, container
+        ' Every attachment found for the object is compared. A match on type, container
         ' and object throws EAttachmentAlreadyExists.
         atts_tmp = GetByObjectID(ObjectID)
-        If atts_tmp.Rows.Count > 0 Then
-            att = CType(atts_tmp.Rows(0), TLAttachments.tblAttachmentsRow)
+        For Each att In atts_tmp.Rows
             If att.Attachment_Object_Type_ID = ObjectTypeID And att.Attachment_Container_ID = ContainerID And att.Attachment_Object_ID = ObjectID Then
 
                 Throw New EAttachmentAlreadyExists("Attachment already exists")
 
             End If
-        End If
+        Next
         pluginRow = CType(pluginTbl.Rows(0), TLObjects.tblObjectsRow)
 
 
@@ -415,7 +414,12 @@ Public Class TBLAttachmentsBL
             Me.Update(subatts)
         Else
             mainattachment = GetMainAttachmentIDByAttachmentID(attachmentID)
-            ChangeHiddenFlag(mainattachment, hiddenFlag)
+            If mainattachment = attachmentID Then
+                att.Attachment_Hidden = hiddenFlag
+                Me.Update(atts)
+            Else
+                ChangeHiddenFlag(mainattachment, hiddenFlag)
+            End If
         End If
     End Sub
 

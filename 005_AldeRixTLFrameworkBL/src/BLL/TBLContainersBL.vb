@@ -897,11 +897,13 @@ Public Class TBLContainersBL
                 Dim Parent_Attachment_ID As Long = 0
                 If Not ATR.IsParent_Attachment_IDNull Then Parent_Attachment_ID = ATR.Parent_Attachment_ID
 
-                If NewRecordID = 0 Then
-                    NewRecordID = ATR.Attachment_Object_ID
+                ' Only the main attachment takes the new record; the others keep their own object.
+                Dim objectID As Long = NewRecordID
+                If objectID = 0 Or Not ATR.Attachment_Type_Flag Then
+                    objectID = ATR.Attachment_Object_ID
                 End If
 
-                aBL.AddAttachment(NewRecordID, ATR.Attachment_Object_Type_ID, NewContainerID, ATR.Attachment_Type_Flag, AttachmentFileName, _
+                aBL.AddAttachment(objectID, ATR.Attachment_Object_Type_ID, NewContainerID, ATR.Attachment_Type_Flag, AttachmentFileName, _
                                  objectData, ATR.Attachment_Publish, objectTable, _
                                  ATR.Attachment_Hidden, ATR.Attachment_Alone, Parent_Attachment_ID)
             Next
