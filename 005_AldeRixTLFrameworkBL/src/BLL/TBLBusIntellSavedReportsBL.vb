@@ -113,8 +113,8 @@ Public Class TBLBusIntellSavedReportsBL
 
             dateRangeClause = String.Empty
             If ReportDateRangeAll = False Then
-                Dim DateRangeStartString As String = ReportDateRangeStart.ToString()
-                Dim DateRangeEndString As String = ReportDateRangeEnd.ToString()
+                Dim DateRangeStartString As String = ReportDateRangeStart.ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture)
+                Dim DateRangeEndString As String = ReportDateRangeEnd.ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture)
                 If (m_dbtype = TLDBUtils.Enumerations.TLDBTYPE.PostGres) Then
                     DateRangeStartString = ReportDateRangeStart.ToString(StandardDateFormat)
                     DateRangeEndString = ReportDateRangeEnd.ToString(StandardDateFormat)
@@ -133,9 +133,11 @@ Public Class TBLBusIntellSavedReportsBL
                         sbUserIds.AppendFormat(" tblContainers.Owner_User_ID = '{0}' OR ", user.Value.Replace("'", "''"))
                     End If
                 Next
-                sbUserIds.Remove(sbUserIds.Length - 3, 3)
-                sbUserIds.Append(") ")
-                userIdClause = sbUserIds.ToString()
+                If sbUserIds.ToString() <> " AND (" Then
+                    sbUserIds.Remove(sbUserIds.Length - 3, 3)
+                    sbUserIds.Append(") ")
+                    userIdClause = sbUserIds.ToString()
+                End If
             End If
 
             statusClause = String.Empty
