@@ -46,11 +46,13 @@ Namespace BLL
             If pluginID > 0 Then
                 dsql = dsql & " and tblAttachments.Attachment_Object_Type_ID=" & pluginID
             End If
-            ' When DateType is None, the filter falls back to CreatedDate, so the query always
-            ' ends with the two date placeholders.
+            ' When DateType is None, the filter falls back to CreatedDate, unless neither date is
+            ' given, in which case no date filter and no date placeholders are added.
             Dim date_type As TLPluginUtils.Enumerations.Defines.TLContainerDateType = TLPluginUtils.Enumerations.Defines.TLContainerDateType.CreatedDate
             If Not DateType = TLPluginUtils.Enumerations.Defines.TLContainerDateType.None Then
                 date_type = DateType
+            ElseIf StartDate = Nothing AndAlso EndDate = Nothing Then
+                date_type = TLPluginUtils.Enumerations.Defines.TLContainerDateType.None
             End If
             Select Case date_type
                 Case TLPluginUtils.Enumerations.Defines.TLContainerDateType.AssignedDate
@@ -76,8 +78,10 @@ Namespace BLL
             da.SelectCommand.Transaction = Me.SQLTransaction
             da.SelectCommand.Parameters.Add(New OleDbParameter("Status", Status))
 
-            da.SelectCommand.Parameters.Add(New OleDbParameter("D1", StartDate))
-            da.SelectCommand.Parameters.Add(New OleDbParameter("D2", EndDate))
+            If date_type <> TLPluginUtils.Enumerations.Defines.TLContainerDateType.None Then
+                da.SelectCommand.Parameters.Add(New OleDbParameter("D1", StartDate))
+                da.SelectCommand.Parameters.Add(New OleDbParameter("D2", EndDate))
+            End If
             da.Fill(dt)
             Return dt
 
@@ -168,7 +172,7 @@ Namespace BLL
                         dv.RowFilter = String.Format("ENDDATE >= '{0}' and ENDDATE <= '{1}'", StartDate.Year & "/" & StartDate.Month & "/" & StartDate.Day, EndDate.Year & "/" & EndDate.Month & "/" & EndDate.Day)
 
                     Case TLPluginUtils.Enumerations.Defines.TLContainerDateType.ViewedDate
-                        dv.RowFilter = String.Format("StartDate >= '{0}' and StartDate<='{1}'", StartDate.Year & "/" & StartDate.Month & "/" & StartDate.Day, EndDate.Year & "/" & EndDate.Month & "/" & EndDate.Day)
+                        dv.RowFilter = String.Format("ViewedDate >= '{0}' and ViewedDate<='{1}'", StartDate.Year & "/" & StartDate.Month & "/" & StartDate.Day, EndDate.Year & "/" & EndDate.Month & "/" & EndDate.Day)
                     Case TLPluginUtils.Enumerations.Defines.TLContainerDateType.DueDate
                         dv.RowFilter = String.Format("DueDate >= '{0}' and DueDate <= '{1}'", StartDate.Year & "/" & StartDate.Month & "/" & StartDate.Day, EndDate.Year & "/" & EndDate.Month & "/" & EndDate.Day)
                     Case TLPluginUtils.Enumerations.Defines.TLContainerDateType.AssignedDate
