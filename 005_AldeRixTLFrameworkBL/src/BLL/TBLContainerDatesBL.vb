@@ -31,8 +31,10 @@ Namespace BLL
         ''' <summary>
         ''' Recurring items are matched on calendar parts only, ignoring the year. Daily rows
         ''' compare day of year with both ends inclusive. Monthly rows compare day of month and
-        ''' weekly rows compare day of week, both with the upper end exclusive. Yearly rows are
-        ''' merged without any filter.
+        ''' weekly rows compare day of week, also with both ends inclusive. A range whose start
+        ''' part is past its end part wraps around the year, month or week, and a range of a whole
+        ''' year, month or week keeps every row of that kind. Yearly rows are merged without any
+        ''' filter.
         ''' </summary>
         Public Function GetByDateRangeRecurring(ByVal startDate As Date, ByVal endDate As Date) As TLContainerDates.tblContainerDatesDataTable
             Dim dt As TLContainerDates.tblContainerDatesDataTable = New TLContainerDates.tblContainerDatesDataTable()
@@ -43,7 +45,7 @@ Namespace BLL
             Dim iDueDate As Date
             For Each drv As DataRowView In dv
                 iDueDate = drv("DueDate")
-                If iDueDate.DayOfYear >= startDate.DayOfYear And iDueDate.DayOfYear <= endDate.DayOfYear Then
+                If endDate.Date >= startDate.Date.AddYears(1) Or If(startDate.DayOfYear <= endDate.DayOfYear, iDueDate.DayOfYear >= startDate.DayOfYear And iDueDate.DayOfYear <= endDate.DayOfYear, iDueDate.DayOfYear >= startDate.DayOfYear Or iDueDate.DayOfYear <= endDate.DayOfYear) Then
 
                 Else
                     drv.Delete()
@@ -55,7 +57,7 @@ Namespace BLL
             dv4 = GetByRecurringType(TLPluginUtils.Enumerations.RecurringType.Monthly).DefaultView
             For Each drv As DataRowView In dv4
                 iDueDate = drv("DueDate")
-                If iDueDate.Day >= startDate.Day And iDueDate.Day < endDate.Day Then
+                If endDate.Date >= startDate.Date.AddMonths(1) Or If(startDate.Day <= endDate.Day, iDueDate.Day >= startDate.Day And iDueDate.Day <= endDate.Day, iDueDate.Day >= startDate.Day Or iDueDate.Day <= endDate.Day) Then
 
                 Else
                     drv.Delete()
@@ -65,7 +67,7 @@ Namespace BLL
             dv5 = GetByRecurringType(TLPluginUtils.Enumerations.RecurringType.Weekly).DefaultView
             For Each drv As DataRowView In dv5
                 iDueDate = drv("DueDate")
-                If iDueDate.DayOfWeek >= startDate.DayOfWeek And iDueDate.DayOfWeek < endDate.DayOfWeek Then
+                If endDate.Date >= startDate.Date.AddDays(7) Or If(startDate.DayOfWeek <= endDate.DayOfWeek, iDueDate.DayOfWeek >= startDate.DayOfWeek And iDueDate.DayOfWeek <= endDate.DayOfWeek, iDueDate.DayOfWeek >= startDate.DayOfWeek Or iDueDate.DayOfWeek <= endDate.DayOfWeek) Then
 
                 Else
                     drv.Delete()
