@@ -333,6 +333,9 @@ Namespace BLL
                 ' 0 keeps the current parent, so this method cannot move a folder to the top
                 ' level.
                 If parentCategoryID Then
+                    If parentCategoryID = CategoryID OrElse IsCategoryUnderParent(CategoryID, parentCategoryID) Then
+                        Throw New ArgumentException("A folder cannot be placed under itself or one of its subfolders.", "parentCategoryID")
+                    End If
                     row.Parent_Category_ID = parentCategoryID
                 End If
                 ' False leaves the stored value unchanged.

@@ -67,6 +67,15 @@ Public Class TBLFoldersBL
         Dim tmpDT As TLFolders.tblFoldersDataTable = Me.GetByID(folderID)
         If tmpDT.Rows.Count > 0 Then
             Dim tmpRow As TLFolders.tblFoldersRow = CType(tmpDT.Rows(0), TLFolders.tblFoldersRow)
+            ' A parent that is the folder itself or one of its subfolders would store a cycle. The
+            ' walk up stops at a folder already seen, so a cycle stored earlier cannot hang it.
+            Dim seen As New HashSet(Of Long)
+            Dim ancestorDT As TLFolders.tblFoldersDataTable = Me.GetByID(parentFolderID)
+            While ancestorDT.Rows.Count > 0 AndAlso seen.Add(ancestorDT(0).Folder_ID)
+                If ancestorDT(0).Folder_ID = folderID Then Throw New ArgumentException("A folder cannot be placed under itself or one of its subfolders.", "parentFolderID")
+                If ancestorDT(0).IsFolder_Parent_IDNull Then Exit While
+                ancestorDT = Me.GetByID(ancestorDT(0).Folder_Parent_ID)
+            End While
             tmpRow.Folder_Name = foldername
             If parentFolderID > 0 Then
                 tmpRow.Folder_Parent_ID = parentFolderID
@@ -200,13 +209,14 @@ Public Class TBLFoldersBL
         cmbCtrl.Items.Add(New System.Web.UI.WebControls.ListItem("Not defined", IntValue.ToString))
 
         If cmbCtrl Is Nothing Then Exit Sub
-        ' Only the first row returned is added and used as the root, so row order decides which
-        ' folder that is.
+        ' Only the row whose ID matches RootFolder is added and used as the root.
         If RootFolder > 0 Then
             For Each drw As DAL.TLFolders.tblFoldersRow In dt.Rows
-                actualRoot = drw.Folder_ID
-                cmbCtrl.Items.Add(New System.Web.UI.WebControls.ListItem(drw.Folder_Name, drw.Folder_ID.ToString))
-                Exit For
+                If drw.Folder_ID = RootFolder Then
+                    actualRoot = drw.Folder_ID
+                    cmbCtrl.Items.Add(New System.Web.UI.WebControls.ListItem(drw.Folder_Name, drw.Folder_ID.ToString))
+                    Exit For
+                End If
             Next
         End If
         'call recursive function to make folders list
