@@ -49,12 +49,12 @@ Partial Public Class TBLGroupMembershipBL
     ''' charge_amount up to PREV_MONTH, and currentEarning sums it from MONTH_TO_DATE on.
     ''' </summary>
     Public Function GetEarnedValue(ByVal memberID As Decimal) As DataTable
-        Me.DataAdapter.SelectCommand = Me.CommandCollection(3)
+        Me.DataAdapter.SelectCommand = Me.CommandCollection(3).Clone()
         Dim cmdText = "select trial_startdate, CAST(dateadd (-(extract(day from CURRENT_DATE)) day to current_date) AS DATE) PREV_MONTH,"
         cmdText &= " CAST(dateadd (-(extract(day from CURRENT_DATE))+1 day to current_date) AS DATE) MONTH_TO_DATE ,"
-        ' Both sums come from LEFT JOINs, so a side with no rows is NULL. In SQL, NULL plus a
-        ' number is NULL, so TOTAL_EARNING is NULL unless both periods have rows.
-        cmdText &= " member_info.member_id,member_info.app_title,members.company_name,PrevEarning.PrevEarningAmount,currentEarning.CurrentEarningAmount,(PrevEarning.PrevEarningAmount+currentEarning.CurrentEarningAmount) TOTAL_EARNING,TotalUser.TotalUser AS TOTAL_USER"
+        ' Both sums come from LEFT JOINs, so a side with no rows is NULL. Each side is taken as 0
+        ' when NULL before adding, so TOTAL_EARNING is the sum of whichever periods have rows.
+        cmdText &= " member_info.member_id,member_info.app_title,members.company_name,PrevEarning.PrevEarningAmount,currentEarning.CurrentEarningAmount,(COALESCE(PrevEarning.PrevEarningAmount,0)+COALESCE(currentEarning.CurrentEarningAmount,0)) TOTAL_EARNING,TotalUser.TotalUser AS TOTAL_USER"
         cmdText &= " from member_info"
         cmdText &= " inner join members on members.member_id = member_info.member_id"
         cmdText &= " Left Join"
@@ -77,7 +77,7 @@ Partial Public Class TBLGroupMembershipBL
         cmdText &= "  group by  member_info.member_id ) TotalUser on    TotalUser.member_id =  member_info.member_id"
         cmdText &= " where member_info.member_id=" & memberID.ToString & ""
         Me.DataAdapter.SelectCommand.CommandText = cmdText
-        ' The built text has no ? placeholders, so the designed parameters of command 3 are
+        ' The built text has no ? placeholders, so the parameters copied from command 3 are
         ' dropped before Fill.
         Me.DataAdapter.SelectCommand.Parameters.Clear()
 
@@ -182,7 +182,7 @@ Partial Public Class TBLGroupMembershipBL
                 Throw New ECanNotDeleteLastSystemAdmin(String.Format("You can not delete last member of System Admin Group"))
             End If
         End If
-        MyBase.RemoveUserFromGroup(User_ID, Group_ID)
+        res = MyBase.RemoveUserFromGroup(User_ID, Group_ID)
         ' Runs only after the real membership is gone, so a refusal above leaves preview rows
         ' untouched.
         Dim previewMembershipsBL As New TBLPreviewMembershipsBL(Me.SQLTransaction, m_dbtype)
@@ -232,14 +232,16 @@ Partial Public Class TBLGroupMembershipBL
     ''' this creates.
     ''' </summary>
     Public Function GetPaymentRequests(ByVal appName As String) As DataTable
-        Me.DataAdapter.SelectCommand = Me.CommandCollection(3)
+        Me.DataAdapter.SelectCommand = Me.CommandCollection(3).Clone()
         Dim cmdText = " select distinct m.member_id , m.admin_login as UserName, m.admin_email as email,m.company_name ,w.drawnamount  as requeted_amount,w.requestdate  as requested_date ,w.withdrawl_id,w.transid"
         cmdText &= "  from members m"
         cmdText &= " left join withdrawlrequests w ON w.member_id =  m.member_id"
         cmdText &= " join transactionhistory th on th.member_id = m.member_id"
-        cmdText &= " where  REQ_STATUS = 'pending' order by th.transaction_datetime  desc"
+        cmdText &= " where  REQ_STATUS = 'pending' and m.origin = ? order by th.transaction_datetime  desc"
         Me.DataAdapter.SelectCommand.CommandText = cmdText
+        ' The parameters copied from command 3 are dropped, so appName is the only one.
         Me.DataAdapter.SelectCommand.Parameters.Clear()
+        Me.DataAdapter.SelectCommand.Parameters.Add(New OleDbParameter("origin", appName))
 
 
         Dim res = New DataTable
@@ -256,7 +258,7 @@ Partial Public Class TBLGroupMembershipBL
     ''' One row per member whose origin equals appName exactly, after quote escaping.
     ''' </summary>
     Public Function GetPaymentRequestsHeader(ByVal appName As String) As DataTable
-        Me.DataAdapter.SelectCommand = Me.CommandCollection(3)
+        Me.DataAdapter.SelectCommand = Me.CommandCollection(3).Clone()
         Dim cmdText = " select distinct m.member_id , m.admin_login as UserName  from members m"
         cmdText += " where m.origin = '" + EscapeSqlLiteral(appName) + "'"
         Me.DataAdapter.SelectCommand.CommandText = cmdText
@@ -278,7 +280,7 @@ Partial Public Class TBLGroupMembershipBL
     ''' Without GROUP BY, a member with no requests still gets one row with a NULL sum.
     ''' </summary>
     Public Function GetTotalDrawnAmount(ByVal memberID As Decimal) As DataTable
-        Me.DataAdapter.SelectCommand = Me.CommandCollection(3)
+        Me.DataAdapter.SelectCommand = Me.CommandCollection(3).Clone()
         Dim cmdText = "  select sum(withdrawlrequests.drawnamount)  from withdrawlrequests    where withdrawlrequests.member_id =" + memberID.ToString + " and withdrawlrequests.req_status <> 'rejected'"
         Me.DataAdapter.SelectCommand.CommandText = cmdText
         Me.DataAdapter.SelectCommand.Parameters.Clear()
@@ -298,7 +300,7 @@ Partial Public Class TBLGroupMembershipBL
     ''' equals the member's whole charge_amount total; MONTH_NAME only shapes the inner grouping.
     ''' </summary>
     Public Function GetTotalEarnedValue(ByVal memberID As Decimal) As DataTable
-        Me.DataAdapter.SelectCommand = Me.CommandCollection(3)
+        Me.DataAdapter.SelectCommand = Me.CommandCollection(3).Clone()
         Dim cmdText = " select sum(t.TOTAL_EARNED) from ( select  members.member_id,members.usernumber,members.company_name,"
         cmdText += " decode(extract(month from  CAST(trial_startdate AS DATE)),1, 'JAN',2, 'FEB',3, 'MAR', 4, 'APR',5, 'MAY',6, 'JUN',7, 'JUL', 8, 'AUG', 9, 'SEP',10, 'OCT', 11, 'NOV',12, 'DEC')"
         cmdText += " || ' ' ||extract(year from CAST(trial_startdate AS DATE)) MONTH_NAME,SUM(members.charge_amount) TOTAL_EARNED,0 TOTAL_WIDRAW, 0 NET_BALANCE from members"
@@ -322,7 +324,7 @@ Partial Public Class TBLGroupMembershipBL
     ''' member created by memberID. The inner monthly grouping serves only to list those titles.
     ''' </summary>
     Public Function GetTotalEarnedValueByCreatorId(ByVal memberID As Decimal) As DataTable
-        Me.DataAdapter.SelectCommand = Me.CommandCollection(3)
+        Me.DataAdapter.SelectCommand = Me.CommandCollection(3).Clone()
         Dim cmdText = " select  SUM(t.amount) from ( select members.member_id , members.company_name ,MEMBERS.ORIGIN  AS app_title , sum(th.amount ) as amount from members"
         cmdText += " join transactionhistory th on th.member_id = members.member_id"
         cmdText += "  left join member_info mi ON mi.member_id = members.member_id "
@@ -357,7 +359,7 @@ Partial Public Class TBLGroupMembershipBL
     ''' not change the totals.
     ''' </summary>
     Public Function GetTotalEarningAndAppName(ByVal memberID As Decimal) As DataTable
-        Me.DataAdapter.SelectCommand = Me.CommandCollection(3)
+        Me.DataAdapter.SelectCommand = Me.CommandCollection(3).Clone()
         Dim cmdText = " select t.app_title,sum(t.total_earned) from (   select  members.member_id, members.usernumber,member_info.app_title ,"
         cmdText += " decode(extract(month from  CAST(trial_startdate AS DATE)),1,"
         cmdText += " 'JAN',2, 'FEB',3, 'MAR', 4, 'APR',5, 'MAY',6, 'JUN',7, 'JUL', 8, 'AUG', 9, 'SEP',10, 'OCT', 11, 'NOV',12, 'DEC')"
@@ -387,7 +389,7 @@ Partial Public Class TBLGroupMembershipBL
     ''' Same source as GetTotalEarnedValueByCreatorId, but split into one total per APP_TITLE.
     ''' </summary>
     Public Function GetTotalEarningAppWiseByMemberId(ByVal memberID As Decimal) As DataTable
-        Me.DataAdapter.SelectCommand = Me.CommandCollection(3)
+        Me.DataAdapter.SelectCommand = Me.CommandCollection(3).Clone()
         Dim cmdText = " select t.APP_TITLE, SUM(t.amount) from ( select members.member_id , members.company_name ,MEMBERS.ORIGIN  AS app_title , sum(th.amount ) as amount from members"
         cmdText += " join transactionhistory th on th.member_id = members.member_id"
         cmdText += "  left join member_info mi ON mi.member_id = members.member_id "
@@ -423,7 +425,7 @@ Partial Public Class TBLGroupMembershipBL
     ''' the same month of different years apart. TOTAL_WIDRAW and NET_BALANCE are always 0 here.
     ''' </summary>
     Public Function GetTotalEarningMonthWise(ByVal memberID As Decimal) As DataTable
-        Me.DataAdapter.SelectCommand = Me.CommandCollection(3)
+        Me.DataAdapter.SelectCommand = Me.CommandCollection(3).Clone()
         Dim cmdText = "select  members.member_id,members.usernumber,members.company_name,"
         cmdText += " decode(extract(month from  CAST(trial_startdate AS DATE)),1, 'JAN',2, 'FEB',3, 'MAR', 4, 'APR',5, 'MAY',6, 'JUN',7, 'JUL', 8, 'AUG', 9, 'SEP',10, 'OCT', 11, 'NOV',12, 'DEC')"
         cmdText += " || ' ' ||extract(year from CAST(trial_startdate AS DATE)) MONTH_NAME,SUM(members.charge_amount) TOTAL_EARNED,0 TOTAL_WIDRAW, 0 NET_BALANCE from members"
@@ -449,7 +451,7 @@ Partial Public Class TBLGroupMembershipBL
     ''' column name company_name.
     ''' </summary>
     Public Function GetTotalEarningMonthWiseByAppName(ByVal AppName As String, ByVal memberID As Decimal) As DataTable
-        Me.DataAdapter.SelectCommand = Me.CommandCollection(3)
+        Me.DataAdapter.SelectCommand = Me.CommandCollection(3).Clone()
         Dim cmdText = " select  members.member_id, members.usernumber,member_info.app_title as company_name ,"
         cmdText += " decode(extract(month from  CAST(trial_startdate AS DATE)),1,"
         cmdText += " 'JAN',2, 'FEB',3, 'MAR', 4, 'APR',5, 'MAY',6, 'JUN',7, 'JUL', 8, 'AUG', 9, 'SEP',10, 'OCT', 11, 'NOV',12, 'DEC')"
@@ -481,7 +483,7 @@ Partial Public Class TBLGroupMembershipBL
     ''' not a monthly breakdown.
     ''' </summary>
     Public Function GetTotalEarningMonthWiseByMemberId(ByVal memberID As Decimal) As DataTable
-        Me.DataAdapter.SelectCommand = Me.CommandCollection(3)
+        Me.DataAdapter.SelectCommand = Me.CommandCollection(3).Clone()
         Dim cmdText = " select t.app_title,sum(t.total_earned) from (   select  members.member_id, members.usernumber,member_info.app_title ,"
         cmdText += " decode(extract(month from  CAST(trial_startdate AS DATE)),1,"
         cmdText += " 'JAN',2, 'FEB',3, 'MAR', 4, 'APR',5, 'MAY',6, 'JUN',7, 'JUL', 8, 'AUG', 9, 'SEP',10, 'OCT', 11, 'NOV',12, 'DEC')"
@@ -513,7 +515,7 @@ Partial Public Class TBLGroupMembershipBL
     ''' from REQUESTDATE.
     ''' </summary>
     Public Function GetwithdrawlInfoByMemberId(ByVal MemberId As Decimal) As DataTable
-        Me.DataAdapter.SelectCommand = Me.CommandCollection(3)
+        Me.DataAdapter.SelectCommand = Me.CommandCollection(3).Clone()
         Dim cmdText = "  select withdrawlrequests.requestdate AS Date1 ,"
         cmdText += "   decode(extract(month from  CAST(REQUESTDATE AS DATE)),"
         cmdText += "  1, 'JAN',2, 'FEB',3, 'MAR', 4, 'APR',5, 'MAY',6,"
@@ -540,7 +542,7 @@ Partial Public Class TBLGroupMembershipBL
     ''' member is matched when its name or its origin equals AppName.
     ''' </summary>
     Public Function GetCompanyDetailByAppName(ByVal AppName As String) As DataTable
-        Me.DataAdapter.SelectCommand = Me.CommandCollection(3)
+        Me.DataAdapter.SelectCommand = Me.CommandCollection(3).Clone()
         Dim cmdText = "select t.app_title,sum(t.total_earned) as TOTAL_EARNED,t.company_name ,t.month_name ,t.usernumber"
         cmdText += " from (   select  members.member_id, members.usernumber,members.name app_title, members.company_name ,"
         cmdText += "  decode(extract(month from  CAST(trial_startdate AS DATE)),1, 'JAN',2, 'FEB',3, 'MAR', 4, 'APR',5,"
