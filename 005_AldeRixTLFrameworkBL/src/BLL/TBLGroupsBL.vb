@@ -50,7 +50,7 @@ Namespace BLL
         Friend Sub DisableDeveloperGroup()
             Dim dt As AldeRix.TLFrameworkBL.DAL.TLGroups.tblGroupsDataTable = GetByGroupName("DeveloperAdmin")
             For Each dr As AldeRix.TLFrameworkBL.DAL.TLGroups.tblGroupsRow In dt
-                If dr.Group_Predefined Then
+                If Not dr.IsGroup_PredefinedNull AndAlso dr.Group_Predefined Then
                     DisableGroup(dr.Group_ID)
                 End If
             Next

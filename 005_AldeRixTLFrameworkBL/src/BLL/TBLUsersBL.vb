@@ -147,7 +147,7 @@ Public Class TBLUsersBL
 		Dim tblGroups As New TBLGroupsBL(SQLTransaction, m_dbtype)
 
 		For Each grp As DAL.TLGroups.tblGroupsRow In tblGroups.GetByGroupName("SystemAdmin")
-			If grp.Group_Predefined Then
+			If Not grp.IsGroup_PredefinedNull AndAlso grp.Group_Predefined Then
 				AddUserToGroup(User_ID, grp.Group_ID)
 			End If
 		Next
