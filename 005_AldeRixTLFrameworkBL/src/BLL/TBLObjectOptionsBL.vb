@@ -66,6 +66,7 @@ Namespace BLL
             r.Option_Value = OptionValue
             t.AddtblObjectOptionsRow(r)
             Me.Update(t)
+            Return CLng(r(t.PrimaryKey(0)))
         End Function
 
 
@@ -89,6 +90,7 @@ Namespace BLL
             r.Option_BinValue = OptionValue
             t.AddtblObjectOptionsRow(r)
             Me.Update(t)
+            Return CLng(r(t.PrimaryKey(0)))
         End Function
 #End Region
 
