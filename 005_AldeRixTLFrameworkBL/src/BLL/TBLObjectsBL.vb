@@ -243,7 +243,7 @@ Public Class TBLObjectsBL
         dr.Activated = Activate
 
         ' Only a brand-new row is added. An existing row is already in dt and is updated in place.
-        If ObjectID = 0 Then
+        If ObjectID <= 0 Then
             dt.AddtblObjectsRow(dr)
         End If
         Update(dt)
