@@ -25,7 +25,9 @@ Namespace BLL
             If Priorities.Rows.Count = 1 Then
                 Priorities.Rows(0).Delete()
                 Update(Priorities)
+                Return True
             End If
+            Return False
         End Function
 
         Public Sub RemovePriorityByWorkshopID(ByVal Workshop_ID As Long)
