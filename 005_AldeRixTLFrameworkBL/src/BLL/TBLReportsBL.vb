@@ -69,7 +69,7 @@ Namespace BLL
                 Exit Sub
             End If
             Report_Row = obj(0)
-            Report_Row.Report_FilterArray = Report_DataArray
+            Report_Row.Report_BuilderArray = Report_DataArray
             Report_Row.Report_Dataset = Report_Dataset.GetXmlSchema
             Report_Row.Report_XML = Report_XML
             Me.Update(obj)
