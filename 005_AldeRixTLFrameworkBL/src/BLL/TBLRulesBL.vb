@@ -54,7 +54,7 @@ Namespace BLL
             cpar.GenerateInMemory = True
             cpar.ReferencedAssemblies.Add("System.Data.dll")
             cpar.ReferencedAssemblies.Add("System.Xml.dll")
-            cpar.ReferencedAssemblies.Add("TLFrameWorkBL.dll")
+            cpar.ReferencedAssemblies.Add(GetType(TBLRulesBL).Assembly.Location)
 
 
             Dim objAssembly As System.Reflection.Assembly
@@ -71,6 +71,7 @@ Namespace BLL
             strScript = strScript & "imports System" & vbCrLf
             strScript = strScript & "Imports System.IO" & vbCrLf
             strScript = strScript & "Imports System.Data" & vbCrLf
+            strScript = strScript & "Imports System.Data.OleDb" & vbCrLf
             strScript = strScript & vbCrLf
             strScript = strScript & "Imports AldeRix.TLFrameworkBL" & vbCrLf
 
@@ -114,6 +115,8 @@ Namespace BLL
 
                 NextUser = CType(objAssembly.GetType("AssemClass").GetProperty("NextUser").GetValue(objObject, Nothing), Integer)
 
+            Else
+                Throw New InvalidOperationException(cres.Errors(0).ToString())
             End If
 
 
