@@ -52,7 +52,9 @@ Public Class TBLUserProfileSelectionBL
 
         If items.Rows.Count > 0 Then
             item = items.Rows(0)
-            PID = item.UserProfile_ID
+            If Not item.IsUserProfile_IDNull Then
+                PID = item.UserProfile_ID
+            End If
         End If
 
         Return PID
