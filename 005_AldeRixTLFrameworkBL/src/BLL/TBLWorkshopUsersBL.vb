@@ -106,11 +106,12 @@ Public Class TBLWorkshopUsersBL
         command.Connection = Me.Connection
         command.Transaction = Me.SQLTransaction
 
-        Dim reader As OleDbDataReader = command.ExecuteReader()
+        Using reader As OleDbDataReader = command.ExecuteReader()
 
-        While reader.Read
-            Return reader("group_workshop_id")
-        End While
+            While reader.Read
+                Return reader("group_workshop_id")
+            End While
+        End Using
         Return 0
     End Function
 
@@ -181,11 +182,12 @@ Public Class TBLWorkshopUsersBL
         command.Parameters.Add(New OleDb.OleDbParameter("Workshop_ID", Workshop_ID))
         command.Connection = Me.Connection
         command.Transaction = Me.SQLTransaction
-        Dim reader As OleDbDataReader = command.ExecuteReader()
-        ' Any single row is enough, so the loop returns on the first read.
-        While reader.Read
-            Return True
-        End While
+        Using reader As OleDbDataReader = command.ExecuteReader()
+            ' Any single row is enough, so the loop returns on the first read.
+            While reader.Read
+                Return True
+            End While
+        End Using
         Return False
     End Function
 
