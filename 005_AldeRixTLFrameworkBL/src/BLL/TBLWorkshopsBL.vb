@@ -51,7 +51,7 @@ Public Class TBLWorkshopsBL
 
         Next
 
-        MyBase.Update(dataTable)
+        Id = MyBase.Update(dataTable)
 
         Return Id
     End Function
