@@ -198,14 +198,16 @@ Public Class Chat
     Public Function CheckUser(ByVal context As HttpContext, ByVal WorkshopId As Int64, ByVal pm As TLPluginManager) As Chatter
         Dim userId As Int64 = CType(context.Session("User_ID"), Int64)
         Dim user As Chatter = Nothing
-        If Chatters.ContainsKey(userId) Then
-            user = Chatters(userId)
-        Else
-            Dim strusername As String = pm.GetUserName(userId)
-            user = New Chatter(userId, strusername)
-            AddChatter(user)
-            UpdateActivity(context)
-        End If
+        SyncLock Me
+            If Chatters.ContainsKey(userId) Then
+                user = Chatters(userId)
+            Else
+                Dim strusername As String = pm.GetUserName(userId)
+                user = New Chatter(userId, strusername)
+                AddChatter(user)
+                UpdateActivity(context)
+            End If
+        End SyncLock
 
         Return user
     End Function
@@ -291,32 +293,34 @@ Public Class Chat
         ' In the public room, each other chatter becomes a link that opens a private chat, and the
         ' current user is plain text. A private room lists names plus a link back via
         ' selectUserTo(0).
-        If Me.SecondUserId = 0 Then
-            For Each currentChatUser As Int64 In Chatters.Keys
-                sb.Append("<li style=""padding: 2px; margin: 0px"">")
-                If context.Session("User_ID").ToString <> Chatters(currentChatUser).ID.ToString Then
-                    Dim UserNotification As String = "Individual chat with " & Chatters(currentChatUser).Name
-                    If isChatCratedForUser(context, Chatters(currentChatUser).ID) Then
-                        sb.Append("<img src=""Images/message.gif"" width=""16"" height=""16"" />")
+        SyncLock Me
+            If Me.SecondUserId = 0 Then
+                For Each currentChatUser As Int64 In Chatters.Keys
+                    sb.Append("<li style=""padding: 2px; margin: 0px"">")
+                    If context.Session("User_ID").ToString <> Chatters(currentChatUser).ID.ToString Then
+                        Dim UserNotification As String = "Individual chat with " & Chatters(currentChatUser).Name
+                        If isChatCratedForUser(context, Chatters(currentChatUser).ID) Then
+                            sb.Append("<img src=""Images/message.gif"" width=""16"" height=""16"" />")
+                        End If
+                        sb.Append("<a title=""" & HttpUtility.HtmlEncode(UserNotification) & """ href=""#"" onClick=""selectUserTo(" & Chatters(currentChatUser).ID.ToString() & ")""> " & HttpUtility.HtmlEncode(Chatters(currentChatUser).Name) & "</a>")
+                    Else
+                        sb.Append(HttpUtility.HtmlEncode(Chatters(currentChatUser).Name))
                     End If
-                    sb.Append("<a title=""" & HttpUtility.HtmlEncode(UserNotification) & """ href=""#"" onClick=""selectUserTo(" & Chatters(currentChatUser).ID.ToString() & ")""> " & HttpUtility.HtmlEncode(Chatters(currentChatUser).Name) & "</a>")
-                Else
+
+                    sb.Append("</li>")
+                Next
+            Else
+                For Each currentChatUser As Int64 In Chatters.Keys
+                    sb.Append("<li style=""padding: 2px; margin: 0px"">")
+
                     sb.Append(HttpUtility.HtmlEncode(Chatters(currentChatUser).Name))
-                End If
 
-                sb.Append("</li>")
-            Next
-        Else
-            For Each currentChatUser As Int64 In Chatters.Keys
-                sb.Append("<li style=""padding: 2px; margin: 0px"">")
-
-                sb.Append(HttpUtility.HtmlEncode(Chatters(currentChatUser).Name))
-
-                sb.Append("</li>")
-            Next
-            sb.Append("<br /><br />")
-            sb.Append("<a href=""#"" onClick=""selectUserTo(0)"">Back to public chat</a>")
-        End If
+                    sb.Append("</li>")
+                Next
+                sb.Append("<br /><br />")
+                sb.Append("<a href=""#"" onClick=""selectUserTo(0)"">Back to public chat</a>")
+            End If
+        End SyncLock
 
         Return sb.ToString()
     End Function
@@ -365,35 +369,43 @@ Public Class Chat
     ''' </summary>
     Public Sub ClearChat()
         Dim chatGuid As Guid = Guid.NewGuid()
-        _activeChatGuid = chatGuid.ToString()
-        _messages.Clear()
+        SyncLock Me
+            _activeChatGuid = chatGuid.ToString()
+            _messages.Clear()
+        End SyncLock
     End Sub
 
     Private Sub AddMessage(ByVal user As Chatter, ByVal text As String, ByVal type As ChatMessageType, Optional ByVal language As String = ChatConst.DEFAULT_LANGUAGE, Optional ByVal languageTo As String = ChatConst.DEFAULT_LANGUAGE)
         Dim message As New ChatMessage(DateTime.Now, user, text, type, language, languageTo)
-        _messages.Add(message)
+        SyncLock Me
+            _messages.Add(message)
+        End SyncLock
     End Sub
 
     Public Sub AddChatter(ByVal user As Chatter)
         ' A repeated join is ignored, so no second join message is posted.
-        If Chatters.ContainsKey(user.ID) Then Return
-        Chatters.Add(user.ID, user)
-        Dim text As String = String.Format(ChatConst.USER_JOINED_CHAT, user.Name)
-        AddMessage(user, text, ChatMessageType.JoinChat)
-        ' The chatter receives the room's previous activity time before the room time is updated.
-        ' Swapping these two lines changes what is stored.
-        user.LastActivityTime = _lastActivityTime
-        _lastActivityTime = DateTime.Now
+        SyncLock Me
+            If Chatters.ContainsKey(user.ID) Then Return
+            Chatters.Add(user.ID, user)
+            Dim text As String = String.Format(ChatConst.USER_JOINED_CHAT, user.Name)
+            AddMessage(user, text, ChatMessageType.JoinChat)
+            ' The chatter receives the room's previous activity time before the room time is updated.
+            ' Swapping these two lines changes what is stored.
+            user.LastActivityTime = _lastActivityTime
+            _lastActivityTime = DateTime.Now
+        End SyncLock
     End Sub
 
     Public Sub RemoveChatter(ByVal user As Chatter)
-        If Not Chatters.ContainsKey(user.ID) Then Return
-        Dim text As String = String.Format(ChatConst.USER_LEFT_CHAT, user.Name)
-        ' The leave message is added before removal and keeps its own reference to the chatter for
-        ' the sender name.
-        AddMessage(user, text, ChatMessageType.LeaveChat)
-        Chatters.Remove(user.ID)
-        _lastActivityTime = DateTime.Now
+        SyncLock Me
+            If Not Chatters.ContainsKey(user.ID) Then Return
+            Dim text As String = String.Format(ChatConst.USER_LEFT_CHAT, user.Name)
+            ' The leave message is added before removal and keeps its own reference to the chatter for
+            ' the sender name.
+            AddMessage(user, text, ChatMessageType.LeaveChat)
+            Chatters.Remove(user.ID)
+            _lastActivityTime = DateTime.Now
+        End SyncLock
     End Sub
 
     Public Sub SendMessage(ByVal user As Chatter, ByVal text As String, Optional ByVal language As String = ChatConst.DEFAULT_LANGUAGE, Optional ByVal languageTo As String = ChatConst.DEFAULT_LANGUAGE)
