@@ -677,6 +677,7 @@ Namespace DAL.TLAttachmentsTableAdapters
 
 
                     End If
+                    RemoveHandler Me.Adapter.RowUpdated, AddressOf OnRowUpdated
                     AddHandler Me.Adapter.RowUpdated, AddressOf OnRowUpdated
                     Me.Connection = value.Connection
                     Me._adapter.AcceptChangesDuringUpdate = False
@@ -693,7 +694,7 @@ Namespace DAL.TLAttachmentsTableAdapters
             End Set
 
             Get
-                Return Me._adapter.InsertCommand.Transaction
+                Return Me.Adapter.InsertCommand.Transaction
             End Get
         End Property
 

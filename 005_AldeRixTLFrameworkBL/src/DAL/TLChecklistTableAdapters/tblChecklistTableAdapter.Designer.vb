@@ -296,6 +296,7 @@ Namespace DAL.TLChecklistTableAdapters
                             AldeRix.TLDBUtils.DAL.DALUtils.PrepareSQLForFirebird(Me._adapter, Me.CommandCollection)
                         End If
                     End If
+                    RemoveHandler Me.Adapter.RowUpdated, New Global.System.Data.OleDb.OleDbRowUpdatedEventHandler(AddressOf Me.OnRowUpdated)
                     AddHandler Me.Adapter.RowUpdated, New Global.System.Data.OleDb.OleDbRowUpdatedEventHandler(AddressOf Me.OnRowUpdated)
                     Me.Connection = value.Connection
                     Me._adapter.AcceptChangesDuringUpdate = false

@@ -183,6 +183,7 @@ Namespace DAL.TLSOCategoryTableAdapters
                         AldeRix.TLDBUtils.DAL.DALUtils.PrepareSQLForFirebird(Me._adapter, Me.CommandCollection)
                     End If
                 End If
+                RemoveHandler Me.Adapter.RowUpdated, AddressOf Me.OnRowUpdated
                 AddHandler Me.Adapter.RowUpdated, AddressOf Me.OnRowUpdated
                 Me.Connection = transaction.Connection
                 Me._adapter.AcceptChangesDuringUpdate = False

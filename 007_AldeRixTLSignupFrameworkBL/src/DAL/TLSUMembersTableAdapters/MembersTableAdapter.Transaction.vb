@@ -64,6 +64,7 @@ Namespace DAL.TLSUMembersTableAdapters
                     End If
 
                 End If
+                RemoveHandler Adapter.RowUpdated, AddressOf Me.OnRowUpdated
                 AddHandler Adapter.RowUpdated, AddressOf Me.OnRowUpdated
 
                 Connection = transaction.Connection
