@@ -354,7 +354,7 @@ Namespace DAL.TLBusIntellSavedReportsTableAdapters
         
         Public Property SQLTransaction() As Global.System.Data.OleDb.OleDbTransaction
             Get
-                Return Me._adapter.InsertCommand.Transaction
+                Return Me.Adapter.InsertCommand.Transaction
             End Get
             Set
                 If (value Is Nothing) Then

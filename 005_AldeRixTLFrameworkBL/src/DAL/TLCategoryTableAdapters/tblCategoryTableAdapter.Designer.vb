@@ -223,7 +223,7 @@ Namespace DAL.TLCategoryTableAdapters
 
         Public Property SQLTransaction() As System.Data.OleDb.OleDbTransaction
             Get
-                Return Me._adapter.InsertCommand.Transaction
+                Return Me.Adapter.InsertCommand.Transaction
             End Get
             Set
                 If (value Is Nothing) Then

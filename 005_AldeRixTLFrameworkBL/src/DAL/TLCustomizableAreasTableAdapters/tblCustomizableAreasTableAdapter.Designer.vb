@@ -161,7 +161,7 @@ Namespace DAL.TLCustomizableAreasTableAdapters
 
         Public Property SQLTransaction() As System.Data.OleDb.OleDbTransaction
             Get
-                Return Me._adapter.InsertCommand.Transaction
+                Return Me.Adapter.InsertCommand.Transaction
             End Get
             Set
                 If (value Is Nothing) Then

@@ -356,7 +356,7 @@ Namespace DAL.TLMailFoldersTableAdapters
 
         Public Property SQLTransaction() As System.Data.OleDb.OleDbTransaction
             Get
-                Return _adapter.InsertCommand.Transaction
+                Return Adapter.InsertCommand.Transaction
             End Get
             Set
                 If value Is Nothing Then

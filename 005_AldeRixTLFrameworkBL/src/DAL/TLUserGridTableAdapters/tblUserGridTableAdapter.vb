@@ -160,7 +160,7 @@ Namespace DAL.TLUserGridTableAdapters
 
         Public Property SQLTransaction() As System.Data.OleDb.OleDbTransaction
             Get
-                Return Me._adapter.InsertCommand.Transaction
+                Return Me.Adapter.InsertCommand.Transaction
             End Get
             Set(ByVal value As System.Data.OleDb.OleDbTransaction)
                 If (value Is Nothing) Then

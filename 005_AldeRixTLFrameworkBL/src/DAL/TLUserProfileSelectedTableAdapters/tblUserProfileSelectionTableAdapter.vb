@@ -200,7 +200,7 @@ Namespace DAL.TLUserProfileSelectedTableAdapters
         
         Public Property SQLTransaction() As Global.System.Data.OleDb.OleDbTransaction
             Get
-                Return Me._adapter.InsertCommand.Transaction
+                Return Me.Adapter.InsertCommand.Transaction
             End Get
             Set
                 If (value Is Nothing) Then

@@ -608,7 +608,7 @@ Public Class tblWorkshopObjectsTableAdapter
             ' exist, built by an earlier query, an update or a non-Nothing assignment here. The
             ' setter gives all commands the same transaction, so the insert command's value stands
             ' for all of them.
-            Return _adapter.InsertCommand.Transaction
+            Return Adapter.InsertCommand.Transaction
 
         End Get
         Set(ByVal value As System.Data.OleDb.OleDbTransaction)

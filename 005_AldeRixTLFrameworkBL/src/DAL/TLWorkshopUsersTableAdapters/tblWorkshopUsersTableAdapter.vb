@@ -251,7 +251,7 @@ Namespace DAL.TLWorkshopUsersTableAdapters
         
         Public Property SQLTransaction() As Global.System.Data.OleDb.OleDbTransaction
             Get
-                Return Me._adapter.InsertCommand.Transaction
+                Return Me.Adapter.InsertCommand.Transaction
             End Get
             Set
                 If (value Is Nothing) Then

@@ -171,7 +171,7 @@ Namespace DAL.TLSOCategoryTableAdapters
         '''</summary>
         Public Property SQLTransaction() As Global.System.Data.OleDb.OleDbTransaction
             Get
-                Return Me._adapter.InsertCommand.Transaction
+                Return Me.Adapter.InsertCommand.Transaction
             End Get
             Set(ByVal transaction As Global.System.Data.OleDb.OleDbTransaction)
                 If transaction Is Nothing Then
