@@ -26,8 +26,8 @@ Public Class DashboardItem
 
 
     Protected Overrides Sub RenderContents(ByVal writer As HtmlTextWriter)
-        ' The URL is inserted as-is inside single quotes. The frame fills the control's box.
-        writer.Write("<iframe id='ContentWindow' width='100%' height='100%' src='" & URL & "' runat='server'></iframe>")
+        ' The URL is attribute-encoded (quotes included) inside single quotes. The frame fills the control's box.
+        writer.Write("<iframe id='ContentWindow' width='100%' height='100%' src='" & System.Web.HttpUtility.HtmlAttributeEncode(URL) & "' runat='server'></iframe>")
     End Sub
 
 End Class

@@ -181,5 +181,9 @@ Public Class FrameworkBLTests
         Dim sw As New StringWriter()
         item.RenderControl(New HtmlTextWriter(sw))
         Assert.Contains("<iframe id='ContentWindow' width='100%' height='100%' src='Gadgets/Calendar.aspx' runat='server'></iframe>", sw.ToString())
+        item.URL = "Gadgets/Notes.aspx?owner=O'Brien"
+        sw = New StringWriter()
+        item.RenderControl(New HtmlTextWriter(sw))
+        Assert.Contains("src='Gadgets/Notes.aspx?owner=O&#39;Brien'", sw.ToString())
     End Sub
 End Class
