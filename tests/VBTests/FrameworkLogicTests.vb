@@ -49,6 +49,7 @@ Public Class FrameworkLogicTests
         Dim fw As New TLFrameWorkBL("", TLDBTYPE.SQLSERVER, 1, 7)
         Assert.True(fw.IsTableAllowed(" TBLUSERS "))
         Assert.True(fw.IsFieldAllowed("tblUsers", " user_email "))
+        Assert.True(fw.IsFieldAllowed(" TBLUSERS ", "User_Email"))
         Assert.False(fw.IsFieldAllowed("tblUsers", "User_Password"))
         Assert.False(fw.IsTableAllowed("tblMail"))
         Assert.False(fw.IsFieldAllowed("tblMail", "User_Email"))

@@ -410,7 +410,7 @@ Namespace PluginKit
                 End If
 
                 For i = 0 To Me.Count - 1
-                    If Common.SameText(Me(i).Name, TableName) Then
+                    If Common.SameText(Me(i).Name, Trim(LCase(TableName))) Then
                         bAllowed = Me(i).IsFieldAllowed(FieldName)
                         Exit For
                     End If
