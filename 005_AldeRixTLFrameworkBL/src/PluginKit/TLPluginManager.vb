@@ -185,7 +185,7 @@ Namespace PluginKit
                     If dc.AutoIncrement Then Return dc.ColumnName
                 Next
             Else
-                If dt.PrimaryKey Is Nothing Then Return Nothing
+                If dt.PrimaryKey Is Nothing OrElse dt.PrimaryKey.Length = 0 Then Return Nothing
                 Return dt.PrimaryKey(0).ColumnName
             End If
 
@@ -262,7 +262,7 @@ Namespace PluginKit
 
                             Dim row As DataRow
                             For Each row In PluginData.Table.Rows
-                                If row.RowState = DataRowState.Deleted Then
+                                If row.RowState = DataRowState.Deleted OrElse RowIdFieldName Is Nothing Then
                                 Else
                                     If Not IsDBNull(row(RowIdFieldName)) Then
                                         If CLng(row(RowIdFieldName).ToString()) <= 0 Then
@@ -309,16 +309,19 @@ Namespace PluginKit
 
                             AddHandler daDatabase.RowUpdated, AddressOf OnPluginRowUpdated
                             Dim row_res As Integer = 0
+                            Dim resRow As DataRow = Nothing
                             Dim i As Integer = 0
                             For i = 0 To PluginData.Table.Rows.Count - 1
                                 row = PluginData.Table.Rows.Item(i)
 
                                 If row.RowState = DataRowState.Added OrElse row.RowState = DataRowState.Modified Then
                                     row_res = i
+                                    resRow = row
                                     Exit For
                                 End If
                             Next
                             daDatabase.Update(PluginData.Table)
+                            If resRow IsNot Nothing Then row_res = PluginData.Table.Rows.IndexOf(resRow)
 
 
                             Try
@@ -417,7 +420,7 @@ Namespace PluginKit
 
                         Dim row As DataRow
                         For Each row In PluginData.Rows
-                            If row.RowState = DataRowState.Deleted Then
+                            If row.RowState = DataRowState.Deleted OrElse RowIdFieldName Is Nothing Then
                             Else
                                 If Not IsDBNull(row(RowIdFieldName)) Then
                                     If CLng(row(RowIdFieldName).ToString()) <= 0 Then
@@ -450,6 +453,7 @@ Namespace PluginKit
             cntList = System.Web.HttpContext.Current.Application.Get("TLActiveContainerList")
             If cntList Is Nothing Then cntList = New TLActiveContainerList()
             cntList.SetCntStatus(cntGUID, TLCntStatus.cnsSaveError, err)
+            System.Web.HttpContext.Current.Application.Set("TLActiveContainerList", cntList)
         End Sub
 
 
@@ -846,7 +850,7 @@ Namespace PluginKit
             'Adding custom filter (may be main cnt table filter) for main cnt table
             Dim row As TLPluginUtils.TLJoinerCondition
             For Each row In dataFilter.ConditionList
-                If Not inf Is Nothing Then inf.AddCondition(row.column, row.SQLCondition, row.SQLParameters, row.condType, row.LinkType, row.Braket, row.CoalesceValue, Nothing)
+                If Not inf Is Nothing AndAlso (IsDatabaseTable OrElse RecordId <> 0) Then inf.AddCondition(row.column, row.SQLCondition, row.SQLParameters, row.condType, row.LinkType, row.Braket, row.CoalesceValue, Nothing)
             Next
 
             Return info
@@ -1240,7 +1244,7 @@ Namespace PluginKit
                     tr = .tlconn.Connection.BeginTransaction()
                     Try
                         If colDataType.Type = TLDataType.tlgChar Or colDataType.Type = TLDataType.tlgVarChar Or colDataType.Type = TLDataType.tlgNVarChar Or colDataType.Type = TLDataType.tlgNChar Then
-                            idx_name = "PK_" & vTable & "_Row_ID"
+                            idx_name = Left("PK_" & vTable, 31)
                             If FTSCat.Count > 0 Then
                                 If Not fti Then
                                     cmd = " CREATE FULLTEXT INDEX ON " & vTable & " (" & colName & ") KEY INDEX " & idx_name & " ON " & FTSCat(0) & " WITH CHANGE_TRACKING AUTO"
@@ -1786,6 +1790,7 @@ Namespace PluginKit
 
         Public Function DeleteMainContainerByAttachmentID(ByVal Attachment_ID As Long) As Boolean
             Me.tlFrameWork.RestoreAttachment(Attachment_ID, CurrentUserID, False, 0)
+            Return True
         End Function
         'Complete workshop type cnt
         Public Function CompleteMainContainerWS(ByVal cntGuid As String, ByVal Item_ID As Long, ByVal NewStatus As Integer) As Boolean
@@ -1799,6 +1804,7 @@ Namespace PluginKit
                     cntList.SetCntStatus(cntGuid, TLCntStatus.cnsSaveSuccess, Nothing)
                 End If
             End If
+            Return True
         End Function
         Public Function CompleteMainContainer(ByVal Item_ID As Long, ByVal NewStatus As Integer, ByVal PluginName As String, ByVal TableName As String) As Boolean
             Dim Attachment_ID As Long
@@ -1815,11 +1821,13 @@ Namespace PluginKit
                     Return False
                 Else
                     .CompleteMainContainer(Attachment_ID, NewStatus, 0)
+                    Return True
                 End If
             End With
         End Function
         Public Function CompleteMainContainerByAttachmentID(ByVal Attachment_ID As Long, ByVal NewStatus As Integer) As Boolean
             Me.tlFrameWork.CompleteMainContainer(Attachment_ID, NewStatus, 0)
+            Return True
         End Function
 
         'Checks is another master container with given Attachment_ID
@@ -2103,6 +2111,7 @@ Namespace PluginKit
 
                 End If
             Next
+            If Not ht.ContainsKey(param_name) Then Return Nothing
             Return ht(param_name).ToString
         End Function
 
@@ -2120,6 +2129,7 @@ Namespace PluginKit
             If dt_objs.Count = 0 Then Exit Sub
             dt_objs.Item(0).Object_VirtualParams = params
             o_tblObjects.Update(dt_objs)
+            If CreateFormMode1 Is Nothing Then Exit Sub
             'form_vmode
             o_tblFormOptions = New TBLObjectOptionsBL(tld.tlconn.GetTransaction().Transaction, tld.tlconn.DatabaseServerType)
             dt_opts = o_tblFormOptions.GetByOptionName(objectID, "FORMS_VMODE")
