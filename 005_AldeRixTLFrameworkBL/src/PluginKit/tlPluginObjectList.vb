@@ -188,6 +188,7 @@ Public Class TLPluginObjectList
 
         nfile = New FileInfo(nFilePath)
         If Not nfile.Exists() Then
+            tlconn.Disconnect()
             Return
         End If
 
@@ -445,6 +446,7 @@ Public Class TLPluginObjectList
 
         'disable plugins that are not active in the store anymor
         tlconn.Connect()
+        ntl = New TBLObjectsBL(tlconn.GetTransaction.Transaction, tlconn.DatabaseServerType)
         Try
             If Deactivatedplugins.Count > 0 Then
                 For i As Integer = 0 To Deactivatedplugins.Count - 1
@@ -593,7 +595,7 @@ Public Class TLPluginObjectList
             otpl.TableDefs.Process(m_connstr, TLDbConnection.ConvertDatabaseType(m_dbtype))
         Catch ex As Exception
 
-            Throw New EPluginDBXLException(tlconn.ConnectionString & ex.Message)
+            Throw New EPluginDBXLException(ex.Message)
         End Try
 
         'let's provison the calendar object
