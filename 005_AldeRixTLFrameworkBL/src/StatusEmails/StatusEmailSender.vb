@@ -207,8 +207,12 @@ Public Class StatusEmailSender
         If Settings.ObjectToSend = StatusEmailObjectToSend.MyTasks Then SQL &= " and tblContainers.Owner_User_ID=" & UserId
         Dim Ad As New OleDb.OleDbDataAdapter(SQL, Conn)
         Dim DT As New DataTable
-        Ad.FillSchema(DT, SchemaType.Source)
-        Ad.Fill(DT)
+        Try
+            Ad.FillSchema(DT, SchemaType.Source)
+            Ad.Fill(DT)
+        Finally
+            Conn.Dispose()
+        End Try
 
         Dim PastMails As New Dictionary(Of String, String)
         Dim WithinMails As New Dictionary(Of String, String)
