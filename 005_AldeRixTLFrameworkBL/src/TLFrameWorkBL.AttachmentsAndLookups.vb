@@ -532,25 +532,28 @@ Partial Public Class TLFrameWorkBL
         Dim resTable As New TLObjects.tblObjectsDataTable
         Dim res As DataTable
         tlconn.Connect()
-        Dim BL As New BLL.TBLAttachmentsBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
-        Dim bl1 As New BLL.TBLObjectsBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
-        res = BL.GetByContainerID(ContainerID)
-        res.Columns.Add(New DataColumn("ObjectHyperLink", GetType(String)))
-        Dim ObjTypeID As Long
-        Dim front As String
-        For Each r As DataRow In res.Rows
-            ObjTypeID = CLng(r("Attachment_Object_Type_ID"))
-            If ObjTypeID > 0 Then
-                front = Trim(bl1.GetObjectPage(ObjTypeID))
-                If front <> "" Then
-                    r("ObjectHyperLink") = front & "?" & r("Attachment_Object_ID").ToString
+        Try
+            Dim BL As New BLL.TBLAttachmentsBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
+            Dim bl1 As New BLL.TBLObjectsBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
+            res = BL.GetByContainerID(ContainerID)
+            res.Columns.Add(New DataColumn("ObjectHyperLink", GetType(String)))
+            Dim ObjTypeID As Long
+            Dim front As String
+            For Each r As DataRow In res.Rows
+                ObjTypeID = CLng(r("Attachment_Object_Type_ID"))
+                If ObjTypeID > 0 Then
+                    front = Trim(bl1.GetObjectPage(ObjTypeID))
+                    If front <> "" Then
+                        r("ObjectHyperLink") = front & "?" & r("Attachment_Object_ID").ToString
+                    End If
                 End If
-            End If
-        Next
-        ' AcceptChanges marks the rows unchanged, so the added hyperlink values are not reported
-        ' as modifications.
-        res.AcceptChanges()
-        tlconn.Disconnect()
+            Next
+            ' AcceptChanges marks the rows unchanged, so the added hyperlink values are not reported
+            ' as modifications.
+            res.AcceptChanges()
+        Finally
+            tlconn.Disconnect()
+        End Try
         Return res
     End Function
 
@@ -581,14 +584,17 @@ Partial Public Class TLFrameWorkBL
     Public Function GetMainAttachmentID(ContainerID As Long) As Long
         Dim res As Long = 0
         tlconn.Connect()
-        Dim BL As New BLL.TBLAttachmentsBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
-        Dim tbl = BL.GetMainByContainerID(ContainerID)
-        If tbl.Rows.Count > 0 Then
-            With CType(tbl.Rows(0), TLAttachments.tblAttachmentsRow)
-                res = .Attachment_ID
-            End With
-        End If
-        tlconn.Disconnect()
+        Try
+            Dim BL As New BLL.TBLAttachmentsBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
+            Dim tbl = BL.GetMainByContainerID(ContainerID)
+            If tbl.Rows.Count > 0 Then
+                With CType(tbl.Rows(0), TLAttachments.tblAttachmentsRow)
+                    res = .Attachment_ID
+                End With
+            End If
+        Finally
+            tlconn.Disconnect()
+        End Try
         Return res
     End Function
 
