@@ -524,7 +524,7 @@ Partial Public Class TLFrameWorkBL
                     If objDt.Count > 0 Then
                         If String.Equals(objDt(0).Object_Name, "TLDatabasePlugin") = True Then
                             If attachR.IsAttachment_Object_TableNull Then
-                                Exit Sub
+                                Exit For
                             End If
                             Dim formsData As String = attachbl.GetFormsData(attachR.Attachment_Object_ID, attachR.Attachment_Object_Table, tlconn.GetTransaction().Transaction)
                             If Not String.IsNullOrEmpty(formsData) Then
@@ -539,9 +539,13 @@ Partial Public Class TLFrameWorkBL
             Next
             ' Saves every row changed in the loop in one call.
             attachbl.Update(attachDt)
-        Finally
             ' The commit comes before Disconnect.
             tlconn.CommitTransaction()
+        Catch
+            ' Disconnect commits what is pending, so a failed update is rolled back first.
+            tlconn.GetTransaction().Transaction.Rollback()
+            Throw
+        Finally
             tlconn.Disconnect()
         End Try
 
