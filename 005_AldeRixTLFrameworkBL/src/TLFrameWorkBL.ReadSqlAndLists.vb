@@ -280,8 +280,12 @@ Partial Public Class TLFrameWorkBL
 		smtp.Timeout = 5000
 		smtp.Credentials = System.Net.CredentialCache.DefaultNetworkCredentials
 
-		smtp.Send(message)
-		message.Dispose()
+		Try
+			smtp.Send(message)
+		Finally
+			smtp.Dispose()
+			message.Dispose()
+		End Try
 	End Sub
 
 	Private Function ExecuteQueryStr(sqlTableDefJoinerArray As TLTableJoinerList, ByVal ParentCntID As Long, ByVal vst As Defines.CntVisibilityType, Optional ByVal bCheckLookup As Boolean = False) As DataTable
