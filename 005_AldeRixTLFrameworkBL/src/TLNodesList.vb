@@ -67,10 +67,12 @@ Public Class TLNodesList
 
         For Each curNode In Me
             'recursive
-            curNodeList = curNode.SubNodes.FindByValue(s, num, _nodekey)
-            If Not curNodeList Is Nothing Then
+            If Not curNode.SubNodes Is Nothing Then
+                curNodeList = curNode.SubNodes.FindByValue(s, num, _nodekey)
+                If Not curNodeList Is Nothing Then
 
-                Return curNodeList
+                    Return curNodeList
+                End If
             End If
         Next
         Return Nothing

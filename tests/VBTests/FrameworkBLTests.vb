@@ -155,6 +155,8 @@ Public Class FrameworkBLTests
         Assert.Same(b.SubNodes, root.FindByValue("Specs", 1, New ArrayList({"2"})))
         Assert.Null(root.FindByValue("Specs", 1, New ArrayList({3})))
         Assert.Same(b, root(0).SubNodes(0))
+        root.AddItem("tblFolders", Nothing, TLTreeNodeType.tntNode, New ArrayList({3}))
+        Assert.Null(root.FindByValue("Plans", 0, Nothing))
     End Sub
 
     <Fact>
