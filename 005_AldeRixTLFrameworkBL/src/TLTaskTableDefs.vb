@@ -29,12 +29,12 @@ Public Class TLTaskTableDefs
 		td.AddPrimaryKey("PK_TBLTLTASKS", "Task_ID")
 		td.AddColumn("Task_Title", New TLColumnDataType(TLDataType.tlString, 80, -1, False))
 		td.AddColumn("Task_Priority_ID", New TLColumnDataType(TLDataType.tlInt, -1, -1, False))
-		td.AddColumn("Task_Parent_ID", New TLColumnDataType(TLDataType.tlInt, -1, -1, False))
+		td.AddColumn("Task_Parent_ID", New TLColumnDataType(TLDataType.tlInt, -1, -1, True))
 		td.AddColumn("Task_Folder_ID", New TLColumnDataType(TLDataType.tlInt, -1, -1, False))
 		td.AddColumn("Task_Percent_Completed", New TLColumnDataType(TLDataType.tlCurrency, -1, -1, False))
 		td.AddColumn("Task_Comments", New TLColumnDataType(TLDataType.tlMemo, Integer.MaxValue, -1, True))
 		td.AddColumn("task_sprint_id", New TLColumnDataType(TLDataType.tlInt, -1, -1, False))
-		' Self-reference: Task_Parent_ID must name another row's Task_ID in this same table.
+		' Self-reference: when set, Task_Parent_ID must name another row's Task_ID in this same table.
 		td.AddForeignKey("FK_Tasks_Tasks", "Task_Parent_ID", "tblTLTasks", "Task_ID")
 		td.AddForeignKey("FK_Tasks_Priority", "Task_Priority_ID", "tblTLPriority", "Priority_ID")
         ' tblFolders is not one of the tables this class defines, so it must already exist before
