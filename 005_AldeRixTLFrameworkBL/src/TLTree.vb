@@ -44,8 +44,8 @@ Public Class TLTree
     Private Function GetSubDBRow(ByVal tableName As String, ByVal idfield As String, ByVal idvalue As String) As DataRow
         'SELECT record from subtable
         Dim sSQL As String
-        Dim pDataAdapter As OleDbDataAdapter
-        Dim pCommandBuilder As OleDbCommandBuilder
+        Dim pDataAdapter As OleDbDataAdapter = Nothing
+        Dim pCommandBuilder As OleDbCommandBuilder = Nothing
         Dim tlfw As TLFrameWorkBL
         'build sql string with needed parameters
         sSQL = "SELECT * from " & tableName & " WHERE " & idfield & "=?"
@@ -57,21 +57,24 @@ Public Class TLTree
         tlfw = _pluginmanager.tlFrameWork
 
         tlfw.tlconn.Connect()
+        Try
+            'create dataadapter 
+            pDataAdapter = New OleDbDataAdapter(sSQL, tlfw.tlconn.Connection)
 
-        'create dataadapter 
-        pDataAdapter = New OleDbDataAdapter(sSQL, tlfw.tlconn.Connection)
+            'create a commandbuilder for deletion
+            pCommandBuilder = New OleDbCommandBuilder(pDataAdapter)
 
-        'create a commandbuilder for deletion
-        pCommandBuilder = New OleDbCommandBuilder(pDataAdapter)
+            'add the needed parameter
+            pDataAdapter.SelectCommand.Parameters.Add(New OleDbParameter("", idvalue))
 
-        'add the needed parameter
-        pDataAdapter.SelectCommand.Parameters.Add(New OleDbParameter("", idvalue))
-
-        'add datas to the temporary table
-        pDataAdapter.Fill(dtTemp)
-
-        'disconnect from database
-        tlfw.tlconn.Disconnect()
+            'add datas to the temporary table
+            pDataAdapter.Fill(dtTemp)
+        Finally
+            'disconnect from database
+            tlfw.tlconn.Disconnect()
+            If pCommandBuilder IsNot Nothing Then pCommandBuilder.Dispose()
+            If pDataAdapter IsNot Nothing Then pDataAdapter.Dispose()
+        End Try
 
         If dtTemp.Rows.Count > 0 Then
             Return dtTemp.Rows(0)
@@ -493,7 +496,7 @@ Public Class TLTree
                 _newrow = _dt.NewRow
                 _newrow.Item(0) = ""
                 For i = 1 To _dt.Columns.Count - 1
-                    _newrow.Item(i) = CStr(curNode.Data.Item(m_nodescount + i - 1))
+                    _newrow.Item(i) = If(IsDBNull(curNode.Data.Item(m_nodescount + i - 1)), "", CStr(curNode.Data.Item(m_nodescount + i - 1)))
                 Next
                 _dt.Rows.Add(_newrow)
             End If
