@@ -292,18 +292,18 @@ Friend Class TLTreeBuilder
                 FldNode.ContextMenuName = "ContextMenuFolder"
 
                 If strValues(0) = CategoryTreeNodeName Then
-                    ' Read is checked first, so Write is recorded only when the read check fails.
+                    ' Write is checked first, so Read is recorded only when the write check fails.
                     ' Categories are checked without a plugin name.
-                    If Me.m_frw.CheckFolderPermission(CLng(strValues(1)), PermRead, "") Then
-                        strPerm = PermRead
-                    ElseIf Me.m_frw.CheckFolderPermission(CLng(strValues(1)), System.Enum.GetName(GetType(AldeRix.TLFrameworkBL.Enumerations.FolderPermissions), AldeRix.TLFrameworkBL.Enumerations.FolderPermissions.Write), "") Then
+                    If Me.m_frw.CheckFolderPermission(CLng(strValues(1)), System.Enum.GetName(GetType(AldeRix.TLFrameworkBL.Enumerations.FolderPermissions), AldeRix.TLFrameworkBL.Enumerations.FolderPermissions.Write), "") Then
                         strPerm = PermWrite
+                    ElseIf Me.m_frw.CheckFolderPermission(CLng(strValues(1)), PermRead, "") Then
+                        strPerm = PermRead
                     End If
                 ElseIf strValues(0) = FolderTreeNodeName Then
-                    If Me.m_frw.CheckFolderPermission(CLng(strValues(1)), PermRead, PluginName) Then
-                        strPerm = PermRead
-                    ElseIf Me.m_frw.CheckFolderPermission(CLng(strValues(1)), PermWrite, PluginName) Then
+                    If Me.m_frw.CheckFolderPermission(CLng(strValues(1)), PermWrite, PluginName) Then
                         strPerm = PermWrite
+                    ElseIf Me.m_frw.CheckFolderPermission(CLng(strValues(1)), PermRead, PluginName) Then
+                        strPerm = PermRead
                     End If
                 End If
             ElseIf strValues(0) = UserTreeNodeName Then
