@@ -48,6 +48,9 @@ Namespace DAL.TLSUMembersTableAdapters
         '''</summary>
         Public Property SQLTransaction As OleDb.OleDbTransaction
             Get
+                If _adapter Is Nothing Then
+                    Return Nothing
+                End If
                 Return _adapter.InsertCommand.Transaction
             End Get
             Set(ByVal transaction As OleDb.OleDbTransaction)
