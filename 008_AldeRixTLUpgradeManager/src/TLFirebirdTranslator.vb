@@ -106,7 +106,6 @@ Public Class TLFirebirdTranslator
     End Sub
 
     Public Sub ExecuteCommand(commandText As String) Implements ITLTranslatorBase.ExecuteCommand
-        Dim cmd As OleDbCommand
         ' Translators join several statements with "$" rather than ";", because trigger bodies
         ' contain ";" of their own. Any "$" inside the text, including in script text, therefore
         ' also splits a statement. Pieces that are blank after trimming are skipped, such as the
@@ -115,12 +114,13 @@ Public Class TLFirebirdTranslator
             ' empty or white command text is usually sign for an error
             If (cmdText.Trim <> String.Empty) Then
 
-                cmd = Me._conn.CreateCommand()
-                ' OleDb requires a command on a connection with a pending local transaction to be
-                ' enlisted in it. BeginTransaction must therefore run before this method.
-                cmd.Transaction = Me._tran
-                cmd.CommandText = cmdText
-                cmd.ExecuteNonQuery()
+                Using cmd As OleDbCommand = Me._conn.CreateCommand()
+                    ' OleDb requires a command on a connection with a pending local transaction to be
+                    ' enlisted in it. BeginTransaction must therefore run before this method.
+                    cmd.Transaction = Me._tran
+                    cmd.CommandText = cmdText
+                    cmd.ExecuteNonQuery()
+                End Using
 
             End If
         Next

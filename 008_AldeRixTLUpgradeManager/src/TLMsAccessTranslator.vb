@@ -70,12 +70,13 @@ Public Class TLMsAccessTranslator
     End Sub
 
     Public Sub ExecuteCommand(command As String) Implements ITLTranslatorBase.ExecuteCommand
-        Dim cmd As OleDbCommand = Me._conn.CreateCommand()
-        ' OleDb refuses to run a command on a connection with a pending transaction unless the
-        ' command is given that transaction.
-        cmd.Transaction = Me._tran
-        cmd.CommandText = command
-        cmd.ExecuteNonQuery()
+        Using cmd As OleDbCommand = Me._conn.CreateCommand()
+            ' OleDb refuses to run a command on a connection with a pending transaction unless the
+            ' command is given that transaction.
+            cmd.Transaction = Me._tran
+            cmd.CommandText = command
+            cmd.ExecuteNonQuery()
+        End Using
     End Sub
 
     ''' <summary>

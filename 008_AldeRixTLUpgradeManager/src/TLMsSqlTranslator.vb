@@ -70,12 +70,13 @@ Public Class TLMsSqlTranslator
     End Sub
 
     Public Sub ExecuteCommand(command As String) Implements ITLTranslatorBase.ExecuteCommand
-        Dim cmd As OleDbCommand = Me._conn.CreateCommand()
-        ' OleDb refuses to execute on a connection with a pending transaction unless the
-        ' command carries that transaction.
-        cmd.Transaction = Me._tran
-        cmd.CommandText = command
-        cmd.ExecuteNonQuery()
+        Using cmd As OleDbCommand = Me._conn.CreateCommand()
+            ' OleDb refuses to execute on a connection with a pending transaction unless the
+            ' command carries that transaction.
+            cmd.Transaction = Me._tran
+            cmd.CommandText = command
+            cmd.ExecuteNonQuery()
+        End Using
     End Sub
 
     ''' <summary>
