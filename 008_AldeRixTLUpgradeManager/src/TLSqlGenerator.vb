@@ -22,11 +22,17 @@ Public Class TLSqlGenerator
         Dim translator As ITLTranslatorBase = TLTranslatorFactory.GetTranslator(Me._serverType)
         translator.ConnectionString = Me._connectionString
 
+        Dim opened As Boolean = False
         Try
             translator.PreExecuteEvent()
             translator.OpenConnection()
+            opened = True
             translator.BeginTransaction()
         Catch ex As Exception
+            If opened Then
+                translator.CloseConnection()
+                translator.PostExecuteEvent()
+            End If
             ' Open and begin failures are wrapped, so callers see a TLUpgradeManagerException
             ' with the original as its inner exception.
             Throw New TLUpgradeManagerException("Exception while opening database server connection.", ex)
