@@ -133,7 +133,7 @@ Public Class TLTableDef
 
 #Region "Add Column, Drop Column, Alter Column"
     Public Sub AddColumn(colName As String, colDataType As TLColumnDataType)
-        If ColumnExist(0, colName) Then
+        If _columns.ContainsKey(colName) Then
             Throw New TLUpgradeManagerException(String.Format("Add column failed: Column '{0}' already exist in table '{1}'", colName, FullName))
         End If
         Dim colCmd As New TLColumnCommand
@@ -158,6 +158,9 @@ Public Class TLTableDef
         colCmd.ColumnName = colName
         AddCommand(colCmd)
         _columns.Remove(colName)
+        For Each k As String In _columns.Keys.ToList()
+            If Not ColumnExist(_columns(k) - 1, k) Then _columns.Remove(k)
+        Next
     End Sub
 
 
@@ -165,14 +168,17 @@ Public Class TLTableDef
         If Not _columns.ContainsKey(colName) Then
             Throw New TLUpgradeManagerException(String.Format("Alter column failed: Column '{0}' does not exist in table '{1}'", colName, FullName))
         End If
+        If _columns.ContainsKey(NewColName) Then
+            Throw New TLUpgradeManagerException(String.Format("Alter column failed: Column '{0}' already exist in table '{1}'", NewColName, FullName))
+        End If
         Dim colCmd As New TLColumnCommand
         colCmd.CommandType = TLCommandType.Column
         colCmd.CommandAction = TLCommandAction.Alter
         colCmd.ColumnName = colName
         colCmd.AltColumnName = NewColName
         Dim version As Integer = AddCommand(colCmd)
-        ' The old name stays in _columns under its own version. ColumnExist and GetFinalColumnName
-        ' resolve which name is current.
+        ' The old name stays in _columns under its own version until the final name is dropped.
+        ' ColumnExist and GetFinalColumnName resolve which name is current.
         _columns.Add(NewColName, version)
     End Sub
 
@@ -277,7 +283,7 @@ Public Class TLTableDef
 
     ''' <summary>
     ''' A constraint add is returned if it is not marked Deleted and its name is still in
-    ''' _constraints. Later drop commands are not scanned here.
+    ''' _constraints under its own version. Later drop commands are not scanned here.
     ''' </summary>
     Public Function GetConstraints() As List(Of TLConstraintCommand)
         Dim res As New List(Of TLConstraintCommand)
@@ -285,7 +291,7 @@ Public Class TLTableDef
         For Each c As TLCommand In _commands
             If Not c.Deleted AndAlso c.CommandType = TLCommandType.Constraint AndAlso c.CommandAction = TLCommandAction.Add Then
                 constraintCommand = c
-                If Not constraintCommand.Deleted AndAlso _constraints.ContainsKey(constraintCommand.ConstraintName) Then
+                If Not constraintCommand.Deleted AndAlso _constraints.ContainsKey(constraintCommand.ConstraintName) AndAlso _constraints(constraintCommand.ConstraintName) = constraintCommand.Version Then
                     res.Add(c)
                 End If
             End If
@@ -484,7 +490,7 @@ Public Class TLTableDef
     ''' after StartIndex. With 1 = add A, 2 = alter A to B and 3 = drop B, column A is reported as
     ''' gone.
     ''' </summary>
-    Private Function ColumnExist(StartIndex As Integer, c As String) As Boolean
+    Friend Function ColumnExist(StartIndex As Integer, c As String) As Boolean
         If Not _columns.ContainsKey(c) Then Return False
         Dim cmn As String = GetFinalColumnName(StartIndex, c)
         For i As Integer = StartIndex + 1 To _commands.Count - 1
@@ -531,7 +537,7 @@ Public Class TLTableDef
         For Each c As TLCommand In _commands
             If c.CommandType = TLCommandType.PrimaryKey AndAlso c.CommandAction = TLCommandAction.Add Then
                 pkCommand = c
-                If Not pkCommand.Deleted AndAlso _primaryKeys.ContainsKey(pkCommand.KeyName) Then
+                If Not pkCommand.Deleted AndAlso _primaryKeys.ContainsKey(pkCommand.KeyName) AndAlso _primaryKeys(pkCommand.KeyName) = pkCommand.Version Then
                   res.Add(pkCommand)
                 End If
             End If
@@ -641,12 +647,13 @@ Public Class TLTableDef
     End Function
 
     ''' <summary>
-    ''' The first pass matches 'add column' commands by name, ignoring case. If none match, the
-    ''' newest rename whose new name equals colName (case-sensitive) is followed back to its
-    ''' original name, recursively. Returns Nothing when no add is reached.
+    ''' The first pass matches the newest 'add column' command by name, ignoring case. If none
+    ''' match, the newest rename whose new name equals colName (case-sensitive) is followed back
+    ''' to its original name, recursively. Returns Nothing when no add is reached.
     ''' </summary>
     Friend Function FindAddColumnCommand(colName As String) As TLColumnCommand
-        For Each c As TLCommand In _commands
+        For j As Integer = _commands.Count - 1 To 0 Step -1
+            Dim c As TLCommand = _commands(j)
             If c.CommandType = TLCommandType.Column AndAlso c.CommandAction = TLCommandAction.Add Then
                 Dim colCmd As TLColumnCommand = CType(c, TLColumnCommand)
                 If Not colCmd.Deleted AndAlso String.Equals(colCmd.ColumnName, colName, StringComparison.InvariantCultureIgnoreCase) Then Return colCmd

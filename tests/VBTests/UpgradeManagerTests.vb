@@ -79,6 +79,38 @@ Public Class UpgradeManagerTests
         Assert.Equal(TLServerType.All, DirectCast(a.GetCommand(8), TLScriptCommand).DatabaseServerType)
     End Sub
 
+    ' A renamed and dropped column is gone under both names; a dropped name can be added again,
+    ' and only its newest add counts, also after the history is saved and loaded.
+    <Fact>
+    Public Sub DroppedNamesCanBeAddedAgain()
+        Dim t As New TLTableDef("tblC")
+        t.AddColumn("A", Col(TLDataType.Int, -1, True))
+        t.AddColumn("C", Col(TLDataType.Int, -1, True))
+        t.AlterColumn("A", "B")
+        t.DropColumn("B")
+        Assert.Throws(Of TLUpgradeManagerException)(Sub() t.AddIndex("IX_A", "A"))
+        t.AddColumn("A", Col(TLDataType.Int, -1, False))
+        t.AddConstraint("UQ_A", "A", True)
+        t.DropConstraint("UQ_A")
+        t.AddConstraint("UQ_A", "A", True)
+        t.AddPrimaryKey("PK_C", "A")
+        t.DropPrimaryKey("PK_C")
+        t.AddPrimaryKey("PK_C", "A")
+        Assert.Single(t.GetConstraints())
+        Assert.Single(t.GetPrimaryKeys())
+        Dim version As Integer = t.Version
+        Assert.Throws(Of TLUpgradeManagerException)(Sub() t.AlterColumn("C", "A"))
+        Assert.Equal(version, t.Version)
+
+        Dim tda As New TLTableDefArray()
+        tda.Add(t)
+        Dim ser As New XmlSerializer(GetType(TLTableDefArray))
+        Dim xml As New StringWriter()
+        ser.Serialize(xml, tda)
+        Dim back = CType(ser.Deserialize(New StringReader(xml.ToString())), TLTableDefArray)
+        Assert.Equal({"C", "A"}, back("tblC").GetColumns().Select(Function(c) c.ColumnName))
+    End Sub
+
     <Fact>
     Public Sub FirebirdValidationChecksNameLengths()
         Schema().Validate(TLServerType.Firebird)
