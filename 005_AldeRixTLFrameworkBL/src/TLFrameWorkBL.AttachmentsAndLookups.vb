@@ -44,8 +44,8 @@ Partial Public Class TLFrameWorkBL
         Try
             ObjectName = ""
             ObjectVersion = 0
-            Dim TBL1 As New BLL.TBLObjectsBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
-            Dim tbl As TLObjects.tblObjectsDataTable = TBL1.GetByObjectID(ObjectID)
+            Dim objectsBL As New BLL.TBLObjectsBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
+            Dim tbl As TLObjects.tblObjectsDataTable = objectsBL.GetByObjectID(ObjectID)
             If tbl.Count = 0 Then Exit Sub
             Dim row = tbl(0)
             ObjectName = row.Object_Name
@@ -99,8 +99,8 @@ Partial Public Class TLFrameWorkBL
             End If
             If AttachmentObjectTypeID = 0 Then Return 0
 
-            Dim BLL1 As New BLL.TBLObjectsBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
-            Dim tbl As TLObjects.tblObjectsDataTable = BLL1.GetByObjectID(AttachmentObjectTypeID)
+            Dim objectsBL As New BLL.TBLObjectsBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
+            Dim tbl As TLObjects.tblObjectsDataTable = objectsBL.GetByObjectID(AttachmentObjectTypeID)
             If tbl.Count = 0 Then Return 0
             ' The comparison is ordinal and case-sensitive, so only the exact name
             ' "TLDatabasePlugin" is resolved further.
@@ -111,8 +111,8 @@ Partial Public Class TLFrameWorkBL
             ' LIKE pattern "%tbl=42;%". A table name shorter than three characters makes Substring
             ' throw.
             Dim vParams As String = String.Format("%{0}={1};%", "tbl", AttachmentObjectTable.Substring(3))
-            Dim BLL2 As New BLL.TBLObjectsBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
-            Dim tblDBObjects As TLObjects.tblObjectsDataTable = BLL2.GetByVPSample(vParams)
+            Dim databaseObjectsBL As New BLL.TBLObjectsBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
+            Dim tblDBObjects As TLObjects.tblObjectsDataTable = databaseObjectsBL.GetByVPSample(vParams)
             If tblDBObjects.Count = 0 Then Return AttachmentObjectTypeID
             ' If several objects match the pattern, the first row returned wins.
             Return tblDBObjects(0).Object_ID
@@ -130,8 +130,8 @@ Partial Public Class TLFrameWorkBL
     Public Function GetObjectDescriptionNameByID(ByVal ObjectID As Long) As String
         tlconn.Connect()
         Try
-            Dim TBL1 As New BLL.TBLObjectsBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
-            Dim tbl As TLObjects.tblObjectsDataTable = TBL1.GetByObjectID(ObjectID)
+            Dim objectsBL As New BLL.TBLObjectsBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
+            Dim tbl As TLObjects.tblObjectsDataTable = objectsBL.GetByObjectID(ObjectID)
             If tbl.Rows.Count > 0 Then
                 With CType(tbl.Rows(0), TLObjects.tblObjectsRow)
                     If Not .IsObject_ItemCaptionNull AndAlso .Object_ItemCaption.Trim <> String.Empty Then Return .Object_ItemCaption
@@ -534,7 +534,7 @@ Partial Public Class TLFrameWorkBL
         tlconn.Connect()
         Try
             Dim BL As New BLL.TBLAttachmentsBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
-            Dim bl1 As New BLL.TBLObjectsBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
+            Dim objectsBL As New BLL.TBLObjectsBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
             res = BL.GetByContainerID(ContainerID)
             res.Columns.Add(New DataColumn("ObjectHyperLink", GetType(String)))
             Dim ObjTypeID As Long
@@ -542,7 +542,7 @@ Partial Public Class TLFrameWorkBL
             For Each r As DataRow In res.Rows
                 ObjTypeID = CLng(r("Attachment_Object_Type_ID"))
                 If ObjTypeID > 0 Then
-                    front = Trim(bl1.GetObjectPage(ObjTypeID))
+                    front = Trim(objectsBL.GetObjectPage(ObjTypeID))
                     If front <> "" Then
                         r("ObjectHyperLink") = front & "?" & r("Attachment_Object_ID").ToString
                     End If
@@ -609,7 +609,7 @@ Partial Public Class TLFrameWorkBL
         Dim ObjTypeID As Long = 0
         tlconn.Connect()
         Try
-            Dim BL1 As New BLL.TBLObjectsBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
+            Dim objectsBL As New BLL.TBLObjectsBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
             Dim BL As New BLL.TBLAttachmentsBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
             Dim tbl = BL.GetByContainerID(ContainerID)
             If tbl.Rows.Count > 0 Then
@@ -619,7 +619,7 @@ Partial Public Class TLFrameWorkBL
                     End If
                     ObjTypeID = row.Attachment_Object_Type_ID
                     If ObjTypeID > 0 Then
-                        Dim objTbl = BL1.GetByObjectID(ObjTypeID)
+                        Dim objTbl = objectsBL.GetByObjectID(ObjTypeID)
                         If objTbl.Rows.Count > 0 Then
                             ObjName = objTbl(0).Object_Name
                             ObjVersion = objTbl(0).Object_Version

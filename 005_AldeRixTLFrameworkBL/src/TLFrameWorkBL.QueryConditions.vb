@@ -247,14 +247,14 @@ Partial Public Class TLFrameWorkBL
         Dim tdef As TLUpgradeManager.TLTableDef
         Dim dver As New TLDatabaseVersions
 
-        Dim jlst0 As New List(Of TLTableJoiner)
+        Dim joiners As New List(Of TLTableJoiner)
         For Each tj As TLTableJoiner In tr.Items
-            jlst0.Add(tj)
+            joiners.Add(tj)
         Next
         ' This loops over a copy because AddTableDef below appends to tr.Items. Enumerating
         ' tr.Items directly would fail once a join is added, and the added tblWorkshopUsers
         ' joiner must not be visited again.
-        For Each tjn As TLTableJoiner In jlst0
+        For Each tjn As TLTableJoiner In joiners
             tdef = tjn.tabledef
 
             If tjn.pluginName = "" Then   'it is fram table
@@ -291,11 +291,11 @@ Partial Public Class TLFrameWorkBL
 
         ' This loops over a copy because AddTableDef below appends to tr.Items while the loop
         ' runs.
-        Dim jlst0 As New List(Of TLTableJoiner)
+        Dim joiners As New List(Of TLTableJoiner)
         For Each tj As TLTableJoiner In tr.Items
-            jlst0.Add(tj)
+            joiners.Add(tj)
         Next
-        For Each tjn As TLTableJoiner In jlst0
+        For Each tjn As TLTableJoiner In joiners
             tdef = tjn.tabledef
 
             If tjn.pluginName = "" Then   'it is fram table
@@ -337,11 +337,11 @@ Partial Public Class TLFrameWorkBL
 
         ' This loops over a copy because AddTableDef below appends to tr.Items while the loop
         ' runs.
-        Dim jlst0 As New List(Of TLTableJoiner)
+        Dim joiners As New List(Of TLTableJoiner)
         For Each tj As TLTableJoiner In tr.Items
-            jlst0.Add(tj)
+            joiners.Add(tj)
         Next
-        For Each tjn As TLTableJoiner In jlst0
+        For Each tjn As TLTableJoiner In joiners
             tdef = tjn.tabledef
 
             If tjn.pluginName = "" Then   'it is fram table

@@ -399,7 +399,7 @@ Public Class TLTree
                 Dim params As New ArrayList
 
                 Dim num As Integer = 0
-                Dim _retval2 As Boolean = True
+                Dim rowPlaced As Boolean = True
                 Dim value As String
                 Dim sItems As New ArrayList()
 
@@ -427,7 +427,7 @@ Public Class TLTree
 
                     '' Ha lett insert, akkor ez a row torolheto !!!!!
                     If Not Me.InsertTree(nDT, tpm, params, num, colcount_new, tfd, rowindex, colindex) Then
-                        _retval2 = False
+                        rowPlaced = False
                         Exit For
                     Else
                         ' Each placed level joins the path, and the key list restarts for the
@@ -443,7 +443,7 @@ Public Class TLTree
 
                 ' A placed row is removed, so rowindex stays put and the next row shifts into
                 ' its place. Only a deferred row moves rowindex on.
-                If _retval2 Then
+                If rowPlaced Then
                     Me.InsertDataRow(dr, params)
                     '' Torol. !! 
                     nDT.Rows.Remove(dr)

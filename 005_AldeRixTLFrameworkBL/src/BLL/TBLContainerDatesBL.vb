@@ -38,12 +38,12 @@ Namespace BLL
         ''' </summary>
         Public Function GetByDateRangeRecurring(ByVal startDate As Date, ByVal endDate As Date) As TLContainerDates.tblContainerDatesDataTable
             Dim dt As TLContainerDates.tblContainerDatesDataTable = New TLContainerDates.tblContainerDatesDataTable()
-            Dim dv As DataView = GetByRecurringType(TLPluginUtils.Enumerations.RecurringType.Daily).DefaultView
-            Dim dv3 As DataView
-            Dim dv4 As DataView
-            Dim dv5 As DataView
+            Dim dailyView As DataView = GetByRecurringType(TLPluginUtils.Enumerations.RecurringType.Daily).DefaultView
+            Dim yearlyView As DataView
+            Dim monthlyView As DataView
+            Dim weeklyView As DataView
             Dim iDueDate As Date
-            For Each drv As DataRowView In dv
+            For Each drv As DataRowView In dailyView
                 iDueDate = drv("DueDate")
                 If endDate.Date >= startDate.Date.AddYears(1) Or If(startDate.DayOfYear <= endDate.DayOfYear, iDueDate.DayOfYear >= startDate.DayOfYear And iDueDate.DayOfYear <= endDate.DayOfYear, iDueDate.DayOfYear >= startDate.DayOfYear Or iDueDate.DayOfYear <= endDate.DayOfYear) Then
 
@@ -53,9 +53,9 @@ Namespace BLL
             Next
             ' AcceptChanges removes the deleted rows from the table, so Merge only copies the rows
             ' that were kept.
-            dv.Table.AcceptChanges()
-            dv4 = GetByRecurringType(TLPluginUtils.Enumerations.RecurringType.Monthly).DefaultView
-            For Each drv As DataRowView In dv4
+            dailyView.Table.AcceptChanges()
+            monthlyView = GetByRecurringType(TLPluginUtils.Enumerations.RecurringType.Monthly).DefaultView
+            For Each drv As DataRowView In monthlyView
                 iDueDate = drv("DueDate")
                 If endDate.Date >= startDate.Date.AddMonths(1) Or If(startDate.Day <= endDate.Day, iDueDate.Day >= startDate.Day And iDueDate.Day <= endDate.Day, iDueDate.Day >= startDate.Day Or iDueDate.Day <= endDate.Day) Then
 
@@ -63,9 +63,9 @@ Namespace BLL
                     drv.Delete()
                 End If
             Next
-            dv4.Table.AcceptChanges()
-            dv5 = GetByRecurringType(TLPluginUtils.Enumerations.RecurringType.Weekly).DefaultView
-            For Each drv As DataRowView In dv5
+            monthlyView.Table.AcceptChanges()
+            weeklyView = GetByRecurringType(TLPluginUtils.Enumerations.RecurringType.Weekly).DefaultView
+            For Each drv As DataRowView In weeklyView
                 iDueDate = drv("DueDate")
                 If endDate.Date >= startDate.Date.AddDays(7) Or If(startDate.DayOfWeek <= endDate.DayOfWeek, iDueDate.DayOfWeek >= startDate.DayOfWeek And iDueDate.DayOfWeek <= endDate.DayOfWeek, iDueDate.DayOfWeek >= startDate.DayOfWeek Or iDueDate.DayOfWeek <= endDate.DayOfWeek) Then
 
@@ -73,12 +73,12 @@ Namespace BLL
                     drv.Delete()
                 End If
             Next
-            dv5.Table.AcceptChanges()
-            dv3 = GetByRecurringType(TLPluginUtils.Enumerations.RecurringType.Yearly).DefaultView
-            dt.Merge(dv.Table)
-            dt.Merge(dv4.Table)
-            dt.Merge(dv5.Table)
-            dt.Merge(dv3.Table)
+            weeklyView.Table.AcceptChanges()
+            yearlyView = GetByRecurringType(TLPluginUtils.Enumerations.RecurringType.Yearly).DefaultView
+            dt.Merge(dailyView.Table)
+            dt.Merge(monthlyView.Table)
+            dt.Merge(weeklyView.Table)
+            dt.Merge(yearlyView.Table)
             Return dt
 
         End Function

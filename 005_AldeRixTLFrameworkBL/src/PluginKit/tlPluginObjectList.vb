@@ -356,11 +356,11 @@ Public Class TLPluginObjectList
                             ' Object_ID is a Long, so only digits are concatenated into this SQL.
                             Dim rdr As OleDbDataReader = tlconn.GetReader(itrans, "select PERMISSION_ACTIONNAME from tblPermissions where permission_object_id=" & CStr(r.Object_ID))
                             Do While rdr.Read()
-                                Dim s12 As String = rdr.GetString(0)
+                                Dim actionName As String = rdr.GetString(0)
                                 Dim f As Boolean = False
                                 If Not TPerm Is Nothing Then
                                     For Each nm As TLPluginUtils.PluginKit.PluginPermissionDef In TPerm
-                                        If String.Equals(s12, nm.PermissionName) Then
+                                        If String.Equals(actionName, nm.PermissionName) Then
                                             f = True
                                             Exit For
                                         End If
@@ -370,7 +370,7 @@ Public Class TLPluginObjectList
                                 ' collected for removal, using a case-sensitive match. When the
                                 ' definition has no permissions, every stored one is collected.
                                 If Not f Then
-                                    l.Add(s12)
+                                    l.Add(actionName)
                                 End If
 
                             Loop
@@ -483,8 +483,8 @@ Public Class TLPluginObjectList
             Dim tbls As New TLTaskTableDefs
             plg.PluginTableDef = tbls.TableDefs
         ElseIf String.Equals("TLDiscussion", PluginName) Then
-            Dim tbls1 As New TLDiscussionTableDefs
-            plg.PluginTableDef = tbls1.TableDefs
+            Dim discussionTables As New TLDiscussionTableDefs
+            plg.PluginTableDef = discussionTables.TableDefs
         Else
             plg.PluginTableDef = FromXML(_signupframework.GetPluginDBXML(PluginName, PluginVersion, cn))
         End If
