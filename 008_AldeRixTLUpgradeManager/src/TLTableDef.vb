@@ -157,6 +157,14 @@ Public Class TLTableDef
         colCmd.CommandAction = TLCommandAction.Drop
         colCmd.ColumnName = colName
         AddCommand(colCmd)
+        RemoveDroppedColumn(colName)
+    End Sub
+
+    ''' <summary>
+    ''' Takes a dropped column out of _columns, together with every earlier name that was renamed
+    ''' into it.
+    ''' </summary>
+    Friend Sub RemoveDroppedColumn(colName As String)
         _columns.Remove(colName)
         For Each k As String In _columns.Keys.ToList()
             If Not ColumnExist(_columns(k) - 1, k) Then _columns.Remove(k)
@@ -490,7 +498,7 @@ Public Class TLTableDef
     ''' after StartIndex. With 1 = add A, 2 = alter A to B and 3 = drop B, column A is reported as
     ''' gone.
     ''' </summary>
-    Friend Function ColumnExist(StartIndex As Integer, c As String) As Boolean
+    Private Function ColumnExist(StartIndex As Integer, c As String) As Boolean
         If Not _columns.ContainsKey(c) Then Return False
         Dim cmn As String = GetFinalColumnName(StartIndex, c)
         For i As Integer = StartIndex + 1 To _commands.Count - 1

@@ -61,11 +61,7 @@ Public Class TLTableDefArray
                 cmd.Table = td
                 If cmd.CommandType = TLCommandType.Column Then
                     If cmd.CommandAction = TLCommandAction.Drop Then
-                        td._columns.Remove(DirectCast(cmd, TLColumnCommand).ColumnName)
-                        ' As in TLTableDef.DropColumn, earlier names renamed into the dropped one go too.
-                        For Each k As String In td._columns.Keys.ToList()
-                            If Not td.ColumnExist(td._columns(k) - 1, k) Then td._columns.Remove(k)
-                        Next
+                        td.RemoveDroppedColumn(DirectCast(cmd, TLColumnCommand).ColumnName)
                     ElseIf cmd.CommandAction = TLCommandAction.Alter Then
                         ' An alter records the column under its new name.
                         td._columns.Add(DirectCast(cmd, TLColumnCommand).AltColumnName, cmd.Version)
