@@ -45,7 +45,7 @@ Namespace BLL
             Dim iDueDate As Date
             For Each drv As DataRowView In dailyView
                 iDueDate = drv("DueDate")
-                If endDate.Date >= startDate.Date.AddYears(1) Or If(startDate.DayOfYear <= endDate.DayOfYear, iDueDate.DayOfYear >= startDate.DayOfYear And iDueDate.DayOfYear <= endDate.DayOfYear, iDueDate.DayOfYear >= startDate.DayOfYear Or iDueDate.DayOfYear <= endDate.DayOfYear) Then
+                If endDate.Date >= startDate.Date.AddYears(1) Or PartInRange(iDueDate.DayOfYear, startDate.DayOfYear, endDate.DayOfYear) Then
 
                 Else
                     drv.Delete()
@@ -57,7 +57,7 @@ Namespace BLL
             monthlyView = GetByRecurringType(TLPluginUtils.Enumerations.RecurringType.Monthly).DefaultView
             For Each drv As DataRowView In monthlyView
                 iDueDate = drv("DueDate")
-                If endDate.Date >= startDate.Date.AddMonths(1) Or If(startDate.Day <= endDate.Day, iDueDate.Day >= startDate.Day And iDueDate.Day <= endDate.Day, iDueDate.Day >= startDate.Day Or iDueDate.Day <= endDate.Day) Then
+                If endDate.Date >= startDate.Date.AddMonths(1) Or PartInRange(iDueDate.Day, startDate.Day, endDate.Day) Then
 
                 Else
                     drv.Delete()
@@ -67,7 +67,7 @@ Namespace BLL
             weeklyView = GetByRecurringType(TLPluginUtils.Enumerations.RecurringType.Weekly).DefaultView
             For Each drv As DataRowView In weeklyView
                 iDueDate = drv("DueDate")
-                If endDate.Date >= startDate.Date.AddDays(7) Or If(startDate.DayOfWeek <= endDate.DayOfWeek, iDueDate.DayOfWeek >= startDate.DayOfWeek And iDueDate.DayOfWeek <= endDate.DayOfWeek, iDueDate.DayOfWeek >= startDate.DayOfWeek Or iDueDate.DayOfWeek <= endDate.DayOfWeek) Then
+                If endDate.Date >= startDate.Date.AddDays(7) Or PartInRange(iDueDate.DayOfWeek, startDate.DayOfWeek, endDate.DayOfWeek) Then
 
                 Else
                     drv.Delete()
@@ -81,6 +81,14 @@ Namespace BLL
             dt.Merge(yearlyView.Table)
             Return dt
 
+        End Function
+        ''' <summary>
+        ''' True when part lies between first and last, both inclusive. When first is past last, the
+        ''' range wraps around the end of the year, month or week.
+        ''' </summary>
+        Private Shared Function PartInRange(ByVal part As Integer, ByVal first As Integer, ByVal last As Integer) As Boolean
+            If first <= last Then Return part >= first And part <= last
+            Return part >= first Or part <= last
         End Function
         ''' <summary>
         ''' Returns Nothing when the container does not exist or its date row is not found.
