@@ -164,6 +164,7 @@ Namespace DAL.TLGroupMembershipTableAdapters
             Me._commandCollection(3).CommandType = System.Data.CommandType.Text
             Me._commandCollection(3).Parameters.Add(New System.Data.OleDb.OleDbParameter("Username", System.Data.OleDb.OleDbType.WChar, 50, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Username", System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(3).Parameters.Add(New System.Data.OleDb.OleDbParameter("Workshop_ID", System.Data.OleDb.OleDbType.BigInt, 8, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Workshop_ID", System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(3).Parameters.Add(New System.Data.OleDb.OleDbParameter("Group_ID", System.Data.OleDb.OleDbType.BigInt, 8, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Group_ID", System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(4) = New System.Data.OleDb.OleDbCommand()
             Me._commandCollection(4).Connection = Me.Connection
             Me._commandCollection(4).CommandText = "/* Group_ID added because TableAdapter want not null Group_ID column to exist*/"& _ 
@@ -173,6 +174,7 @@ Namespace DAL.TLGroupMembershipTableAdapters
                 "             FROM          tblGroupMembership"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                            "& _ 
                 "WHERE      (Group_ID = ?))) AND (Username LIKE ?) AND (COALESCE (User_Deleted, 0) = 0)"
             Me._commandCollection(4).CommandType = System.Data.CommandType.Text
+            Me._commandCollection(4).Parameters.Add(New System.Data.OleDb.OleDbParameter("Group_ID", System.Data.OleDb.OleDbType.BigInt, 8, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Group_ID", System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(4).Parameters.Add(New System.Data.OleDb.OleDbParameter("Username", System.Data.OleDb.OleDbType.WChar, 50, System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "Username", System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(5) = New System.Data.OleDb.OleDbCommand()
             Me._commandCollection(5).Connection = Me.Connection
@@ -267,7 +269,7 @@ Namespace DAL.TLGroupMembershipTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function GetAvailableByGroupIDWorkshopID(ByVal Username As String, ByVal Workshop_ID As Long) As TLGroupMembership.tblGroupMembershipDataTable
+        Public Overloads Overridable Function GetAvailableByGroupIDWorkshopID(ByVal Username As String, ByVal Workshop_ID As Long, ByVal Group_ID As Long) As TLGroupMembership.tblGroupMembershipDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(3)
             If (Username Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("Username")
@@ -275,6 +277,7 @@ Namespace DAL.TLGroupMembershipTableAdapters
                 Me.Adapter.SelectCommand.Parameters(0).Value = CType(Username,String)
             End If
             Me.Adapter.SelectCommand.Parameters(1).Value = CType(Workshop_ID,Long)
+            Me.Adapter.SelectCommand.Parameters(2).Value = CType(Group_ID,Long)
             Dim dataTable As TLGroupMembership.tblGroupMembershipDataTable = New TLGroupMembership.tblGroupMembershipDataTable()
             Me.Adapter.Fill(dataTable)
             Return dataTable
@@ -284,12 +287,13 @@ Namespace DAL.TLGroupMembershipTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function GetAvailableUsersByGroupID(ByVal Username As String) As TLGroupMembership.tblGroupMembershipDataTable
+        Public Overloads Overridable Function GetAvailableUsersByGroupID(ByVal Group_ID As Long, ByVal Username As String) As TLGroupMembership.tblGroupMembershipDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(4)
+            Me.Adapter.SelectCommand.Parameters(0).Value = CType(Group_ID,Long)
             If (Username Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("Username")
             Else
-                Me.Adapter.SelectCommand.Parameters(0).Value = CType(Username,String)
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(Username,String)
             End If
             Dim dataTable As TLGroupMembership.tblGroupMembershipDataTable = New TLGroupMembership.tblGroupMembershipDataTable()
             Me.Adapter.Fill(dataTable)
