@@ -232,6 +232,18 @@ Partial Public Class TLFrameWorkBL
     Public Function MakeQueryWithParam(ByVal _tr As TLTableJoinerList) As String
         Dim authtable As TLPluginAuthorization.TLFrameworkTableArray
         authtable = TLPluginAuthorization.GetFrameworkTableArray()
+        For Each tj As TLTableJoiner In _tr.Items
+            If tj.pluginName = "" Then
+                If Not authtable.IsTableAllowed(tj.tabledef.Name) Then
+                    Throw New Exceptions.ETableNotAllowed(String.Format("Table '{0}' is not allowed to select from", tj.tabledef.Name))
+                End If
+                For Each tnd As TLNodeDef In tj.ItemList
+                    If Not authtable.IsFieldAllowed(tj.tabledef.Name, tnd.field) Then
+                        Throw New Exceptions.ETableNotAllowed(String.Format("Field '{0}' from table '{1}' is not allowed to select from", tnd.field, tj.tabledef.Name))
+                    End If
+                Next
+            End If
+        Next
 
         ' This always limits results to the user's workshops and uses 0 as the parent
         ' container.
@@ -334,6 +346,11 @@ Partial Public Class TLFrameWorkBL
         Dim wlst As New List(Of String)
         Dim dver As New TLDatabaseVersions
         Dim fk As TLUpgradeManager.TLForeignKeyCommand
+        ' Groups, lifecycles and folders are limited to the workshops the user belongs to.
+        Dim workshopUsersBL As New BLL.TBLWorkshopUsersBL(tlconn.GetTransaction().Transaction, tlconn.DatabaseServerType)
+        For Each workshopUser As DAL.TLWorkshopUsers.tblWorkshopUsersRow In workshopUsersBL.GetByUserID(UserID)
+            wlst.Add(workshopUser.Workshop_ID.ToString())
+        Next
 
         ' This loops over a copy because AddTableDef below appends to tr.Items while the loop
         ' runs.

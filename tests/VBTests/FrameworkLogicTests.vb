@@ -53,6 +53,9 @@ Public Class FrameworkLogicTests
         Assert.False(fw.IsFieldAllowed("tblUsers", "User_Password"))
         Assert.False(fw.IsTableAllowed("tblMail"))
         Assert.False(fw.IsFieldAllowed("tblMail", "User_Email"))
+        Dim users As New TLTableJoinerList()
+        users.AddTableDef(New TLDatabaseVersions().TableDefs.FindByFullName("tblUsers"), Nothing).AddColumn("User_Password")
+        Assert.Throws(Of ETableNotAllowed)(Function() fw.MakeQueryWithParam(users))
     End Sub
 
     <Fact>
