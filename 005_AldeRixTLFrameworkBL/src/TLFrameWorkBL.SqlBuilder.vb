@@ -340,6 +340,7 @@ Partial Public Class TLFrameWorkBL
                             Result.Append(",")
                         End If
                         Result.AppendFormat("{0} {1}", permissionColumnSql, tld.ItemAlias)
+                        FirstTable = True
 
                     End If
 
