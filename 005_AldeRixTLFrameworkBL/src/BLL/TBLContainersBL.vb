@@ -668,7 +668,8 @@ Public Class TBLContainersBL
             PrevOwnerID = cntR.Last_Owner_User_ID
         End If
         Dim ContainerTitle As String = cntR.Container_Name
-        Dim ContainerDescription As String = cntR.Container_Description
+        Dim ContainerDescription As String = Nothing
+        If Not cntR.IsContainer_DescriptionNull Then ContainerDescription = cntR.Container_Description
 
         Dim CurrentUserID As Long = 0
         If Not cntR.IsOwner_User_IDNull Then
@@ -693,7 +694,7 @@ Public Class TBLContainersBL
 
         hBL.NewEntry(hBL.rhUserWorkshop, _
                         String.Format("Assign " & GetUserAlias() & " '{0}' to " & GetWorkshopAlias(), CurrentUserID), _
-                            ContainerID, cntR.Last_Owner_User_ID)
+                            ContainerID, CurrentUserID)
         hBL.SubmitEntry()
 
         'SEND NOTIFY EntityOwnerChangedToWorkshop
@@ -1761,6 +1762,7 @@ Public Class TBLContainersBL
         Catch ex As Exception
             Return False
         End Try
+        If OpList Is Nothing Then Return False
 
         Dim OpIdx As Integer
 
