@@ -223,17 +223,19 @@ Namespace BLL
             cmd.Parameters.Add(New OleDb.OleDbParameter("Category_Name", Category_Name.ToUpper))
             cmd.Connection = Connection
             cmd.Transaction = SQLTransaction
-            Dim reader As OleDb.OleDbDataReader = cmd.ExecuteReader
+            ' Load reads every match and closes the reader before the parent checks run their
+            ' own commands.
+            Dim found As New DataTable
+            found.Load(cmd.ExecuteReader)
             Dim dt As TLCategory.tblCategoryDataTable
-            While reader.Read
+            For Each foundRow As DataRow In found.Rows
                 ' An existing folder is reused only if it lies anywhere below Parent_Category_ID,
-                ' not only as a direct child. With parent 0 this matches only if some ancestor has
-                ' ID 0.
-                If Me.IsCategoryUnderParent(Parent_Category_ID, reader("Category_ID")) Then
-                    Return reader("Category_ID")
+                ' not only as a direct child. With parent 0 every folder lies below it.
+                If Parent_Category_ID = 0 OrElse Me.IsCategoryUnderParent(Parent_Category_ID, foundRow("Category_ID")) Then
+                    Return foundRow("Category_ID")
                 End If
 
-            End While
+            Next
             dt = New TLCategory.tblCategoryDataTable
             Dim row As TLCategory.tblCategoryRow = dt.NewtblCategoryRow
             ' Parent 0 is stored as a null parent, which makes the new folder top-level.
