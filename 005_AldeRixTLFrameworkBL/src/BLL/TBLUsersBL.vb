@@ -31,11 +31,13 @@ Public Class TBLUsersBL
 		Dim tblGroupPermission As New TBLGroupPermissionBL(SQLTransaction, m_dbtype)
 		Dim tblUserGroups As DAL.TLGroupMembership.tblGroupMembershipDataTable = tblGroupMembership.GetByUserID(UID)
 		Dim tblGroupRights As DAL.TLGroupPermission.tblGroupPermissionDataTable
+		Dim allRights As DAL.TLGroupPermission.tblGroupPermissionDataTable = Nothing
 		Dim result As DataRowCollection = Nothing
 
 		For Each UserGroup As DAL.TLGroupMembership.tblGroupMembershipRow In tblUserGroups.Rows
 			tblGroupRights = tblGroupPermission.GetByGroupID(UserGroup.Group_ID)
-			result = tblGroupRights.Rows
+			If allRights Is Nothing Then allRights = tblGroupRights Else allRights.Merge(tblGroupRights)
+			result = allRights.Rows
 
 		Next
 
