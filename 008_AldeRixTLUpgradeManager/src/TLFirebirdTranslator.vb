@@ -631,7 +631,7 @@ Public Class TLFirebirdTranslator
     ''' </summary>
     Private Function AppendTableIdentityGeneratorScript(originalCommandText As String, tableName As String, columnName As String) As String
         Dim sb As New StringBuilder
-        sb.Append(originalCommandText)
+        sb.Append(originalCommandText.TrimEnd(";"c))
         sb.Append(";$")
 
         sb.AppendFormat("CREATE GENERATOR {0}_GEN;$", tableName)

@@ -176,6 +176,10 @@ Public Class UpgradeManagerTests
                       "ALTER TABLE tblB ADD CONSTRAINT FK_B_A FOREIGN KEY (A_ID) REFERENCES tblA (A_ID);",
                       " ALTER TABLE tblB DROP Note;",
                       "DROP TABLE TBLB;$"}, fb.Skip(1))
+        Dim c As New TLTableDef("tblC")
+        c.AddColumn("Name", Col(TLDataType.VarChar, 20, True))
+        c.AddColumn("C_ID", Col(TLDataType.Identity, -1, False))
+        Assert.StartsWith("ALTER TABLE tblC ADD C_ID BIGINT NOT NULL;$CREATE GENERATOR tblC_GEN;$", TLTranslatorFactory.GetTranslator(TLServerType.Firebird).TranslateCommand(c.Commands(1)))
 
         Dim onlyAccess As New TLScriptCommand()
         onlyAccess.CommandType = TLCommandType.Script
