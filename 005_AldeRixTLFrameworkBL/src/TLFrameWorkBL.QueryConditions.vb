@@ -132,6 +132,22 @@ Partial Public Class TLFrameWorkBL
         authtable = TLPluginAuthorization.GetFrameworkTableArray()
         Return authtable.IsFieldAllowed(tableName, FieldName)
     End Function
+    ''' <summary>
+    ''' Only framework tables, those with an empty pluginName, are checked against the
+    ''' authorization table, with every listed field; plugin tables are not checked.
+    ''' </summary>
+    Private Shared Sub CheckJoinerAllowed(ByVal authtable As TLPluginAuthorization.TLFrameworkTableArray, ByVal tj As TLTableJoiner)
+        If tj.pluginName = "" Then
+            If Not authtable.IsTableAllowed(tj.tabledef.Name) Then
+                Throw New Exceptions.ETableNotAllowed(String.Format("Table '{0}' is not allowed to select from", tj.tabledef.Name))
+            End If
+            For Each tnd As TLNodeDef In tj.ItemList
+                If Not authtable.IsFieldAllowed(tj.tabledef.Name, tnd.field) Then
+                    Throw New Exceptions.ETableNotAllowed(String.Format("Field '{0}' from table '{1}' is not allowed to select from", tnd.field, tj.tabledef.Name))
+                End If
+            Next
+        End If
+    End Sub
     Public Function MakeQuery(ByVal _tr As TLTableJoinerList, ByVal ParentCntID As Long, Optional ByVal OnlyCurrentWorkshop As Defines.CntVisibilityType = Defines.CntVisibilityType.cvtPrivate, Optional ByVal bCheckLookup As Boolean = False) As String
         Dim authtable As TLPluginAuthorization.TLFrameworkTableArray
         Dim tr As TLTableJoinerList
@@ -140,18 +156,7 @@ Partial Public Class TLFrameWorkBL
         tr = _tr
         Dim smSearchCondition As TLPluginUtils.TLJoinerCondition = Nothing
         For Each tj As TLTableJoiner In _tr.Items
-            ' Only framework tables, those with an empty pluginName, are checked against the
-            ' authorization table here; plugin tables are not checked in this loop.
-            If tj.pluginName = "" Then
-                If Not authtable.IsTableAllowed(tj.tabledef.Name) Then
-                    Throw New Exceptions.ETableNotAllowed(String.Format("Table '{0}' is not allowed to select from", tj.tabledef.Name))
-                End If
-                For Each tnd As TLNodeDef In tj.ItemList
-                    If Not authtable.IsFieldAllowed(tj.tabledef.Name, tnd.field) Then
-                        Throw New Exceptions.ETableNotAllowed(String.Format("Field '{0}' from table '{1}' is not allowed to select from", tnd.field, tj.tabledef.Name))
-                    End If
-                Next
-            End If
+            CheckJoinerAllowed(authtable, tj)
             'for docsearch find smsearch condition
             For Each tlcond As TLJoinerCondition In tj.tableConditionList
                 ' A search condition is taken out of its joiner so it is not emitted as a
@@ -233,16 +238,7 @@ Partial Public Class TLFrameWorkBL
         Dim authtable As TLPluginAuthorization.TLFrameworkTableArray
         authtable = TLPluginAuthorization.GetFrameworkTableArray()
         For Each tj As TLTableJoiner In _tr.Items
-            If tj.pluginName = "" Then
-                If Not authtable.IsTableAllowed(tj.tabledef.Name) Then
-                    Throw New Exceptions.ETableNotAllowed(String.Format("Table '{0}' is not allowed to select from", tj.tabledef.Name))
-                End If
-                For Each tnd As TLNodeDef In tj.ItemList
-                    If Not authtable.IsFieldAllowed(tj.tabledef.Name, tnd.field) Then
-                        Throw New Exceptions.ETableNotAllowed(String.Format("Field '{0}' from table '{1}' is not allowed to select from", tnd.field, tj.tabledef.Name))
-                    End If
-                Next
-            End If
+            CheckJoinerAllowed(authtable, tj)
         Next
 
         ' This always limits results to the user's workshops and uses 0 as the parent
